@@ -1,0 +1,256 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents TextBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
+
+    Public Sub TOTALI()
+        Dim SF As String
+        SF = Label99.Text
+
+        Dim IVATIPO As String
+        IVATIPO = Label98.Text
+
+        Dim RICH As String
+        RICH = Label100.Text
+
+        Dim A1
+        A1 = TextBox17.Text
+
+        Dim A2
+        A2 = TextBox16.Text
+
+        Dim PRZ As Decimal
+        PRZ = 0
+
+        Dim SC As Decimal
+        SC = 0
+
+        Dim CON As Decimal
+        CON = 0
+
+        Dim PZ As Decimal
+        PZ = 0
+
+        Dim CNT As Decimal
+        CNT = 0
+
+        Dim CLI As Decimal
+        Dim QTA As Decimal
+
+        Dim PER As Decimal
+
+        Dim NET As Decimal
+
+        If TextBox1.Text = "" Then
+            CLI = 0
+        Else
+            CLI = TextBox1.Text
+        End If
+
+        If TextBox10.Text <> "" Then
+            PER = TextBox10.Text
+        Else
+            PER = 0
+        End If
+
+        If IVATIPO = "SI" Then
+            ' A zero factor is treated as 1 so the unit price is not wiped out.
+            If A1 = 0 Then
+                A1 = 1
+            End If
+            CLI = CLI * A1
+        End If
+
+        ' Formatting and converting back rounds CLI to three decimals before it is used in any
+        ' product.
+        CLI = CLI.ToString("0.000")
+
+        PER = PER.ToString("0.000")
+
+        QTA = Val(TextBox6.Text)
+
+        Dim STR As String
+
+        STR = TextBox2.Text
+
+        Dim PER2 As String
+
+        PER2 = Val(Label48.Text)
+
+        Dim PRZUNI As String
+        PRZUNI = Label15.Text
+
+        Dim PRZSCAU As String
+        PRZSCAU = Label18.Text
+
+        Dim LUN As Integer
+
+        LUN = Len(STR)
+
+        ' Val reads only a dot as the decimal separator, so commas are turned into dots before the
+        ' discounts are parsed.
+        STR = Replace(STR, ",", ".")
+
+        Dim A() As String
+        ReDim A(9)
+
+
+        A(0) = ""
+        A(1) = ""
+        A(2) = ""
+        A(3) = ""
+        A(4) = ""
+        A(5) = ""
+        A(6) = ""
+        A(7) = ""
+        A(8) = ""
+        A(9) = ""
+
+        Dim I As Integer
+
+        I = 1
+
+        Dim C As Integer
+
+        ' Splits the discount string on "+" into A(1) to A(9), e.g. "10+5" gives A(1) = "10" and
+        ' A(2) = "5"; a tenth part raises an index error.
+        For C = 1 To LUN
+
+            If Mid(STR, C, 1) <> "+" Then
+
+                A(I) = A(I) & Mid(STR, C, 1)
+
+            Else
+
+                If Mid(STR, C, 1) = "+" Then
+                    I = I + 1
+                End If
+            End If
+
+        Next
+
+        If SF = "SI" Then
+
+            ' A conversion error here is swallowed, and charges not yet computed stay zero.
+            Try
+                If TextBox1.Text <> "" Then
+                    CON = TextBox1.Text
+                Else
+                    CON = 0
+                End If
+
+                If TextBox10.Text <> "" Then
+                    PZ = TextBox10.Text
+                Else
+                    PZ = 0
+                End If
+
+                If RICH = "NO" Then
+                    SC = PRZUNI * CLI
+                End If
+
+                If RICH = "NO" Then
+                    PRZ = PRZSCAU * CLI
+                End If
+
+                If RICH = "SI" Then
+                    If IVATIPO = "SI" Then
+                        SC = PRZUNI * (CON * A1 + PZ * A2)
+                    End If
+                End If
+
+                If RICH = "SI" Then
+                    If IVATIPO = "SI" Then
+                        PRZ = PRZSCAU * (CON * A1 + PZ * A2)
+                    End If
+                End If
+
+                If RICH = "SI" Then
+                    If IVATIPO = "NO" Then
+                        SC = PRZUNI * (CON + PZ)
+                    End If
+                End If
+
+                If RICH = "SI" Then
+                    If IVATIPO = "NO" Then
+                        PRZ = PRZSCAU * (CON + PZ)
+                    End If
+                End If
+
+            Catch
+
+            End Try
+
+        End If
+
+        NET = CLI * QTA
+
+        NET.ToString(0.0)
+
+        ' Discounts are chained, each applied to the already reduced amount: 100 with "10+5" gives
+        ' 90, then 85.5, not 85. Empty slots read as 0 and change nothing.
+        NET = NET - (NET * Val(A(1))) / 100
+
+        NET = NET - (NET * Val(A(2))) / 100
+
+        NET = NET - (NET * Val(A(3))) / 100
+
+        NET = NET - (NET * Val(A(4))) / 100
+
+        NET = NET - (NET * Val(A(5))) / 100
+
+        NET = NET - (NET * Val(A(6))) / 100
+
+        NET = NET - (NET * Val(A(7))) / 100
+
+        NET = NET - (NET * Val(A(8))) / 100
+
+        NET = NET - (NET * Val(A(9))) / 100
+
+        Dim pro As Decimal
+
+        ' Adds the tax rate PER2 as a percentage, e.g. 85.5 at 22 gives 104.31.
+        pro = NET + NET * PER2 / 100
+        pro = pro.ToString("0.000")
+        CNT = CNT + NET.ToString("0.000")
+
+        Label8.Text = "€ " & CNT
+        Label51.Text = "€ " & pro
+
+        Dim SCR As Decimal
+
+        SCR = PRZ + SC + CNT
+
+        Dim SCRCIVA As Double
+
+        SCRCIVA = SCR + SCR * PER2 / 100
+
+        SCR = SCR.ToString("0.000")
+
+        SCRCIVA = SCRCIVA.ToString("0.000")
+
+        If SF = "SI" Then
+            Label97.Text = "€ " & SCR
+            Label95.Text = "€ " & SCRCIVA
+            ' SCR - CNT equals PRZ + SC, so this label shows only the extra charges.
+            Label51.Text = "€ " & SCR - CNT
+        End If
+
+        If SF = "NO" Then
+            ' These divisions throw when CLI is zero.
+            Label97.Text = "€ " & NET / CLI
+            Label95.Text = "€ " & pro / CLI
+            Label51.Text = "€ " & SCR - CNT
+        End If
+
+    End Sub
+
+End Class

@@ -1,0 +1,482 @@
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents DataGridView2 As System.Windows.Forms.DataGridView
+    Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        ' Opening the note panel always starts with empty text and resets Label4 to "0".
+        If Panel1.Visible = False Then
+            Panel1.Visible = True
+            Panel1.Location = New Point(109, 130)
+            TextBox3.Text = ""
+            TextBox3.Focus()
+            Label4.Text = "0"
+        Else
+            Panel1.Visible = False
+            TextBox1.Focus()
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' The note text is stored in Label31 before Button1_Click runs.
+    ''' </summary>
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        Label31.Text = TextBox3.Text
+        Label29.Text = "Testo:"
+        Panel1.Visible = False
+        Button1_Click(sender, e)
+        TextBox1.Focus()
+    End Sub
+
+
+    Private Sub TextBox3_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox3.KeyDown
+        Try
+            If e.KeyCode = Keys.Enter Then
+                Button6_Click(sender, e)
+            End If
+        Catch
+        End Try
+    End Sub
+
+    Private Sub TextBox3_LostFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox3.LostFocus
+
+
+    End Sub
+
+    Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged
+
+
+    End Sub
+
+
+    Private Sub TextBox2_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBox2.KeyDown
+
+        Try
+
+            ' Enter and Right go to the next product, and Left goes to the previous one. Either
+            ' move commits the entry and clears this field. F12 commits without moving.
+            If e.KeyCode = Keys.Enter Then
+                Button16_Click(sender, e)
+            End If
+            If e.KeyCode = Keys.Right Then
+                Button16_Click(sender, e)
+            End If
+            If e.KeyCode = Keys.Left Then
+                Button17_Click(sender, e)
+            End If
+            If e.KeyCode = Keys.F12 Then
+                Button3_Click(sender, e)
+                TextBox1.Focus()
+            End If
+        Catch
+        End Try
+
+
+    End Sub
+
+
+    Private Sub TextBox2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox2.TextChanged
+        Try
+
+            ' Runs on every change, including the clearing done after each commit.
+            TOTALI()
+
+
+        Catch ex As Exception
+
+        End Try
+
+
+    End Sub
+
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+
+        ' Adds the current product to the cart grid (DataGridView2), or updates its existing cart
+        ' line. It ends by clearing the quantity and note unless the availability check refuses
+        ' the entry.
+        Dim SCONTO_MANUALE, qtacarr, esito1, CANVASS, CatSconto As String
+        Dim cat, scatcat, spec, av As String
+        Dim catcat As String
+
+        SCONTO_MANUALE = Configurazione.CONFIG("25")
+        CatSconto = Configurazione.CONFIG("29")
+
+        cat = Label18.Text
+        spec = Label15.Text
+
+        ' With setting 29 set to "SI", a quantity above the gross availability in Label30 is
+        ' refused. GoTo Fine keeps the typed quantity so it can be corrected. An empty Label30
+        ' counts as 0, so every positive quantity is refused.
+        If CatSconto = "SI" Then
+            If Val(TextBox1.Text) > Val(Label30.Text) Then
+
+                MsgBox("Attenzione Q.tà selezionata superiore alla Disp.Lorda, l'articolo non verrà salvato !!!", MsgBoxStyle.Critical)
+
+                GoTo Fine
+            End If
+        End If
+        If Label3.Text = "" Then MsgBox("Articolo non selezionato...azione non possibile!!!", MsgBoxStyle.Critical) : GoTo Pulisci
+
+        If Label3.Text = "" Then MsgBox("Articolo non selezionato...azione non possibile!!!", MsgBoxStyle.Critical) : GoTo Pulisci
+
+        ' A quantity of exactly "0" with no serial saves nothing but still clears the fields. An
+        ' empty quantity box passes this test and is filtered by the QTA checks below.
+        If TextBox1.Text = "0" And TextBox10.Text = "" Then GoTo Pulisci
+
+        Dim LOTTO As String
+
+        LOTTO = Label34.Text
+
+        esito1 = Label3.Text
+        Dim codarticolo As String
+        Dim DESCRIZIONE As String
+
+
+        '25 02 2014
+        codarticolo = Label2.Text
+        ' Apostrophes and slashes are stripped from the code, so "AB/12'X" is stored as "AB12X".
+        codarticolo = Replace(codarticolo, "'", "")
+        codarticolo = Replace(codarticolo, "/", "")
+        codarticolo = Replace(codarticolo, "/", "")
+
+
+        Dim PP As String
+
+        PP = TextBox6.Text
+        Dim UM As String
+
+        UM = TextBox17.Text
+
+        catcat = TextBox16.Text
+
+        Dim QTA As Integer
+        ' Val stops at the first character it cannot read, so "2,5" gives 2. A decimal point is
+        ' read, and "3.5" is rounded into the Integer as 4.
+        QTA = Val(TextBox1.Text)
+        Dim AVVISO As String
+        AVVISO = TextBox2.Text
+
+        Dim PRESTAZIONE As String
+        PRESTAZIONE = Label48.Text
+
+        Dim MATRICOLA As String
+
+
+        MATRICOLA = TextBox10.Text
+
+        Dim numero_righe As Integer
+        numero_righe = DataGridView2.Rows.Count
+
+        Dim esciloop As Boolean
+        esciloop = False
+
+        Dim rigaloop As Integer
+        rigaloop = 0
+
+
+        Dim i As Integer
+        ' A product matches a cart line on both lot (cell 0) and code (cell 1). If several lines
+        ' match, the last one is the one updated.
+        For i = 0 To numero_righe - 1
+            If DataGridView2.Rows(i).Cells(1).Value = esito1 And DataGridView2.Rows(i).Cells(0).Value = LOTTO Then
+                esciloop = True
+                rigaloop = i
+
+            End If
+        Next
+
+        ' An existing line is overwritten in place and no new line is added, even when the
+        ' quantity is now 0.
+        If esciloop = True Then
+
+            DataGridView2.Rows(rigaloop).Cells(4).Value = TextBox1.Text
+            DataGridView2.Rows(rigaloop).Cells(3).Value = TextBox17.Text
+            DataGridView2.Rows(rigaloop).Cells(12).Value = TextBox16.Text
+            DataGridView2.Rows(rigaloop).Cells(6).Value = TextBox2.Text
+            DataGridView2.Rows(rigaloop).Cells(11).Value = TextBox10.Text
+
+            GoTo Pulisci
+
+        End If
+
+        ' Column order for a new line: lot, code, cleaned code, UM, qty, PP, note, service, blank,
+        ' spec, cat, serial, canvass. The in-place update above writes cells 4, 3, 12, 6 and 11,
+        ' so both must keep this order.
+        If QTA > 0 Then
+
+
+            If SCONTO_MANUALE = "NO" Then DataGridView2.Rows.Add(LOTTO, esito1, codarticolo, UM, QTA, PP, AVVISO, PRESTAZIONE, " ", spec, cat, MATRICOLA, catcat)
+        End If
+        If QTA > 0 Then
+
+            If SCONTO_MANUALE = "SI" Then DataGridView2.Rows.Add(LOTTO, esito1, codarticolo, UM, QTA, PP, AVVISO, PRESTAZIONE, " ", spec, cat, MATRICOLA, catcat)
+
+        End If
+        ' A zero quantity is still saved when the serial reads as a number above 0. A serial
+        ' starting with a letter gives Val 0 and is not saved.
+        If QTA = 0 And Val(MATRICOLA) > 0 Then
+
+            If SCONTO_MANUALE = "NO" Then DataGridView2.Rows.Add(LOTTO, esito1, codarticolo, UM, QTA, PP, AVVISO, PRESTAZIONE, " ", spec, cat, MATRICOLA, catcat)
+        End If
+        If QTA = 0 And Val(MATRICOLA) > 0 Then
+
+            If SCONTO_MANUALE = "SI" Then DataGridView2.Rows.Add(LOTTO, esito1, codarticolo, UM, QTA, PP, AVVISO, PRESTAZIONE, " ", spec, cat, MATRICOLA, catcat)
+
+        End If
+
+
+Pulisci:
+        TextBox1.Text = ""
+        TextBox2.Text = ""
+        Label8.Text = ""
+        ' Cart totals are recalculated after every add, update or skip that reaches this point.
+        TOTALI_CARRELLO()
+Fine:
+        TextBox1.Focus()
+
+
+    End Sub
+
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        ' Totals are recalculated both before and after toggling the cart panel, so it always
+        ' shows current figures.
+        TOTALI_CARRELLO()
+        If Panel3.Visible = False Then
+            Panel3.Visible = True
+            Panel3.Location = New Point(100, 10)
+            Button13_Click_1(sender, e)
+            DataGridView2.Focus()
+            TOTALI_CARRELLO()
+        Else
+            Button27_Click(sender, e)
+            Panel3.Visible = False
+
+            TextBox1.Focus()
+            TOTALI_CARRELLO()
+        End If
+
+    End Sub
+
+
+    Private Sub GroupBox1_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GroupBox1.Enter
+
+    End Sub
+
+    ''' <summary>
+    ''' Moves to the previous product row. Any pending quantity or serial is committed to the cart
+    ''' first, before the fields are cleared.
+    ''' </summary>
+    Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
+
+        Try
+
+            Application.DoEvents()
+            If TextBox1.Text <> "" Or TextBox10.Text <> "" Then
+
+                Button3_Click(sender, e)
+
+            End If
+
+
+            TextBox1.Text = ""
+            TextBox2.Text = ""
+            TextBox10.Text = ""
+
+
+            Label33.Text = "-"
+            Label51.Text = ""
+            Label95.Text = ""
+            Label97.Text = ""
+
+
+            Dim RIGA As Integer
+
+
+            ' With no current cell this throws. The Catch then skips the rest, including
+            ' Button15_Click, but Button38_Click below still runs.
+            RIGA = DataGridView1.CurrentCell.RowIndex
+
+            ' On the first row the selection stays put and the details are not reloaded.
+            If RIGA < 1 Then
+
+                GoTo Prosegui
+
+            End If
+
+            DataGridView1.CurrentCell = DataGridView1.Rows(RIGA - 1).Cells(0)
+            DataGridView1.FirstDisplayedScrollingRowIndex = RIGA - 1
+
+            RIGA = RIGA - 1
+            ' Label4 keeps the index of the selected product row.
+            Label4.Text = RIGA
+            Label3.Text = DataGridView1.Rows(RIGA).Cells(0).Value
+            Label2.Text = DataGridView1.Rows(RIGA).Cells(1).Value
+            Label9.Text = DataGridView1.Rows(RIGA).Cells(2).Value
+
+            Dim UM, LOTTO, DESCR, SCATTOLA, FLAG, PREZZO_OMAGGIO As Object
+
+            UM = DataGridView1.Rows(RIGA).Cells(7).Value
+            Label7.Text = UM
+            TextBox6.Text = UM
+            Label1.Text = DataGridView1.Rows(RIGA).Cells(4).Value
+            Label13.Text = DataGridView1.Rows(RIGA).Cells(4).Value
+            SCATTOLA = DataGridView1.Rows(RIGA).Cells(12).Value
+            FLAG = DataGridView1.Rows(RIGA).Cells(13).Value
+            Label89.Text = SCATTOLA
+
+            Label48.Text = FLAG & DataGridView1.Rows(RIGA).Cells(5).Value
+            Label59.Text = "C.Ult.:" + DataGridView1.Rows(RIGA).Cells(8).Value
+            Label58.Text = "C.Std.:" + DataGridView1.Rows(RIGA).Cells(9).Value
+            LOTTO = DataGridView1.Rows(RIGA).Cells(2).Value
+            PREZZO_OMAGGIO = DataGridView1.Rows(RIGA).Cells(14).Value
+
+            Dim OMAGGIO, CANVASS As Object
+
+            OMAGGIO = DataGridView1.Rows(RIGA).Cells(15).Value
+            CANVASS = DataGridView1.Rows(RIGA).Cells(16).Value
+
+            ' A gift price in cell 14 raises a notice for every product reached this way.
+            If PREZZO_OMAGGIO <> "" Then MsgBox(PREZZO_OMAGGIO & " - Canvass Omaggi: " & CANVASS, MsgBoxStyle.Information)
+            ' The canvass value is only copied when present, so an empty cell leaves the previous
+            ' product's canvass in TextBox16.
+            If CANVASS <> "" Then TextBox16.Text = CANVASS
+
+Prosegui:
+            Button15_Click(sender, e)
+            TextBox1.Focus()
+
+
+            ' Note details are copied into Label53 to Label55 only while Label29 differs from
+            ' "Testo:".
+            If Label29.Text <> "Testo:" Then
+                Label53.Text = Label29.Text
+                Label54.Text = Label31.Text
+                Label55.Text = Label4.Text
+            End If
+
+        Catch ex As Exception
+
+        End Try
+
+        Button38_Click(sender, e)
+
+    End Sub
+
+    ''' <summary>
+    ''' Moves to the next product row, with the same commit-then-clear order as Button17_Click.
+    ''' </summary>
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+
+        Try
+
+            If TextBox1.Text <> "" Or TextBox10.Text <> "" Then
+
+                Button3_Click(sender, e)
+
+            End If
+
+
+            TextBox1.Text = ""
+            TextBox2.Text = ""
+            TextBox10.Text = ""
+
+            Label33.Text = "-"
+            Label51.Text = ""
+            Label95.Text = ""
+            Label97.Text = ""
+
+            Dim RIGA, MAXRIGA As Integer
+
+
+            RIGA = DataGridView1.CurrentCell.RowIndex
+            MAXRIGA = DataGridView1.Rows.Count - 1
+
+            ' On the last row the selection stays put and the details are not reloaded.
+            If RIGA >= DataGridView1.Rows.Count - 1 Then
+
+                GoTo Prosegui
+
+            End If
+
+            DataGridView1.CurrentCell = DataGridView1.Rows(RIGA + 1).Cells(0)
+            DataGridView1.FirstDisplayedScrollingRowIndex = RIGA + 1
+
+            RIGA = RIGA + 1
+            Label4.Text = RIGA
+            Label3.Text = DataGridView1.Rows(RIGA).Cells(0).Value
+            Label2.Text = DataGridView1.Rows(RIGA).Cells(1).Value
+            Label9.Text = DataGridView1.Rows(RIGA).Cells(2).Value
+
+            Dim UM, LOTTO, DESCR, SCATTOLA, FLAG, PREZZO_OMAGGIO As Object
+
+            UM = DataGridView1.Rows(RIGA).Cells(7).Value
+            Label7.Text = UM
+            TextBox6.Text = UM
+
+            SCATTOLA = DataGridView1.Rows(RIGA).Cells(12).Value
+            FLAG = DataGridView1.Rows(RIGA).Cells(13).Value
+            Label89.Text = SCATTOLA
+
+            Label1.Text = DataGridView1.Rows(RIGA).Cells(4).Value
+            Label13.Text = DataGridView1.Rows(RIGA).Cells(4).Value
+            Label48.Text = FLAG & DataGridView1.Rows(RIGA).Cells(5).Value
+            Label59.Text = "C.Ult.:" + DataGridView1.Rows(RIGA).Cells(8).Value
+            Label58.Text = "C.Std.:" + DataGridView1.Rows(RIGA).Cells(9).Value
+            LOTTO = DataGridView1.Rows(RIGA).Cells(2).Value
+            PREZZO_OMAGGIO = DataGridView1.Rows(RIGA).Cells(14).Value
+
+            Dim OMAGGIO, CANVASS As Object
+
+            OMAGGIO = DataGridView1.Rows(RIGA).Cells(15).Value
+            CANVASS = DataGridView1.Rows(RIGA).Cells(16).Value
+
+            If PREZZO_OMAGGIO <> "" Then MsgBox(PREZZO_OMAGGIO & " - Canvass Omaggi: " & CANVASS, MsgBoxStyle.Information)
+            If CANVASS <> "" Then TextBox16.Text = CANVASS
+
+Prosegui:
+            Button15_Click(sender, e)
+
+            TextBox1.Focus()
+
+            If Label29.Text <> "Testo:" Then
+                Label53.Text = Label29.Text
+                Label54.Text = Label31.Text
+                Label55.Text = Label4.Text
+            End If
+
+
+        Catch ex As Exception
+
+        End Try
+
+        Button38_Click(sender, e)
+
+    End Sub
+
+
+End Class
