@@ -248,6 +248,8 @@ Partial Public Class Form1
         TextBox17.Text = Me.DataGridView1.Rows(collectionRowIdx).Cells(6).Value     'P.O.L
         TextBox16.Text = Me.DataGridView1.Rows(collectionRowIdx).Cells(6).Value     'P.O.L
         Label48.Text = Me.DataGridView1.Rows(collectionRowIdx).Cells(5).Value     'TOTALE PEZZI
+        ' Button24 reads the discount category of the article from Label89.
+        Label89.Text = Me.DataGridView1.Rows(collectionRowIdx).Cells(12).Value     'CATEGORIA SCONTO
         Dim CO As Object
         CO = Me.DataGridView1.Rows(collectionRowIdx).Cells(2).Value
         PictureBox1.BackgroundImage = Nothing

@@ -26,6 +26,9 @@ Partial Public Class Form1
     Private Sub Button24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button24.Click
 
         '-------------------AGGIORNAMENTO PRECEDENTE PREZZO ARTICOLO-----------------
+        ' The article shown starts with no discount: the sources below fill it in, each only while
+        ' the box is still empty.
+        TextBox2.Text = ""
         Dim TABELLA_ordini As String = "oc_corpo"
 
         Dim PRZ_PRECEDENTE = ""
@@ -307,8 +310,13 @@ Partial Public Class Form1
             objcmd1.Parameters.AddWithValue("@art", Art_alias)
             Dim objreader1 As OdbcDataReader = objcmd1.ExecuteReader()
             Dim Art_alias1 As String
-            objreader1.Read()
-            Art_alias1 = objreader1.GetString(2)
+            ' An article with no alias row leaves the picture empty, and the discounts below still
+            ' load.
+            Try
+                objreader1.Read()
+                Art_alias1 = objreader1.GetString(2)
+            Catch
+            End Try
             If My.Computer.FileSystem.FileExists("foto/" & Art_alias1 & ".jpg") = True Then
                 PictureBox1.BackgroundImage = Image.FromFile("foto/" & Art_alias1 & ".jpg")
             Else
