@@ -245,9 +245,11 @@ Partial Public Class Form1
         End If
 
         If SF = "NO" Then
-            ' These divisions throw when CLI is zero.
-            Label97.Text = "€ " & NET / CLI
-            Label95.Text = "€ " & pro / CLI
+            ' The unit prices need a quantity: with none they keep what they showed.
+            If CLI <> 0 Then
+                Label97.Text = "€ " & NET / CLI
+                Label95.Text = "€ " & pro / CLI
+            End If
             Label51.Text = "€ " & SCR - CNT
         End If
 

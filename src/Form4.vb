@@ -45,7 +45,7 @@ Public Class Form4
         testo.Append(Join(valori, vbTab)).Append(vbLf)
         While reader.Read
             For i As Integer = 0 To reader.FieldCount - 1
-                valori(i) = If(reader.IsDBNull(i), "\N", reader.GetString(i))
+                valori(i) = If(reader.IsDBNull(i), "\N", Convert.ToString(reader.GetValue(i), Globalization.CultureInfo.InvariantCulture))
             Next
             testo.Append(Join(valori, vbTab)).Append(vbLf)
         End While

@@ -46,8 +46,9 @@ Public Class sync
                         If Not voce.FileName.ToLower.EndsWith(".txt") Then Continue For
                         Dim testo As New IO.MemoryStream
                         voce.Extract(testo)
+                        testo.Position = 0
                         Dim tabella As String = IO.Path.GetFileNameWithoutExtension(voce.FileName)
-                        Dim righe As Integer = Carica(conn, tabella, System.Text.Encoding.UTF8.GetString(testo.ToArray()))
+                        Dim righe As Integer = Carica(conn, tabella, New IO.StreamReader(testo).ReadToEnd())
                         ListBox1.Items.Add(tabella & ": " & righe & " righe")
                     Next
                 End Using

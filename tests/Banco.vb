@@ -56,7 +56,10 @@ Public Module Banco
     ''' the Config row of the schema and the data the tests start from.
     ''' </summary>
     Public Sub Prepara()
-        Sql("CREATE DATABASE IF NOT EXISTS IMP_RP")
+        Using conn As New OdbcConnection(Connessione.Replace("Database=IMP_RP;", ""))
+            conn.Open()
+            Comando(conn, "CREATE DATABASE IF NOT EXISTS IMP_RP", New Object() {}).ExecuteNonQuery()
+        End Using
         Sql("DELETE FROM config")
         For Each istruzione In IO.File.ReadAllText("db/IMP_RP.sql").Split(New String() {";" & vbLf}, StringSplitOptions.RemoveEmptyEntries)
             If istruzione.Trim <> "" Then Sql(istruzione)
@@ -79,6 +82,25 @@ Public Module Banco
         Sql("INSERT INTO imp_tpagam_anapag (PRG_PAG_INPUT, PRG_PAG_OUTPUT, CDS_PAG, CDS_PAG_ABB) VALUES ('RB', '60', 'RICEVUTA BANCARIA 60 GG', '2')")
         Sql("INSERT INTO imp_pico (ID, CKY_CNT, CDS_DESCTO, NGB_LIS, NGB_CAT_CF_SCO) VALUES ('1', 'C00000001', 'BAR ROSSI', 1, 3)")
         Sql("INSERT INTO contatti (id, listino, codfisc, ragsoc) VALUES (7, '2', '', 'NEGOZIO VERDI')")
+    End Sub
+
+    ''' <summary>Waits up to 30 seconds, the message loop running, for what a script that the program starts does.</summary>
+    Public Function Attendi(ByVal condizione As Func(Of Boolean)) As Boolean
+        Dim limite = DateTime.Now.AddSeconds(30)
+        While DateTime.Now < limite
+            Try
+                If condizione() Then Return True
+            Catch
+            End Try
+            Application.DoEvents()
+            Threading.Thread.Sleep(200)
+        End While
+        Return False
+    End Function
+
+    ''' <summary>Calls a key handler of a form as a key press in its control does.</summary>
+    Public Sub Tasto(ByVal oggetto As Object, ByVal gestore As String, ByVal tasto As Keys)
+        oggetto.GetType().GetMethod(gestore, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(oggetto, New Object() {oggetto, New KeyEventArgs(tasto)})
     End Sub
 
     ''' <summary>Calls a handler of a form that the program calls directly rather than by a click.</summary>
