@@ -4,14 +4,19 @@
 # Runs as root; starting it again when all runs changes nothing.
 set -euo pipefail
 here=$(cd "$(dirname "$0")/.." && pwd)
-if ! mariadb-admin ping >/dev/null 2>&1 && ! mariadb-admin -uroot -proot ping >/dev/null 2>&1; then
+ping_db() { mariadb-admin ping >/dev/null 2>&1 || mariadb-admin -uroot -proot ping >/dev/null 2>&1; }
+start_db() {
   mkdir -p /run/mysqld && chown mysql:mysql /run/mysqld
   (mysqld_safe >/dev/null 2>&1 &)
-  for i in $(seq 1 60); do
-    mariadb-admin ping >/dev/null 2>&1 && break
-    mariadb-admin -uroot -proot ping >/dev/null 2>&1 && break
-    sleep 1
-  done
+  for i in $(seq 1 60); do ping_db && return; sleep 1; done
+}
+ping_db || start_db
+# A server started before scripts/install.sh wrote its settings is started again with them.
+lower=$(mariadb -uroot -proot -N -e 'select @@lower_case_table_names' 2>/dev/null || mariadb -uroot -N -e 'select @@lower_case_table_names')
+if [ "$lower" != 1 ]; then
+  mariadb-admin -uroot -proot shutdown 2>/dev/null || mariadb-admin shutdown
+  while ping_db; do sleep 1; done
+  start_db
 fi
 if mariadb -uroot -e 'select 1' >/dev/null 2>&1; then
   mariadb -uroot -e "ALTER USER root@localhost IDENTIFIED VIA mysql_native_password USING PASSWORD('root') OR unix_socket"

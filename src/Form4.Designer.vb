@@ -78,7 +78,7 @@ Partial Class Form4
         Me.DataGridView1.ReadOnly = True
         Me.DataGridView1.RowHeadersVisible = False
         Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.DataGridView1.Size = New System.Drawing.Size(660, 380)
+        Me.DataGridView1.Size = New System.Drawing.Size(660, 270)
         Me.DataGridView1.TabIndex = 3
         '
         'rifdoc
@@ -112,7 +112,7 @@ Partial Class Form4
         Me.Button12.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Button12.BackColor = System.Drawing.Color.Green
         Me.Button12.ForeColor = System.Drawing.Color.White
-        Me.Button12.Location = New System.Drawing.Point(552, 458)
+        Me.Button12.Location = New System.Drawing.Point(552, 348)
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(120, 45)
         Me.Button12.TabIndex = 4
@@ -124,7 +124,7 @@ Partial Class Form4
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(684, 515)
+        Me.ClientSize = New System.Drawing.Size(684, 405)
         Me.Controls.Add(Me.Button12)
         Me.Controls.Add(Me.DataGridView1)
         Me.Controls.Add(Me.Label23)

@@ -67,7 +67,7 @@ Partial Class clienti
         Me.DataGridView1.ReadOnly = True
         Me.DataGridView1.RowHeadersVisible = False
         Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullRowSelect
-        Me.DataGridView1.Size = New System.Drawing.Size(560, 400)
+        Me.DataGridView1.Size = New System.Drawing.Size(560, 290)
         Me.DataGridView1.TabIndex = 2
         '
         'Codice
@@ -89,7 +89,7 @@ Partial Class clienti
         Me.Button1.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Button1.BackColor = System.Drawing.Color.SteelBlue
         Me.Button1.ForeColor = System.Drawing.Color.White
-        Me.Button1.Location = New System.Drawing.Point(452, 455)
+        Me.Button1.Location = New System.Drawing.Point(452, 345)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(120, 45)
         Me.Button1.TabIndex = 3
@@ -101,7 +101,7 @@ Partial Class clienti
         Me.Button2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.Button2.BackColor = System.Drawing.Color.SteelBlue
         Me.Button2.ForeColor = System.Drawing.Color.White
-        Me.Button2.Location = New System.Drawing.Point(326, 455)
+        Me.Button2.Location = New System.Drawing.Point(326, 345)
         Me.Button2.Name = "Button2"
         Me.Button2.Size = New System.Drawing.Size(120, 45)
         Me.Button2.TabIndex = 4
@@ -112,7 +112,7 @@ Partial Class clienti
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(584, 512)
+        Me.ClientSize = New System.Drawing.Size(584, 402)
         Me.Controls.Add(Me.Button2)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.DataGridView1)
