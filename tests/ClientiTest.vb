@@ -78,4 +78,18 @@ Public Class ClientiTest
         Assert.That(scadenze.DataGridView1.Rows(0).Cells(0).Value, [Is].EqualTo("FT 12"))
         Assert.That(scadenze.Label46.Text, [Is].EqualTo("120,50"))
     End Sub
+    <Test>
+    Public Sub FineLavoroChiudeIlProgramma()
+        ' End stops the process that runs it, so the loader runs in a process of its own, started by
+        ' Mono's C# shell; it leaves with 3 only if Fine Lavoro did not end it.
+        Dim prova = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(prova, "var l = new SELL.loader(); l.Show(); " &
+            "((System.Windows.Forms.ToolStripMenuItem) l.GetType().GetProperty(""UtilityToolStripMenuItem1"", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance).GetValue(l, null)).PerformClick(); " &
+            "System.Environment.Exit(3);")
+        Using programma = Process.Start(New ProcessStartInfo("csharp", "-r:System.Windows.Forms -r:SELL.exe " & prova) With {.UseShellExecute = False})
+            Assert.That(programma.WaitForExit(60000), [Is].True)
+            Assert.That(programma.ExitCode, [Is].EqualTo(0))
+        End Using
+        IO.File.Delete(prova)
+    End Sub
 End Class

@@ -28,10 +28,10 @@ Public Class LoginTest
         Dim attiva As New SELL.licenza
         attiva.Show()
         attiva.TextBox1.Text = "ACME SRL"
-        attiva.TextBox2.Text = "21BE3E9410A28"
+        attiva.TextBox2.Text = "CODICE-PROVA"
         attiva.TextBox3.Text = "01234567890"
         attiva.Button1.PerformClick()
-        Assert.That(IO.File.ReadAllLines("licenza.dll"), [Is].EqualTo({"ACME SRL", "21BE3E9410A28", "01234567890"}))
+        Assert.That(IO.File.ReadAllLines("licenza.dll"), [Is].EqualTo({"ACME SRL", "CODICE-PROVA", "01234567890"}))
 
         Dim f = Apri()
         Assert.That(f.Label9.Text, [Is].EqualTo("Licenza Intestata: ACME SRL - 01234567890"))

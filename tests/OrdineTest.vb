@@ -368,4 +368,14 @@ Public Class OrdineTest
         f.Button21.PerformClick()
         Assert.That(f.Panel15.Visible, [Is].True)
     End Sub
+    <Test>
+    Public Sub LaTastieraSiRiapre()
+        Dim f = Ordine()
+        For Each tastiera In Process.GetProcessesByName("xvkbd")
+            tastiera.Kill()
+            tastiera.WaitForExit()
+        Next
+        f.Button61.PerformClick()
+        Assert.That(Attendi(Function() Process.GetProcessesByName("xvkbd").Length > 0), [Is].True)
+    End Sub
 End Class
