@@ -98,6 +98,36 @@ Public Module Banco
         Return False
     End Function
 
+    ''' <summary>Form1 opened for a customer, as clienti opens it.</summary>
+    Public Function Ordine(Optional ByVal cliente As String = "C00000001") As SELL.Form1
+        Dim f As New SELL.Form1
+        f.Label34.Text = cliente
+        f.Show()
+        Return f
+    End Function
+
+    Public Function Codici(ByVal griglia As DataGridView, Optional ByVal colonna As Integer = 0) As List(Of String)
+        Return griglia.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(colonna).Value)).ToList()
+    End Function
+
+    Public Sub Vai(ByVal f As SELL.Form1, ByVal articolo As String)
+        f.DataGridView1.CurrentCell = f.DataGridView1.Rows(Codici(f.DataGridView1).IndexOf(articolo)).Cells(0)
+    End Sub
+
+    ''' <summary>Enters the article's row from another one, so that its RowEnter runs even when the row is current.</summary>
+    Public Sub Scegli(ByVal f As SELL.Form1, ByVal articolo As String)
+        Vai(f, If(articolo = "A001", "A003", "A001"))
+        Vai(f, articolo)
+    End Sub
+
+    ''' <summary>Adds an article to the cart as F12 in the discount box does.</summary>
+    Public Sub Aggiungi(ByVal f As SELL.Form1, ByVal articolo As String, ByVal quantita As String, ByVal sconto As String)
+        Scegli(f, articolo)
+        f.TextBox1.Text = quantita
+        f.TextBox2.Text = sconto
+        Tasto(f, "TextBox2_KeyDown", Keys.F12)
+    End Sub
+
     ''' <summary>Calls a key handler of a form as a key press in its control does.</summary>
     Public Sub Tasto(ByVal oggetto As Object, ByVal gestore As String, ByVal tasto As Keys)
         oggetto.GetType().GetMethod(gestore, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(oggetto, New Object() {oggetto, New KeyEventArgs(tasto)})

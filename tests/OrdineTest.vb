@@ -1,21 +1,6 @@
 Public Class OrdineTest
     Inherits Prova
 
-    Private Function Ordine(Optional ByVal cliente As String = "C00000001") As SELL.Form1
-        Dim f As New SELL.Form1
-        f.Label34.Text = cliente
-        f.Show()
-        Return f
-    End Function
-
-    Private Function Codici(ByVal griglia As DataGridView, Optional ByVal colonna As Integer = 0) As List(Of String)
-        Return griglia.Rows.Cast(Of DataGridViewRow)().Where(Function(r) Not r.IsNewRow).Select(Function(r) CStr(r.Cells(colonna).Value)).ToList()
-    End Function
-
-    Private Sub Vai(ByVal f As SELL.Form1, ByVal articolo As String)
-        f.DataGridView1.CurrentCell = f.DataGridView1.Rows(Codici(f.DataGridView1).IndexOf(articolo)).Cells(0)
-    End Sub
-
     <Test>
     Public Sub IlCatalogoDelListinoDelCliente()
         Dim f = Ordine()
@@ -120,8 +105,7 @@ Public Class OrdineTest
     Public Sub SpostandosiSiVedonoIDatiDellArticolo()
         Sql("INSERT INTO oc_corpo (rifdoc, cliente, prodotto, prezzo, SCONTO) VALUES ('C0000000101/12/2026 10:00:00', 'C00000001', 'A001', '9.5', '7')")
         Dim f = Ordine()
-        Vai(f, "A003")
-        Vai(f, "A001")
+        Scegli(f, "A001")
         Assert.That({f.Label3.Text, f.Label2.Text, f.Label89.Text}, [Is].EqualTo({"A001", "ACQUA NATURALE 1L", "C1"}))
         Assert.That({f.Label33.Text, f.GroupBox6.Text, f.TextBox6.Text, f.TextBox2.Text}, [Is].EqualTo({"Prezzo: 9.5 Sconto: 7% ", "Ultimo Prezzo del 01/12/2026 10:00:00", "9.5", "7"}))
         Assert.That({f.Label26.Text, f.Label30.Text, f.Label66.Text, f.Label65.Text}, [Is].EqualTo({"90", "93", "10", "7"}))
@@ -159,8 +143,7 @@ Public Class OrdineTest
     <Test>
     Public Sub ITotaliDiRiga()
         Dim f = Ordine()
-        Vai(f, "A003")
-        Vai(f, "A001")
+        Scegli(f, "A001")
         f.TextBox2.Text = "10+5"
         f.TextBox1.Text = "2"
         Assert.That({f.Label8.Text, f.Label97.Text, f.Label51.Text}, [Is].EqualTo({"€ 17,1", "€ 8,55", "€ 0,000"}))
@@ -177,8 +160,7 @@ Public Class OrdineTest
     Public Sub ITotaliDiRigaConColliEAccisa()
         Sql("UPDATE config SET colli = 'SI', accisa = 'SI'")
         Dim f = Ordine()
-        Vai(f, "A003")
-        Vai(f, "A001")
+        Scegli(f, "A001")
         f.TextBox2.Text = "10+5"
         f.TextBox1.Text = "2"
         Assert.That({f.Label8.Text, f.Label97.Text, f.Label51.Text}, [Is].EqualTo({"€ 102,6", "€ 210,600", "€ 108,000"}))
@@ -187,8 +169,7 @@ Public Class OrdineTest
     <Test>
     Public Sub AggiungereAlCarrello()
         Dim f = Ordine()
-        Vai(f, "A003")
-        Vai(f, "A001")
+        Scegli(f, "A001")
         f.TextBox1.Text = "2"
         Tasto(f, "TextBox2_KeyDown", Keys.F12)
         Assert.That(Codici(f.DataGridView2, 1), [Is].EqualTo({"A001"}))
@@ -225,14 +206,6 @@ Public Class OrdineTest
         Tasto(f, "TextBox2_KeyDown", Keys.F12)
         Assert.That(Codici(f.DataGridView2, 1), [Is].EqualTo({"A003"}))
     End Sub
-    Private Sub Aggiungi(ByVal f As SELL.Form1, ByVal articolo As String, ByVal quantita As String, ByVal sconto As String)
-        Vai(f, If(articolo = "A001", "A003", "A001"))
-        Vai(f, articolo)
-        f.TextBox1.Text = quantita
-        f.TextBox2.Text = sconto
-        Tasto(f, "TextBox2_KeyDown", Keys.F12)
-    End Sub
-
     <Test>
     Public Sub ITotaliDelCarrelloConPagamentoETrasporto()
         Dim f = Ordine()

@@ -36,15 +36,10 @@ Public Class SincronizzazioneTest
 
     <Test>
     Public Sub LOrdineConfermatoVieneInviato()
-        Dim ordine As New SELL.Form1
-        ordine.Label34.Text = "C00000001"
-        ordine.Show()
-        ordine.DataGridView1.CurrentCell = ordine.DataGridView1.Rows(1).Cells(0)
-        ordine.DataGridView1.CurrentCell = ordine.DataGridView1.Rows(0).Cells(0)
-        ordine.TextBox1.Text = "3"
-        Tasto(ordine, "TextBox2_KeyDown", Keys.F12)
-        ordine.Button7.PerformClick()
-        ordine.Button12.PerformClick()
+        Dim acquisto = Ordine()
+        Aggiungi(acquisto, "A001", "3", "")
+        acquisto.Button7.PerformClick()
+        acquisto.Button12.PerformClick()
         Dim rifdoc = Valore("SELECT rifdoc FROM oc_testata")
 
         Dim f = Invio()
@@ -97,11 +92,9 @@ Public Class SincronizzazioneTest
         Assert.That(f.ListBox1.Items.Cast(Of String)(), [Is].EqualTo({"imp_arti: 1 righe", "imp_arti_listini: 1 righe", "imp_artm_note: 1 righe"}))
         Assert.That(Valore("SELECT CDS_NOTA IS NULL FROM imp_artm_note WHERE CKY_ART = 'A004'"), [Is].EqualTo("1"))
 
-        Dim ordine As New SELL.Form1
-        ordine.Label34.Text = "C00000001"
-        ordine.Show()
-        Assert.That(ordine.DataGridView1.Rows(0).Cells(0).Value, [Is].EqualTo("A004"))
-        Assert.That(ordine.DataGridView1.Rows(0).Cells(7).Value, [Is].EqualTo("7.5"))
+        Dim catalogo = Ordine()
+        Assert.That(catalogo.DataGridView1.Rows(0).Cells(0).Value, [Is].EqualTo("A004"))
+        Assert.That(catalogo.DataGridView1.Rows(0).Cells(7).Value, [Is].EqualTo("7.5"))
     End Sub
 
     <Test>
