@@ -230,8 +230,8 @@ salta5:
 
         Label32.Text = DataGridView1.Rows.Count - 1
 
-        ' These show the last record read, even one the filters skipped. They are not the row
-        ' selected in the grid.
+        ' These are the last record read; DataGridView1_RowEnter, called below for the selected
+        ' first row, puts that row's values in their place.
         Label3.Text = KY_ART
         Label2.Text = TD1 + TD2
         Label9.Text = TD3
@@ -290,10 +290,10 @@ salta5:
         DataGridView1.Focus()
         TextBox1.Focus()
         Try
-            Button24_Click(sender, e)
+            DataGridView1_RowEnter(sender, New DataGridViewCellEventArgs(0, 0))
             Try
-                ' Replaces the last record's TD11 set above with the first grid row's value, or
-                ' "0.00" if that fails.
+                ' The first grid row's list price, also where Button24 has shown the last price,
+                ' or "0.00" if that fails.
                 TextBox6.Text = DataGridView1.Rows(0).Cells(7).Value
             Catch
                 TextBox6.Text = "0.00"

@@ -20,7 +20,7 @@ Partial Public Class Form1
     End Function
 
     ''' <summary>
-    ''' Saves the grid as the cart of the customer in the first row. The old cart rows are deleted
+    ''' Saves the grid as the cart of the form's customer (Label34). The old cart rows are deleted
     ''' first, then each grid row is inserted. Any exception ends the save without a message.
     ''' </summary>
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
@@ -82,9 +82,9 @@ Partial Public Class Form1
                 "Option=3;"
 
             ' Deleting before inserting means saving again replaces that customer's cart rows
-            ' instead of adding to them. Only rows for the customer in the first grid row are
-            ' removed.
-            codcliente = cliente
+            ' instead of adding to them. Only rows for the form's customer are removed, also when
+            ' the grid has no line left.
+            codcliente = Label34.Text
             'chiudo eventuali ordini aperti
             sql = "DELETE FROM " & tabella & " where cliente=?"
             valori = New String() {codcliente}

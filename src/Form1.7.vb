@@ -173,8 +173,8 @@ Partial Public Class Form1
                     End If
                 End While
 
-                ' These variables still hold the last row read by the reader, including rows the
-                ' group filters skipped.
+                ' These variables hold the last row read; selecting the row below runs
+                ' DataGridView1_RowEnter, which puts the selected row's values in their place.
                 Label3.Text = COD
                 Label2.Text = DES + DES1
                 Label9.Text = ANNO
@@ -211,6 +211,9 @@ Partial Public Class Form1
                 If CDbl(NUMRIG) = 0 Then
 
                     DataGridView1.CurrentCell = Me.DataGridView1.Rows(NUMRIG).Cells(0)
+                    ' The first row may be the current one already, and then the line above raises
+                    ' no RowEnter.
+                    DataGridView1_RowEnter(sender, New DataGridViewCellEventArgs(0, 0))
 
                 End If
 
@@ -248,6 +251,8 @@ Partial Public Class Form1
         TextBox17.Text = Me.DataGridView1.Rows(collectionRowIdx).Cells(6).Value     'P.O.L
         TextBox16.Text = Me.DataGridView1.Rows(collectionRowIdx).Cells(6).Value     'P.O.L
         Label48.Text = Me.DataGridView1.Rows(collectionRowIdx).Cells(5).Value     'TOTALE PEZZI
+        Label59.Text = "C.Ult.:" + Me.DataGridView1.Rows(collectionRowIdx).Cells(8).Value
+        Label58.Text = "C.Std.:" + Me.DataGridView1.Rows(collectionRowIdx).Cells(9).Value
         ' Button24 reads the discount category of the article from Label89.
         Label89.Text = Me.DataGridView1.Rows(collectionRowIdx).Cells(12).Value     'CATEGORIA SCONTO
         Dim CO As Object

@@ -192,6 +192,22 @@ Public Class OrdineTest
     End Sub
 
     <Test>
+    Public Sub DopoOgniCaricamentoSiVedeLaRigaScelta()
+        Dim f = Ordine()
+        f.TextBox1.Text = "2"
+        Tasto(f, "TextBox2_KeyDown", Keys.F12)
+        Assert.That({f.DataGridView2.Rows(0).Cells(1).Value, f.DataGridView2.Rows(0).Cells(5).Value, f.DataGridView2.Rows(0).Cells(6).Value}, [Is].EqualTo({"A001", "10", "10+ 5"}))
+        f.Button17.PerformClick()
+        f.Button19.PerformClick()
+        Assert.That({f.Label3.Text, f.Label59.Text}, [Is].EqualTo({"A001", "C.Ult.:0.3"}))
+        f.Button5.PerformClick()
+        f.TextBox3.Text = "e"
+        Tasto(f, "TextBox3_KeyDown", Keys.Enter)
+        Assert.That(Codici(f.DataGridView1), [Is].EqualTo({"A001", "A003"}))
+        Assert.That({f.Label3.Text, f.Label2.Text, f.Label89.Text, f.Label59.Text}, [Is].EqualTo({"A001", "ACQUA NATURALE 1L", "C1", "C.Ult.:0.3"}))
+    End Sub
+
+    <Test>
     Public Sub ConBloccaArticoliLaQuantitaOltreLaDisponibilitaERifiutata()
         Sql("UPDATE config SET blocca_art = 'SI'")
         Dim f = Ordine()
@@ -270,6 +286,18 @@ Public Class OrdineTest
         Dim g = Ordine()
         Assert.That(Codici(g.DataGridView2, 1), [Is].EqualTo({"A001", "A003"}))
         Assert.That(Codici(g.DataGridView2, 4), [Is].EqualTo({"2", "10"}))
+    End Sub
+
+    <Test>
+    Public Sub IlCarrelloSvuotatoRestaVuoto()
+        Sql("INSERT INTO carrello (cliente, prodotto, descrizione, confezione, quantita, prezzo) VALUES ('C00000001', 'A001', 'ACQUA NATURALE 1L', '6', '2', '10')")
+        Dim f = Ordine()
+        f.Button7.PerformClick()
+        f.DataGridView2.CurrentCell = f.DataGridView2.Rows(0).Cells(0)
+        f.Button26.PerformClick()
+        f.Button8.PerformClick()
+        Assert.That(Valore("SELECT COUNT(*) FROM carrello WHERE cliente = 'C00000001'"), [Is].EqualTo("0"))
+        Assert.That(Codici(Ordine().DataGridView2), [Is].Empty)
     End Sub
 
     <Test>
