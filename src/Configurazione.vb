@@ -1,8 +1,8 @@
 Imports System.Data.Odbc
 Imports System.Io
 ''' <summary>
-''' Settings form for the Config table. Reading (Load and CONFIG) uses the built-in connection
-''' values. Saving and the table upgrade connect with whatever the Database tab holds when the
+''' Settings form for the Config table. Reading (Load and CONFIG) uses the built-in server and
+''' database with the user and password of the settings file (SELL.exe.config). Saving and the table upgrade connect with whatever the Database tab holds when the
 ''' button is clicked.
 ''' </summary>
 Public Class Configurazione
@@ -17,13 +17,13 @@ Public Class Configurazione
     Function CONFIG(ByVal CAMPO As String) As String
         Try
             Dim tabella_login As String = "Config"
-            ' These four start with the built-in values and are replaced by columns 10, 11, 13 and
-            ' 14 only when those hold text. Keys "10", "11", "13" and "14" therefore fall back to
-            ' the built-in values instead of Nothing.
+            ' These four start with the built-in server and database and the settings file's user
+            ' and password, and are replaced by columns 10, 11, 13 and 14 only when those hold
+            ' text. Keys "10", "11", "13" and "14" therefore fall back to these instead of Nothing.
             Dim server = "localhost"
             Dim database = "IMP_RP"
-            Dim uid = "root"
-            Dim pwd = "root"
+            Dim uid = System.Configuration.ConfigurationManager.AppSettings("utente_db")
+            Dim pwd = System.Configuration.ConfigurationManager.AppSettings("pw_db")
 
             Dim MySqlConn As New OdbcConnection
             MySqlConn.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};Server=" & server & ";Database=" & database & ";User=" & uid & ";Password=" & pwd & ";Option=3;"
@@ -240,6 +240,7 @@ Public Class Configurazione
                 End Try
 
             Loop
+            MySqlConn.Close()
 
             ' Keys are compared as exact strings, so "07" or " 7" fall to the Else branch and are
             ' returned unchanged.
@@ -374,19 +375,21 @@ Public Class Configurazione
             ' here, a placeholder, and a value in the array below, all at matching positions.
             Dim query As String = "insert INTO " & tabella_login & " (1_anno_gestione,costi,totdoc_visible,mittente_mail,smtp_mail,oggetto_mail,testo_mail,dest_mail,tip_db,server_db,porta_db,utente_db,pw_db,nome_db,server_ftp,utente_ftp,pw_ftp,import_ftp,export_ftp,siglazie,disponibili,user_aut_mail,pwd_aut_mail,invia_mail_cliente,accisa,colli,mail_obbligatoria,omaggi,blocca_art,vis_esis,mod_prezzo,mod_sconto) VALUES (?,?,?,?,?,?,?,?, ?,?,?,?,?,?,?,?, ?,?,?,?,?,?,?,?, ?,?,?,?,?,?,?,?)"
 
-            ' Runs first on the same connection so that the insert leaves exactly one row for
-            ' CONFIG and Load to read.
+            ' Runs first on the same connection and in the same transaction, so that the insert
+            ' leaves exactly one row for CONFIG and Load to read, and a failed insert keeps the old
+            ' row.
             Dim query1 As String = "DELETE FROM CONFIG"
 
             Try
                 MySqlConn.Open()
+                Dim transazione As OdbcTransaction = MySqlConn.BeginTransaction()
                 Dim MyCommand2 As OdbcCommand
                 Dim MyCommand3 As OdbcCommand
-                MyCommand2 = New OdbcCommand(query1, MySqlConn)
+                MyCommand2 = New OdbcCommand(query1, MySqlConn, transazione)
                 Dim Reader2, Reader3 As OdbcDataReader
                 Reader2 = MyCommand2.ExecuteReader
 
-                MyCommand3 = New OdbcCommand(query, MySqlConn)
+                MyCommand3 = New OdbcCommand(query, MySqlConn, transazione)
                 ' ODBC binds "?" placeholders by position, not by name, so the order of this array
                 ' is what maps each control to a column. The Nth value fills the Nth column listed
                 ' in the insert.
@@ -394,10 +397,13 @@ Public Class Configurazione
                     MyCommand3.Parameters.AddWithValue("?", valore)
                 Next
                 Reader3 = MyCommand3.ExecuteReader
+                transazione.Commit()
                 MySqlConn.Close()
             Catch ex As Exception
+                ' Closing without the commit rolls the delete back. The form stays open.
                 MySqlConn.Close()
                 MsgBox(ex.Message)
+                Exit Sub
             End Try
             Me.Close()
             MsgBox("Parametri Correttamente Modificati")
@@ -408,7 +414,7 @@ Public Class Configurazione
 
 
     ''' <summary>
-    ''' Fills the controls from Config through the built-in connection, not the values typed on the
+    ''' Fills the controls from Config through the connection of CONFIG, not the values typed on the
     ''' Database tab. An open or query failure shows its message and leaves the designer defaults in
     ''' place.
     ''' </summary>
@@ -417,8 +423,8 @@ Public Class Configurazione
             Dim tabella_login As String = "Config"
             Dim server = "localhost"
             Dim database = "IMP_RP"
-            Dim uid = "root"
-            Dim pwd = "root"
+            Dim uid = System.Configuration.ConfigurationManager.AppSettings("utente_db")
+            Dim pwd = System.Configuration.ConfigurationManager.AppSettings("pw_db")
 
             Dim MySqlConn As New OdbcConnection
             MySqlConn.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};Server=" & server & ";Database=" & database & ";User=" & uid & ";Password=" & pwd & ";Option=3;"
@@ -789,6 +795,7 @@ Public Class Configurazione
                 End Try
 
             Loop
+            MySqlConn.Close()
 
         Catch ex As Exception
             MsgBox(ex.Message, vbExclamation)
@@ -817,10 +824,10 @@ Public Class Configurazione
             MySqlConn.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};Server=" & server_db & ";Database=" & nome_db & ";User=" & utente_db & ";Password=" & pw_db & ";Option=3;"
             ' CREATE TABLE without IF NOT EXISTS fails when config already exists, and that
             ' failure is what sends an existing database into the upgrade branch. A table made
-            ' here has columns only up to siglazie.
+            ' here has all the columns up to mod_sconto that Save writes.
             query = "CREATE TABLE `config` (`idconfig` int(11) NOT NULL AUTO_INCREMENT," & "`1_anno_gestione` varchar(4) DEFAULT NULL,`costi` varchar(2) DEFAULT NULL,`totdoc_visible` varchar(2) DEFAULT NULL,`mittente_mail` varchar(100) DEFAULT NULL,`smtp_mail` varchar(100) DEFAULT NULL,`oggetto_mail` varchar(100) DEFAULT NULL,"
             query = query & "`testo_mail` varchar(255) DEFAULT NULL,`dest_mail` varchar(100) DEFAULT NULL,`tip_db` varchar(100) DEFAULT NULL,`server_db` varchar(150) DEFAULT NULL,`nome_db` varchar(100) DEFAULT NULL,`porta_db` varchar(45) DEFAULT NULL,`utente_db` varchar(100) DEFAULT NULL,`pw_db` varchar(100) DEFAULT NULL,`server_ftp` varchar(255) DEFAULT NULL,`utente_ftp` varchar(100) DEFAULT NULL,"
-            query = query & "`pw_ftp` varchar(100) DEFAULT NULL,`import_ftp` varchar(200) DEFAULT NULL,`export_ftp` varchar(200) DEFAULT NULL,`siglazie` varchar(3) DEFAULT NULL,PRIMARY KEY (`idconfig`)) ENGINE=InnoDB AUTO_INCREMENT=10 DEFAULT CHARSET=latin1;"
+            query = query & "`pw_ftp` varchar(100) DEFAULT NULL,`import_ftp` varchar(200) DEFAULT NULL,`export_ftp` varchar(200) DEFAULT NULL,`siglazie` varchar(3) DEFAULT NULL,`disponibili` varchar(45) DEFAULT NULL,`user_aut_mail` varchar(145) DEFAULT NULL,`pwd_aut_mail` varchar(145) DEFAULT NULL,`invia_mail_cliente` varchar(45) DEFAULT NULL,`accisa` varchar(145) DEFAULT NULL,`colli` varchar(45) DEFAULT NULL,`mail_obbligatoria` varchar(45) DEFAULT NULL,`omaggi` varchar(45) DEFAULT NULL,`blocca_art` varchar(45) DEFAULT NULL,`vis_esis` varchar(45) DEFAULT NULL,`mod_prezzo` varchar(45) DEFAULT NULL,`mod_sconto` varchar(45) DEFAULT NULL,PRIMARY KEY (`idconfig`)) ENGINE=InnoDB AUTO_INCREMENT=10 DEFAULT CHARSET=latin1;"
             MySqlConn.Open()
             MyCommand2 = New OdbcCommand(query, MySqlConn)
             Reader2 = MyCommand2.ExecuteReader
@@ -846,7 +853,7 @@ Public Class Configurazione
                 MySqlConn = New OdbcConnection
                 MySqlConn.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};Server=" & server_db & ";Database=" & nome_db & ";User=" & utente_db & ";Password=" & pw_db & ";Option=3;"
                 ' The new columns are placed after `disponibili`, so this statement needs that
-                ' column to exist already in config. The CREATE above does not define it.
+                ' column to exist already in config, as in a table from an older version.
                 query = "ALTER TABLE `config` ADD COLUMN `user_aut_mail` VARCHAR(145) NULL AFTER `disponibili`,ADD COLUMN `pwd_aut_mail` VARCHAR(145) NULL AFTER `user_aut_mail`,ADD COLUMN `invia_mail_cliente` VARCHAR(45) NULL AFTER `pwd_aut_mail`,ADD COLUMN `accisa` VARCHAR(145) NULL AFTER `invia_mail_cliente`,ADD COLUMN `colli` VARCHAR(45) NULL AFTER `accisa`,ADD COLUMN `mail_obbligatoria` VARCHAR(45) NULL AFTER `colli`"
                 MySqlConn.Open()
                 MyCommand2 = New OdbcCommand(query, MySqlConn)
@@ -944,7 +951,7 @@ Public Class Configurazione
             MySqlConn.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};Server=" & server_db & ";Database=" & nome_db & ";User=" & utente_db & ";Password=" & pw_db & ";Option=3;"
             query = "CREATE TABLE `config` (`idconfig` int(11) NOT NULL AUTO_INCREMENT," & "`1_anno_gestione` varchar(4) DEFAULT NULL,`costi` varchar(2) DEFAULT NULL,`totdoc_visible` varchar(2) DEFAULT NULL,`mittente_mail` varchar(100) DEFAULT NULL,`smtp_mail` varchar(100) DEFAULT NULL,`oggetto_mail` varchar(100) DEFAULT NULL,"
             query = query & "`testo_mail` varchar(255) DEFAULT NULL,`dest_mail` varchar(100) DEFAULT NULL,`tip_db` varchar(100) DEFAULT NULL,`server_db` varchar(150) DEFAULT NULL,`nome_db` varchar(100) DEFAULT NULL,`porta_db` varchar(45) DEFAULT NULL,`utente_db` varchar(100) DEFAULT NULL,`pw_db` varchar(100) DEFAULT NULL,`server_ftp` varchar(255) DEFAULT NULL,`utente_ftp` varchar(100) DEFAULT NULL,"
-            query = query & "`pw_ftp` varchar(100) DEFAULT NULL,`import_ftp` varchar(200) DEFAULT NULL,`export_ftp` varchar(200) DEFAULT NULL,`siglazie` varchar(3) DEFAULT NULL,PRIMARY KEY (`idconfig`)) ENGINE=InnoDB AUTO_INCREMENT=10 DEFAULT CHARSET=latin1;"
+            query = query & "`pw_ftp` varchar(100) DEFAULT NULL,`import_ftp` varchar(200) DEFAULT NULL,`export_ftp` varchar(200) DEFAULT NULL,`siglazie` varchar(3) DEFAULT NULL,`disponibili` varchar(45) DEFAULT NULL,`user_aut_mail` varchar(145) DEFAULT NULL,`pwd_aut_mail` varchar(145) DEFAULT NULL,`invia_mail_cliente` varchar(45) DEFAULT NULL,`accisa` varchar(145) DEFAULT NULL,`colli` varchar(45) DEFAULT NULL,`mail_obbligatoria` varchar(45) DEFAULT NULL,`omaggi` varchar(45) DEFAULT NULL,`blocca_art` varchar(45) DEFAULT NULL,`vis_esis` varchar(45) DEFAULT NULL,`mod_prezzo` varchar(45) DEFAULT NULL,`mod_sconto` varchar(45) DEFAULT NULL,PRIMARY KEY (`idconfig`)) ENGINE=InnoDB AUTO_INCREMENT=10 DEFAULT CHARSET=latin1;"
             MySqlConn.Open()
             MyCommand2 = New OdbcCommand(query, MySqlConn)
             Reader2 = MyCommand2.ExecuteReader

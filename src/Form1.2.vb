@@ -62,8 +62,8 @@ Partial Public Class Form1
         End If
 
         If IVATIPO = "SI" Then
-            ' A zero factor is treated as 1 so the unit price is not wiped out.
-            If A1 = 0 Then
+            ' An empty or zero factor is treated as 1 so the unit price is not wiped out.
+            If A1 = "" OrElse A1 = 0 Then
                 A1 = 1
             End If
             CLI = CLI * A1

@@ -453,7 +453,8 @@ salta5:
 
             ConnessioneStr.Close()
 
-        Catch
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 

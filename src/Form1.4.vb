@@ -289,7 +289,7 @@ Fine:
 
     ''' <summary>
     ''' Moves to the previous product row. Any pending quantity or serial is committed to the cart
-    ''' first, before the fields are cleared.
+    ''' first, before the fields are cleared; a refused one keeps the row and the fields.
     ''' </summary>
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
 
@@ -299,6 +299,8 @@ Fine:
             If TextBox1.Text <> "" Or TextBox10.Text <> "" Then
 
                 Button3_Click(sender, e)
+                ' A quantity that Button3 refused stays in the box, with the selection, to be corrected.
+                If TextBox1.Text <> "" Then Exit Sub
 
             End If
 
@@ -397,6 +399,7 @@ Prosegui:
             If TextBox1.Text <> "" Or TextBox10.Text <> "" Then
 
                 Button3_Click(sender, e)
+                If TextBox1.Text <> "" Then Exit Sub
 
             End If
 

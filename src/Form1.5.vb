@@ -34,8 +34,8 @@ Partial Public Class Form1
             Dim gg As String = Label99.Text
             Dim fg As String = Label98.Text
             Dim oo As String = Label100.Text
-            Dim SPESE_SPEDIZIONE_TEXT As Decimal = TextBox9.Text
-            If TextBox9.Text = "" Then SPESE_SPEDIZIONE_TEXT = "0,00"
+            Dim SPESE_SPEDIZIONE_TEXT As Decimal
+            If TextBox9.Text = "" Then SPESE_SPEDIZIONE_TEXT = "0,00" Else SPESE_SPEDIZIONE_TEXT = TextBox9.Text
             SPESE_SPEDIZIONE_TEXT = Replace(SPESE_SPEDIZIONE_TEXT, ".", ",")
             ' Only rows 0 to Count-2 are summed; the last grid row is never included.
             Dim i As Integer = DataGridView2.Rows.Count - 1
@@ -46,7 +46,7 @@ Partial Public Class Form1
                 Dim TOTALE As Decimal
                 Dim q As Integer
                 Dim unita_mis As Decimal = DataGridView2.Rows(p).Cells(3).Value
-                Dim qta_inc As String = DataGridView2.Rows(p).Cells(12).Value
+                Dim qta_inc As Decimal = Val(DataGridView2.Rows(p).Cells(12).Value)
                 Dim qta As Decimal = DataGridView2.Rows(p).Cells(4).Value
                 Dim qta_text As Decimal = DataGridView2.Rows(p).Cells(4).Value
                 If fg = "SI" Then
@@ -144,7 +144,7 @@ Partial Public Class Form1
                 TOTALE_RIGA = TOTALE_RIGA + TOTALE.ToString("0.00")
             Next
             TOTALE_RIGA = TOTALE_RIGA + SPESE_SPEDIZIONE_TEXT.ToString("0.00")
-            Dim iva_spese_italiane_sped As Double = SPESE_SPEDIZIONE_TEXT * 1.22
+            Dim iva_spese_italiane_sped As Double = SPESE_SPEDIZIONE_TEXT * 0.22
             SPESE_SPEDIZIONE_INTERNET = SPESE_SPEDIZIONE_INTERNET + iva_spese_italiane_sped
             Dim TOTALECOMPLESSIVO As Decimal = TOTALE_RIGA + SPESE_SPEDIZIONE_INTERNET
             If gg = "SI" Then
@@ -360,8 +360,8 @@ Partial Public Class Form1
             TOTALI_CARRELLO()
             Button13_Click(sender, e)
             Button15_Click(sender, e)
-        Catch
-
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 

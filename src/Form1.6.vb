@@ -21,7 +21,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Saves the grid as the cart of the form's customer (Label34). The old cart rows are deleted
-    ''' first, then each grid row is inserted. Any exception ends the save without a message.
+    ''' first, then each grid row is inserted. Any exception ends the save with its message.
     ''' </summary>
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
 
@@ -166,7 +166,7 @@ Partial Public Class Form1
             End If
 
 
-        Catch : End Try
+        Catch ex As Exception : MsgBox(ex.Message) : End Try
     End Sub
 
     ''' <summary>

@@ -105,7 +105,7 @@ Partial Public Class Form1
                 While reader.Read
 
                     ' GetString raises an error on a NULL column. The outer Catch then ends the
-                    ' whole load with no message. Column 10 is never read.
+                    ' whole load and shows the error. Column 10 is never read.
                     COD = reader.GetString(0)
                     DES = reader.GetString(1)
                     DES1 = reader.GetString(2)
@@ -224,6 +224,7 @@ Partial Public Class Form1
                 conn.Close()
             End If
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -468,8 +468,10 @@ prova:
                 ComboBox1.Items.Add(PRG_PAG_INPUT & "-" & PRG_PAG_OUTPUT & ";" & DES_PAG_ABB)
 
             Loop
+            Conn2.Close()
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
     End Sub

@@ -65,10 +65,12 @@ Partial Public Class Form1
             End While
 
             connessione.Close()
-        Catch
+        Catch ex As Exception
+            connessione.Close()
+            MsgBox(ex.Message)
         End Try
         ' Reloads the top-level categories into DataGridView4. This runs even when the load above
-        ' failed, because the outer Catch swallows the error.
+        ' failed, after the outer Catch has shown the error.
         Button32_Click(sender, e)
     End Sub
 
@@ -161,7 +163,9 @@ Partial Public Class Form1
             End While
 
             connessione.Close()
-        Catch
+        Catch ex As Exception
+            connessione.Close()
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -250,6 +254,7 @@ Partial Public Class Form1
             Catch ex As Exception
 
             End Try
+            connessione.Close()
             Exit Sub
         End If
 
@@ -271,6 +276,7 @@ Partial Public Class Form1
         Catch ex As Exception
 
         End Try
+        connessione.Close()
 
         Exit Sub
 

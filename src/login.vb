@@ -68,8 +68,8 @@ Public Class login
             MyConnection = New OdbcConnection
 
             ' Login always uses schema IMP_RP on localhost, whatever values the upgrade routine
-            ' reads from Configurazione.
-            MyConnection.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};Server=" & DbSource & ";Database=" & schema & ";User=root;Password=root;Option=3;"
+            ' reads from Configurazione, with the user and password of the settings file.
+            MyConnection.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};Server=" & DbSource & ";Database=" & schema & ";User=" & System.Configuration.ConfigurationManager.AppSettings("utente_db") & ";Password=" & System.Configuration.ConfigurationManager.AppSettings("pw_db") & ";Option=3;"
             sSql = "SELECT *  FROM " & DbName & " where CSG_CODALT = ? and CDS_NOME_RICER = ?"
             MyConnection.Open()
             Dim DataRead1 As OdbcDataReader
@@ -88,6 +88,7 @@ Public Class login
                 Cognome = DataRead1.GetString(2)
 
             End While
+            MyConnection.Close()
 
             ' With no matching row, Cognome is still Nothing, which VB treats as equal to "", so
             ' that case lands here.
@@ -373,8 +374,8 @@ Public Class login
 
     ''' <summary>
     ''' Applies schema upgrades in a fixed order. Each step has its own Try, so a step that fails,
-    ''' typically because it was already applied, does not stop the later ones. Errors are discarded
-    ''' except in the last step.
+    ''' typically because it was already applied, does not stop the later ones; its connection is
+    ''' closed. Errors are discarded except in the last step.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button5.Click
         Dim server, con, extra, user, passw As String
@@ -460,6 +461,7 @@ Public Class login
             MyDataReader = MyCommand.ExecuteReader()
             MyConnection.Close()
         Catch aggiornamento
+            MyConnection.Close()
         End Try
         'TABELLA UTENTI
         Try
@@ -484,6 +486,7 @@ Public Class login
             MyConnection1.Close()
 
         Catch aggiornamenton1
+            MyConnection1.Close()
         End Try
 
         Try
@@ -505,6 +508,7 @@ Public Class login
             MyConnection3.Close()
 
         Catch aggiornamenton3
+            MyConnection3.Close()
         End Try
 
         Try
@@ -529,6 +533,7 @@ Public Class login
             MyConnection4.Close()
 
         Catch aggiornamenton4
+            MyConnection4.Close()
         End Try
 
         Try
@@ -553,6 +558,7 @@ Public Class login
             MyConnection5.Close()
 
         Catch aggiornamenton5
+            MyConnection5.Close()
         End Try
 
         Try
@@ -574,6 +580,7 @@ Public Class login
             MyConnection6.Close()
 
         Catch aggiornamenton6
+            MyConnection6.Close()
         End Try
 
         Try
@@ -603,6 +610,7 @@ Public Class login
             MyConnection7.Close()
 
         Catch aggiornamenton7
+            MyConnection7.Close()
             MsgBox(aggiornamenton7.Message)
         End Try
 
@@ -613,11 +621,14 @@ Public Class login
 
     Private Sub Button6_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button6.Click
         Try
-            ' Ping throws when the host cannot be resolved or no network is present, and that is
-            ' what sets the red label.
+            ' Ping throws when the host cannot be resolved or no network is present, and returns
+            ' False when the host does not answer in time; either sets the red label.
             If My.Computer.Network.Ping("www.google.com", 1000) Then
                 Label10.Text = " Connessione Disponibile"
                 Label10.ForeColor = System.Drawing.Color.Green
+            Else
+                Label10.Text = " Connessione non Disponibile"
+                Label10.ForeColor = System.Drawing.Color.Red
             End If
         Catch
             Label10.Text = " Connessione non Disponibile"

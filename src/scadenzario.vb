@@ -110,11 +110,13 @@ Public Class scadenzario
                     End If
                 Next
 
+                ' The payment date is read as a date, as DTT_MOVC above, and written as text starting
+                ' "yyyy-MM-dd" for the Mid below; a NULL leaves it blank.
                 Try
-                    stato = reader.GetString(6)
+                    stato = reader.GetDateTime(6).ToString("yyyy-MM-dd")
                 Catch
+                    stato = ""
                 End Try
-                stato = ""
                 Try
                     tipopag = reader.GetString(4)
                 Catch
@@ -126,6 +128,7 @@ Public Class scadenzario
                     statopag = ""
                 End Try
 
+                desctp = ""
                 If tipopag = "M" Then
                     desctp = "Rimessa diretta"
                 End If
@@ -217,6 +220,7 @@ Public Class scadenzario
                     statopag = " "
                 End Try
 
+                desctp = ""
                 If tipopag = "M" Then
                     desctp = "Rimessa diretta"
                 End If
@@ -253,6 +257,7 @@ Public Class scadenzario
             ' With no rows the loop never runs and the label keeps the "0,00" set before the call.
             Label46.Text = tot.ToString("0.00")
         End While
+        connessione.Close()
         DataGridView1.Focus()
     End Sub
 #End Region

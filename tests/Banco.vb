@@ -46,6 +46,14 @@ Public Module Banco
         Return If(elenco.Count = 0, Nothing, elenco(0)(0))
     End Function
 
+    ''' <summary>
+    ''' The connections that the server has open now. A connection left open is closed when the
+    ''' collector finalizes it, so a test collects before it counts the ones it starts from.
+    ''' </summary>
+    Public Function Connessioni() As Integer
+        Return CInt(Valore("SELECT COUNT(*) FROM information_schema.PROCESSLIST"))
+    End Function
+
     ''' <summary>The year count of the current year, as the catalogue reads NGB_ANNO.</summary>
     Public Function Anno() As Integer
         Return DateTime.Now.Year - CInt(Valore("SELECT `1_anno_gestione` FROM config")) + 1

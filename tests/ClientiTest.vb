@@ -81,9 +81,11 @@ Public Class ClientiTest
     <Test>
     Public Sub FineLavoroChiudeIlProgramma()
         ' End stops the process that runs it, so the loader runs in a process of its own, started by
-        ' Mono's C# shell; it leaves with 3 only if Fine Lavoro did not end it.
+        ' Mono's C# shell, with SELL.exe.config as its settings file; it leaves with 3 only if Fine
+        ' Lavoro did not end it.
         Dim prova = IO.Path.GetTempFileName()
-        IO.File.WriteAllText(prova, "var l = new SELL.loader(); l.Show(); " &
+        IO.File.WriteAllText(prova, "((System.AppDomainSetup) typeof(System.AppDomain).GetProperty(""SetupInformationNoCopy"", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance).GetValue(System.AppDomain.CurrentDomain, null)).ConfigurationFile = System.IO.Path.GetFullPath(""SELL.exe.config""); " &
+            "var l = new SELL.loader(); l.Show(); " &
             "((System.Windows.Forms.ToolStripMenuItem) l.GetType().GetProperty(""UtilityToolStripMenuItem1"", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance).GetValue(l, null)).PerformClick(); " &
             "System.Environment.Exit(3);")
         Using programma = Process.Start(New ProcessStartInfo("csharp", "-r:System.Windows.Forms -r:SELL.exe " & prova) With {.UseShellExecute = False})

@@ -9,11 +9,15 @@ Public Class ConfigurazioneTest
 
     <Test>
     Public Sub ConfigLeggeLaRigaEUnaChiaveSenzaColonnaTornaSeStessa()
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        Dim aperte = Connessioni()
         Assert.That({Config.CONFIG("10"), Config.CONFIG("11"), Config.CONFIG("12"), Config.CONFIG("13"), Config.CONFIG("14")}, [Is].EqualTo({"localhost", "IMP_RP", "3306", "root", "root"}))
         Sql("UPDATE config SET accisa = 'SI'")
         Assert.That(Config.CONFIG("25"), [Is].EqualTo("SI"))
         Assert.That(Config.CONFIG("33"), [Is].EqualTo("33"))
         Assert.That(Config.CONFIG("07"), [Is].EqualTo("07"))
+        Assert.That(Attendi(Function() Connessioni() <= aperte), [Is].True)
     End Sub
 
     <Test>
@@ -29,6 +33,35 @@ Public Class ConfigurazioneTest
         Assert.That(Messaggi.Testi.Last(), [Is].EqualTo("Parametri Correttamente Modificati"))
         Assert.That(Valore("SELECT COUNT(*) FROM config"), [Is].EqualTo("1"))
         Assert.That({Config.CONFIG("20"), Config.CONFIG("19"), Config.CONFIG("25"), Config.CONFIG("21"), Config.CONFIG("11"), Config.CONFIG("15")}, [Is].EqualTo({"ABC", "uscita", "SI", "SI", "IMP_RP", "localhost:2121"}))
+    End Sub
+
+    <Test>
+    Public Sub UnSalvataggioNonRiuscitoLasciaLaRigaEIlModulo()
+        Dim f As New SELL.Configurazione
+        f.Show()
+        f.TextBox15.Text = "ABCD"
+        Chiama(f, "Button12_Click")
+        Assert.That(Messaggi.Testi.Last(), Does.Contain("siglazie"))
+        Assert.That(Messaggi.Testi, Has.No.Member("Parametri Correttamente Modificati"))
+        Assert.That(f.Visible, [Is].True)
+        Assert.That(Valore("SELECT siglazie FROM config"), [Is].EqualTo("SEL"))
+    End Sub
+
+    <Test>
+    Public Sub LaTabellaCreataSuUnArchivioNuovoSiSalva()
+        Sql("DROP TABLE config")
+        Dim f As New SELL.Configurazione
+        f.Show()
+        f.TextBox1.Text = "localhost"
+        f.TextBox14.Text = "IMP_RP"
+        f.TextBox4.Text = "root"
+        f.TextBox2.Text = "root"
+        Chiama(f, "Button1_Click")
+        Assert.That(Messaggi.Testi.Last(), [Is].EqualTo("Tabella Creata con successo!!!"))
+        f.ComboBox15.Text = "SI"
+        Chiama(f, "Button12_Click")
+        Assert.That(Messaggi.Testi.Last(), [Is].EqualTo("Parametri Correttamente Modificati"))
+        Assert.That(Config.CONFIG("32"), [Is].EqualTo("SI"))
     End Sub
 
     <Test>

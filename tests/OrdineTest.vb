@@ -87,6 +87,15 @@ Public Class OrdineTest
         Assert.That(Codici(f.DataGridView1).Count, [Is].EqualTo(3))
         f.Button19.PerformClick()
         Assert.That(Codici(f.DataGridView1), [Is].EqualTo({"A001"}))
+        ' The last row of all the articles remembered, then two articles gone from the catalogue.
+        f.Button25.PerformClick()
+        f.Button16.PerformClick()
+        f.Button16.PerformClick()
+        Sql("DELETE FROM imp_arti WHERE CKY_ART <> 'A002'")
+        Dim mostrati = Messaggi.Testi.Count
+        f.Button19.PerformClick()
+        Assert.That(Codici(f.DataGridView1), [Is].EqualTo({"A002"}))
+        Assert.That(Messaggi.Testi.Count, [Is].EqualTo(mostrati + 1))
     End Sub
     Private Function Foto(ByVal nome As String) As Image
         IO.Directory.CreateDirectory("foto")
@@ -164,6 +173,8 @@ Public Class OrdineTest
         f.TextBox2.Text = "10+5"
         f.TextBox1.Text = "2"
         Assert.That({f.Label8.Text, f.Label97.Text, f.Label51.Text}, [Is].EqualTo({"€ 102,6", "€ 210,600", "€ 108,000"}))
+        f.TextBox17.Text = ""
+        Assert.That(f.Label8.Text, [Is].EqualTo("€ 17,1"))
     End Sub
 
     <Test>
@@ -234,7 +245,7 @@ Public Class OrdineTest
         f.ComboBox1.SelectedIndex = 0
         Assert.That({f.Label70.Text, f.Label112.Text, f.Label41.Text}, [Is].EqualTo({"RB", "2", "36,36"}))
         f.TextBox9.Text = "5"
-        Assert.That({f.Label41.Text, f.Label36.Text, f.Label46.Text}, [Is].EqualTo({"41,36", "10,57", "51,93"}))
+        Assert.That({f.Label41.Text, f.Label36.Text, f.Label46.Text}, [Is].EqualTo({"41,36", "5,57", "46,93"}))
     End Sub
 
     <Test>
@@ -244,6 +255,11 @@ Public Class OrdineTest
         Aggiungi(f, "A001", "2", "")
         f.Button7.PerformClick()
         Assert.That({f.Label41.Text, f.Label79.Text, f.Label82.Text, f.Label46.Text}, [Is].EqualTo({"20,00", "12", "6", "46,36"}))
+        ' A line without free goods, with colli and omaggi on as well.
+        Sql("UPDATE config SET colli = 'SI', omaggi = 'SI'")
+        Sql("INSERT INTO carrello (cliente, prodotto, descrizione, confezione, quantita, prezzo, sconto, iva, imposta, contrassegno) VALUES ('C00000002', 'A001', 'ACQUA NATURALE 1L', '1', '2', '10', '', '22', '6', '3')")
+        Dim g = Ordine("C00000002")
+        Assert.That({g.Label79.Text, g.Label82.Text}, [Is].EqualTo({"12", "6"}))
     End Sub
 
     <Test>
@@ -338,6 +354,29 @@ Public Class OrdineTest
         f.Button7.PerformClick()
         f.Button12.PerformClick()
         Assert.That(Righe("SELECT prodotto, quantita, prezzo FROM oc_corpo ORDER BY ID").Select(Function(r) String.Join("|", r)), [Is].EqualTo({"A001|2|10", "IMP|1|12", "CONTR|1|6"}))
+    End Sub
+
+    <Test>
+    Public Sub SenzaArchivioIlCarrelloDiceCheNonSalvaNeCarica()
+        Dim f = Ordine()
+        Aggiungi(f, "A001", "2", "")
+        Sql("UPDATE config SET nome_db = 'NESSUNO'")
+        Chiama(f, "Button27_Click")
+        Chiama(f, "Button10_Click")
+        Assert.That(Messaggi.Testi.Where(Function(t) t.ToLower().Contains("nessuno")).Count(), [Is].EqualTo(2))
+    End Sub
+
+    <Test>
+    Public Sub IlListinoDelClienteEDelContattoNonLascianoConnessioniAperte()
+        Dim f = Ordine()
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        Dim aperte = Connessioni()
+        Chiama(f, "Button36_Click")
+        f.Label34.Text = "CON7"
+        Chiama(f, "Button36_Click")
+        Assert.That(f.Label88.Text, [Is].EqualTo("2"))
+        Assert.That(Attendi(Function() Connessioni() <= aperte), [Is].True)
     End Sub
 
     <Test>

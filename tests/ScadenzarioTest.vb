@@ -21,12 +21,13 @@ Public Class ScadenzarioTest
 
     <Test>
     Public Sub LePartiteAperteConIlResiduo()
+        Sql("INSERT INTO imp_scad_d (CKY_CNT, DTT_SCAD, CDS_PAR, DTT_MOVC, IST_SCAD, IST_STATO_PAG, DTT_PAG, NMP_SCAD) VALUES ('C00000001', '2026-04-30', 'FT 12', '2026-02-01', 'M', 'P', '2026-03-01', 40.00)")
         Dim f = Scadenze()
-        Assert.That(Griglia(f), [Is].EqualTo({"FT 10|10-01-2026|Ri.ba.|A|28-02-2026|--|150,25"}))
-        Assert.That(f.Label46.Text, [Is].EqualTo("150,25"))
+        Assert.That(Griglia(f), [Is].EqualTo({"FT 10|10-01-2026|Ri.ba.|A|28-02-2026|--|150,25", "FT 12|01-02-2026|Rimessa diretta|P|30-04-2026|01-03-2026|40,00"}))
+        Assert.That(f.Label46.Text, [Is].EqualTo("190,25"))
         f.Button1.PerformClick()
         f.Button5.PerformClick()
-        Assert.That(Griglia(f).Count, [Is].EqualTo(1))
+        Assert.That(Griglia(f).Count, [Is].EqualTo(2))
     End Sub
 
     <Test>
