@@ -25,7 +25,8 @@ Partial Public Class Form1
         A1 = TextBox17.Text
 
         Dim A2
-        A2 = TextBox16.Text
+        ' An empty free-goods pack counts as 0, as in TOTALI_CARRELLO.
+        A2 = Val(TextBox16.Text)
 
         Dim PRZ As Decimal
         PRZ = 0
@@ -139,7 +140,8 @@ Partial Public Class Form1
 
         If SF = "SI" Then
 
-            ' A conversion error here is swallowed, and charges not yet computed stay zero.
+            ' A conversion error here is swallowed, and charges not yet computed stay zero: an
+            ' article without excise leaves Label15 and Label18 empty, and has none.
             Try
                 If TextBox1.Text <> "" Then
                     CON = TextBox1.Text

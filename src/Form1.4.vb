@@ -299,7 +299,7 @@ Fine:
             If TextBox1.Text <> "" Or TextBox10.Text <> "" Then
 
                 Button3_Click(sender, e)
-                ' A quantity that Button3 refused stays in the box, with the selection, to be corrected.
+                ' A quantity that Button3 refused stays, with the selection, to be corrected.
                 If TextBox1.Text <> "" Then Exit Sub
 
             End If

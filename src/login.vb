@@ -375,7 +375,9 @@ Public Class login
     ''' <summary>
     ''' Applies schema upgrades in a fixed order. Each step has its own Try, so a step that fails,
     ''' typically because it was already applied, does not stop the later ones; its connection is
-    ''' closed. Errors are discarded except in the last step.
+    ''' closed. Errors are discarded except in the first step, which drops and recreates imp_pico and
+    ''' so fails only when the database cannot be reached, and then stops the upgrade, and in the
+    ''' last step.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button5.Click
         Dim server, con, extra, user, passw As String
@@ -462,6 +464,8 @@ Public Class login
             MyConnection.Close()
         Catch aggiornamento
             MyConnection.Close()
+            MsgBox(aggiornamento.Message)
+            Exit Sub
         End Try
         'TABELLA UTENTI
         Try
@@ -614,7 +618,8 @@ Public Class login
             MsgBox(aggiornamenton7.Message)
         End Try
 
-        ' Shown whether or not the steps above succeeded.
+        ' Shown once the first step has run, whether or not the later steps, which fail when
+        ' already applied, succeeded.
         MsgBox("Archivio Aggiornato con successo!!!")
 
     End Sub

@@ -175,6 +175,14 @@ Public Class OrdineTest
         Assert.That({f.Label8.Text, f.Label97.Text, f.Label51.Text}, [Is].EqualTo({"€ 102,6", "€ 210,600", "€ 108,000"}))
         f.TextBox17.Text = ""
         Assert.That(f.Label8.Text, [Is].EqualTo("€ 17,1"))
+        ' With omaggi on, an empty free-goods pack box takes nothing from the charges.
+        Sql("UPDATE config SET omaggi = 'SI'")
+        Dim g = Ordine()
+        Scegli(g, "A001")
+        g.TextBox16.Text = ""
+        g.TextBox2.Text = "10+5"
+        g.TextBox1.Text = "2"
+        Assert.That(g.Label51.Text, [Is].EqualTo("€ 108,000"))
     End Sub
 
     <Test>
