@@ -46,12 +46,19 @@ Public Module Banco
         Return If(elenco.Count = 0, Nothing, elenco(0)(0))
     End Function
 
-    ''' <summary>
-    ''' The connections that the server has open now. A connection left open is closed when the
-    ''' collector finalizes it, so a test collects before it counts the ones it starts from.
-    ''' </summary>
+    ''' <summary>The connections that the server has open now.</summary>
     Public Function Connessioni() As Integer
         Return CInt(Valore("SELECT COUNT(*) FROM information_schema.PROCESSLIST"))
+    End Function
+
+    ''' <summary>
+    ''' The connections a test starts from: a connection left open is closed when the collector
+    ''' finalizes it, so the ones already let go are collected first.
+    ''' </summary>
+    Public Function ConnessioniDiPartenza() As Integer
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        Return Connessioni()
     End Function
 
     ''' <summary>The year count of the current year, as the catalogue reads NGB_ANNO.</summary>

@@ -9,9 +9,7 @@ Public Class ConfigurazioneTest
 
     <Test>
     Public Sub ConfigLeggeLaRigaEUnaChiaveSenzaColonnaTornaSeStessa()
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
-        Dim aperte = Connessioni()
+        Dim aperte = ConnessioniDiPartenza()
         Assert.That({Config.CONFIG("10"), Config.CONFIG("11"), Config.CONFIG("12"), Config.CONFIG("13"), Config.CONFIG("14")}, [Is].EqualTo({"localhost", "IMP_RP", "3306", "root", "root"}))
         Sql("UPDATE config SET accisa = 'SI'")
         Assert.That(Config.CONFIG("25"), [Is].EqualTo("SI"))

@@ -377,9 +377,7 @@ Public Class OrdineTest
     <Test>
     Public Sub IlListinoDelClienteEDelContattoNonLascianoConnessioniAperte()
         Dim f = Ordine()
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
-        Dim aperte = Connessioni()
+        Dim aperte = ConnessioniDiPartenza()
         Chiama(f, "Button36_Click")
         f.Label34.Text = "CON7"
         Chiama(f, "Button36_Click")
