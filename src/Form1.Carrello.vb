@@ -30,17 +30,17 @@ Partial Public Class Form1
     Public Sub TOTALI_CARRELLO()
 
         Try
-            Dim SPESE_SPEDIZIONE_INTERNET As Decimal
-            Dim gg As String = Label99.Text
-            Dim fg As String = Label98.Text
-            Dim oo As String = Label100.Text
+            Dim TOTALE_IVA As Decimal
+            Dim accisa As String = Label99.Text
+            Dim colli As String = Label98.Text
+            Dim omaggi As String = Label100.Text
             Dim SPESE_SPEDIZIONE_TEXT As Decimal
             If TextBox9.Text = "" Then SPESE_SPEDIZIONE_TEXT = "0,00" Else SPESE_SPEDIZIONE_TEXT = TextBox9.Text
             SPESE_SPEDIZIONE_TEXT = Replace(SPESE_SPEDIZIONE_TEXT, ".", ",")
             ' Only rows 0 to Count-2 are summed; the last grid row is never included.
             Dim i As Integer = DataGridView2.Rows.Count - 1
-            Dim TOTALE4 As Decimal = Nothing
-            Dim TOTALE5 As Decimal = Nothing
+            Dim TOTALE_IMPOSTA As Decimal = Nothing
+            Dim TOTALE_CONTRASSEGNO As Decimal = Nothing
             Dim TOTALE_RIGA As Decimal = Nothing
             For p = 0 To i - 1
                 Dim TOTALE As Decimal
@@ -49,7 +49,7 @@ Partial Public Class Form1
                 Dim qta_inc As Decimal = Val(DataGridView2.Rows(p).Cells(12).Value)
                 Dim qta As Decimal = DataGridView2.Rows(p).Cells(4).Value
                 Dim qta_text As Decimal = DataGridView2.Rows(p).Cells(4).Value
-                If fg = "SI" Then
+                If colli = "SI" Then
                     ' A zero in cell 3 counts as 1, so a quantity of 2 stays 2 instead of dropping
                     ' to 0.
                     If unita_mis = 0 Then unita_mis = 1
@@ -61,9 +61,9 @@ Partial Public Class Form1
                 ' cell gives 0.
                 Dim prezzo As Decimal = Val(DataGridView2.Rows(p).Cells(5).Value)
                 Dim sconto1 As String = DataGridView2.Rows(p).Cells(6).Value
-                Dim sconto2 As Object = DataGridView2.Rows(p).Cells(7).Value
-                Dim uni As String = DataGridView2.Rows(p).Cells(9).Value
-                Dim EAN As String = DataGridView2.Rows(p).Cells(10).Value
+                Dim iva As Object = DataGridView2.Rows(p).Cells(7).Value
+                Dim imposta As String = DataGridView2.Rows(p).Cells(9).Value
+                Dim contrassegno As String = DataGridView2.Rows(p).Cells(10).Value
                 Dim lenmas As Integer = Len(sconto1)
                 ' Val reads only "." as the decimal point, so commas are turned into dots before
                 ' the discount text is split.
@@ -90,20 +90,20 @@ Partial Public Class Form1
                         s = s + 1
                     End If
                 Next q
-                ' When gg is "SI", cells 9 and 10 are charged per quantity. oo and fg choose
-                ' whether the quantity includes cell 3 and the extra from cells 11 and 12.
-                If gg = "SI" Then
+                ' When accisa is "SI", cells 9 and 10 are charged per quantity. omaggi and colli
+                ' choose whether the quantity includes cell 3 and the extra from cells 11 and 12.
+                If accisa = "SI" Then
                     Try
                         Dim inc As Decimal
                         ' An empty cell 11 leaves inc at 0. A conversion error in this block is
-                        ' swallowed, so this row adds nothing further to TOTALE4 and TOTALE5.
+                        ' swallowed, so this row adds nothing further to the two totals.
                         If DataGridView2.Rows(p).Cells(11).Value <> "" Then inc = Val(DataGridView2.Rows(p).Cells(11).Value) Else inc = Nothing
-                        If oo = "NO" Then TOTALE4 += uni * qta
-                        If oo = "NO" Then TOTALE5 += EAN * qta
-                        If oo = "SI" AndAlso fg = "SI" Then TOTALE4 += uni * ((qta_text * unita_mis) + (inc * qta_inc))
-                        If oo = "SI" AndAlso fg = "SI" Then TOTALE5 += EAN * ((qta_text * unita_mis) + (inc * qta_inc))
-                        If oo = "SI" AndAlso fg = "NO" Then TOTALE4 += uni * (qta_text + inc)
-                        If oo = "SI" AndAlso fg = "NO" Then TOTALE5 += EAN * (qta_text + inc)
+                        If omaggi = "NO" Then TOTALE_IMPOSTA += imposta * qta
+                        If omaggi = "NO" Then TOTALE_CONTRASSEGNO += contrassegno * qta
+                        If omaggi = "SI" AndAlso colli = "SI" Then TOTALE_IMPOSTA += imposta * ((qta_text * unita_mis) + (inc * qta_inc))
+                        If omaggi = "SI" AndAlso colli = "SI" Then TOTALE_CONTRASSEGNO += contrassegno * ((qta_text * unita_mis) + (inc * qta_inc))
+                        If omaggi = "SI" AndAlso colli = "NO" Then TOTALE_IMPOSTA += imposta * (qta_text + inc)
+                        If omaggi = "SI" AndAlso colli = "NO" Then TOTALE_CONTRASSEGNO += contrassegno * (qta_text + inc)
                     Catch
                     End Try
                 End If
@@ -124,18 +124,18 @@ Partial Public Class Form1
                 ' already discounted line total.
                 If Label112.Text <> "0" Then TOTALE = TOTALE - (TOTALE * Val(Label112.Text) / 100)
                 ' Cell 7 is a percentage of the discounted line. For example, 85.50 at 22 adds
-                ' 18.81 to SPESE_SPEDIZIONE_INTERNET.
-                SPESE_SPEDIZIONE_INTERNET += TOTALE * Val(sconto2) / 100
-                If gg = "SI" Then
+                ' 18.81 to TOTALE_IVA.
+                TOTALE_IVA += TOTALE * Val(iva) / 100
+                If accisa = "SI" Then
                     Try
-                        Dim sconto_unita As Decimal
-                        If DataGridView2.Rows(p).Cells(11).Value <> "" Then sconto_unita = DataGridView2.Rows(p).Cells(11).Value Else sconto_unita = Nothing
-                        If oo = "NO" Then SPESE_SPEDIZIONE_INTERNET += qta * uni * Val(sconto2) / 100
-                        If oo = "NO" Then SPESE_SPEDIZIONE_INTERNET += qta * EAN * Val(sconto2) / 100
-                        If oo = "SI" AndAlso fg = "NO" Then SPESE_SPEDIZIONE_INTERNET += uni * (qta_text + sconto_unita) * Val(sconto2) / 100
-                        If oo = "SI" AndAlso fg = "NO" Then SPESE_SPEDIZIONE_INTERNET += EAN * (qta_text + sconto_unita) * Val(sconto2) / 100
-                        If oo = "SI" AndAlso fg = "SI" Then SPESE_SPEDIZIONE_INTERNET += uni * (qta_text + sconto_unita) * unita_mis * Val(sconto2) / 100
-                        If oo = "SI" AndAlso fg = "SI" Then SPESE_SPEDIZIONE_INTERNET += EAN * (qta_text + sconto_unita) * unita_mis * Val(sconto2) / 100
+                        Dim qta_omaggi As Decimal
+                        If DataGridView2.Rows(p).Cells(11).Value <> "" Then qta_omaggi = DataGridView2.Rows(p).Cells(11).Value Else qta_omaggi = Nothing
+                        If omaggi = "NO" Then TOTALE_IVA += qta * imposta * Val(iva) / 100
+                        If omaggi = "NO" Then TOTALE_IVA += qta * contrassegno * Val(iva) / 100
+                        If omaggi = "SI" AndAlso colli = "NO" Then TOTALE_IVA += imposta * (qta_text + qta_omaggi) * Val(iva) / 100
+                        If omaggi = "SI" AndAlso colli = "NO" Then TOTALE_IVA += contrassegno * (qta_text + qta_omaggi) * Val(iva) / 100
+                        If omaggi = "SI" AndAlso colli = "SI" Then TOTALE_IVA += imposta * (qta_text + qta_omaggi) * unita_mis * Val(iva) / 100
+                        If omaggi = "SI" AndAlso colli = "SI" Then TOTALE_IVA += contrassegno * (qta_text + qta_omaggi) * unita_mis * Val(iva) / 100
                     Catch
                     End Try
                 End If
@@ -145,30 +145,30 @@ Partial Public Class Form1
             Next
             TOTALE_RIGA = TOTALE_RIGA + SPESE_SPEDIZIONE_TEXT.ToString("0.00")
             Dim iva_spese_italiane_sped As Double = SPESE_SPEDIZIONE_TEXT * 0.22
-            SPESE_SPEDIZIONE_INTERNET = SPESE_SPEDIZIONE_INTERNET + iva_spese_italiane_sped
-            Dim TOTALECOMPLESSIVO As Decimal = TOTALE_RIGA + SPESE_SPEDIZIONE_INTERNET
-            If gg = "SI" Then
-                ' When gg is "SI", TOTALE4 and TOTALE5 are also added to the grand total.
-                TOTALECOMPLESSIVO = TOTALE_RIGA + SPESE_SPEDIZIONE_INTERNET + TOTALE5 + TOTALE4
+            TOTALE_IVA = TOTALE_IVA + iva_spese_italiane_sped
+            Dim TOTALECOMPLESSIVO As Decimal = TOTALE_RIGA + TOTALE_IVA
+            If accisa = "SI" Then
+                ' When accisa is "SI", imposta and contrassegno are also added to the grand total.
+                TOTALECOMPLESSIVO = TOTALE_RIGA + TOTALE_IVA + TOTALE_CONTRASSEGNO + TOTALE_IMPOSTA
             End If
             TOTALECOMPLESSIVO = TOTALECOMPLESSIVO.ToString("0.00")
-            SPESE_SPEDIZIONE_INTERNET = SPESE_SPEDIZIONE_INTERNET.ToString("0.00")
+            TOTALE_IVA = TOTALE_IVA.ToString("0.00")
             TOTALE_RIGA = TOTALE_RIGA.ToString("0.00")
             Label41.TextAlign = ContentAlignment.MiddleLeft
             Label36.TextAlign = ContentAlignment.MiddleLeft
             Label46.TextAlign = ContentAlignment.MiddleLeft
             Label41.Text = TOTALE_RIGA
-            Label36.Text = SPESE_SPEDIZIONE_INTERNET
+            Label36.Text = TOTALE_IVA
             Label46.Text = TOTALECOMPLESSIVO
-            If gg = "NO" Then TextBox4.Text = TOTALE_RIGA
-            If gg = "SI" Then
+            If accisa = "NO" Then TextBox4.Text = TOTALE_RIGA
+            If accisa = "SI" Then
                 Try
-                    TextBox4.Text = TOTALE_RIGA + TOTALE5.ToString("0.00") + TOTALE4.ToString("0.00")
+                    TextBox4.Text = TOTALE_RIGA + TOTALE_CONTRASSEGNO.ToString("0.00") + TOTALE_IMPOSTA.ToString("0.00")
                 Catch
                 End Try
             End If
-            Label79.Text = TOTALE4
-            Label82.Text = TOTALE5
+            Label79.Text = TOTALE_IMPOSTA
+            Label82.Text = TOTALE_CONTRASSEGNO
         Catch ex As Exception
             ' Any failure stops the recalculation, and the total labels keep their previous
             ' values.

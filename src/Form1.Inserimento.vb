@@ -118,20 +118,20 @@ Partial Public Class Form1
         ' Adds the current product to the cart grid (DataGridView2), or updates its existing cart
         ' line. It ends by clearing the quantity and note unless the availability check refuses
         ' the entry.
-        Dim SCONTO_MANUALE, qtacarr, esito1, CANVASS, CatSconto As String
-        Dim cat, scatcat, spec, av As String
-        Dim catcat As String
+        Dim accisa, qtacarr, prodotto, CANVASS, blocca_art As String
+        Dim contrassegno, scatcat, imposta, av As String
+        Dim conf_omaggi As String
 
-        SCONTO_MANUALE = Configurazione.CONFIG("25")
-        CatSconto = Configurazione.CONFIG("29")
+        accisa = Configurazione.CONFIG("25")
+        blocca_art = Configurazione.CONFIG("29")
 
-        cat = Label18.Text
-        spec = Label15.Text
+        contrassegno = Label18.Text
+        imposta = Label15.Text
 
         ' With setting 29 set to "SI", a quantity above the gross availability in Label30 is
         ' refused. GoTo Fine keeps the typed quantity so it can be corrected. An empty Label30
         ' counts as 0, so every positive quantity is refused.
-        If CatSconto = "SI" Then
+        If blocca_art = "SI" Then
             If Val(TextBox1.Text) > Val(Label30.Text) Then
 
                 MsgBox("Attenzione Q.tà selezionata superiore alla Disp.Lorda, l'articolo non verrà salvato !!!", MsgBoxStyle.Critical)
@@ -143,50 +143,49 @@ Partial Public Class Form1
 
         If Label3.Text = "" Then MsgBox("Articolo non selezionato...azione non possibile!!!", MsgBoxStyle.Critical) : GoTo Pulisci
 
-        ' A quantity of exactly "0" with no serial saves nothing but still clears the fields. An
-        ' empty quantity box passes this test and is filtered by the QTA checks below.
+        ' A quantity of exactly "0" with no free goods saves nothing but still clears the fields.
+        ' An empty quantity box passes this test and is filtered by the QTA checks below.
         If TextBox1.Text = "0" And TextBox10.Text = "" Then GoTo Pulisci
 
-        Dim LOTTO As String
+        Dim cliente As String
 
-        LOTTO = Label34.Text
+        cliente = Label34.Text
 
-        esito1 = Label3.Text
-        Dim codarticolo As String
-        Dim DESCRIZIONE As String
+        prodotto = Label3.Text
+        Dim descrizione As String
 
 
         '25 02 2014
-        codarticolo = Label2.Text
-        ' Apostrophes and slashes are stripped from the code, so "AB/12'X" is stored as "AB12X".
-        codarticolo = Replace(codarticolo, "'", "")
-        codarticolo = Replace(codarticolo, "/", "")
-        codarticolo = Replace(codarticolo, "/", "")
+        descrizione = Label2.Text
+        ' Apostrophes and slashes are stripped from the description, so "AB/12'X" is stored as "AB12X".
+        descrizione = Replace(descrizione, "'", "")
+        descrizione = Replace(descrizione, "/", "")
+        descrizione = Replace(descrizione, "/", "")
 
 
-        Dim PP As String
+        Dim prezzo As String
 
-        PP = TextBox6.Text
-        Dim UM As String
+        prezzo = TextBox6.Text
+        Dim confezione As String
 
-        UM = TextBox17.Text
+        confezione = TextBox17.Text
 
-        catcat = TextBox16.Text
+        conf_omaggi = TextBox16.Text
 
         Dim QTA As Integer
         ' Val stops at the first character it cannot read, so "2,5" gives 2. A decimal point is
         ' read, and "3.5" is rounded into the Integer as 4.
         QTA = Val(TextBox1.Text)
-        Dim AVVISO As String
-        AVVISO = TextBox2.Text
+        Dim sconto As String
+        sconto = TextBox2.Text
 
-        Dim PRESTAZIONE As String
-        PRESTAZIONE = Label48.Text
+        Dim iva As String
+        iva = Label48.Text
 
-        Dim MATRICOLA As String
+        Dim omaggi As String
 
 
-        MATRICOLA = TextBox10.Text
+        omaggi = TextBox10.Text
 
         Dim numero_righe As Integer
         numero_righe = DataGridView2.Rows.Count
@@ -199,10 +198,10 @@ Partial Public Class Form1
 
 
         Dim i As Integer
-        ' A product matches a cart line on both lot (cell 0) and code (cell 1). If several lines
+        ' A product matches a cart line on both customer (cell 0) and code (cell 1). If several lines
         ' match, the last one is the one updated.
         For i = 0 To numero_righe - 1
-            If DataGridView2.Rows(i).Cells(1).Value = esito1 And DataGridView2.Rows(i).Cells(0).Value = LOTTO Then
+            If DataGridView2.Rows(i).Cells(1).Value = prodotto And DataGridView2.Rows(i).Cells(0).Value = cliente Then
                 esciloop = True
                 rigaloop = i
 
@@ -223,28 +222,28 @@ Partial Public Class Form1
 
         End If
 
-        ' Column order for a new line: lot, code, cleaned code, UM, qty, PP, note, service, blank,
-        ' spec, cat, serial, canvass. The in-place update above writes cells 4, 3, 12, 6 and 11,
-        ' so both must keep this order.
+        ' Column order for a new line: customer, code, cleaned description, pack, qty, price,
+        ' discount, VAT, blank, imposta, contrassegno, free goods, free-goods pack. The in-place
+        ' update above writes cells 4, 3, 12, 6 and 11, so both must keep this order.
         If QTA > 0 Then
 
 
-            If SCONTO_MANUALE = "NO" Then DataGridView2.Rows.Add(LOTTO, esito1, codarticolo, UM, QTA, PP, AVVISO, PRESTAZIONE, " ", spec, cat, MATRICOLA, catcat)
+            If accisa = "NO" Then DataGridView2.Rows.Add(cliente, prodotto, descrizione, confezione, QTA, prezzo, sconto, iva, " ", imposta, contrassegno, omaggi, conf_omaggi)
         End If
         If QTA > 0 Then
 
-            If SCONTO_MANUALE = "SI" Then DataGridView2.Rows.Add(LOTTO, esito1, codarticolo, UM, QTA, PP, AVVISO, PRESTAZIONE, " ", spec, cat, MATRICOLA, catcat)
+            If accisa = "SI" Then DataGridView2.Rows.Add(cliente, prodotto, descrizione, confezione, QTA, prezzo, sconto, iva, " ", imposta, contrassegno, omaggi, conf_omaggi)
 
         End If
-        ' A zero quantity is still saved when the serial reads as a number above 0. A serial
+        ' A zero quantity is still saved when the free goods read as a number above 0. A value
         ' starting with a letter gives Val 0 and is not saved.
-        If QTA = 0 And Val(MATRICOLA) > 0 Then
+        If QTA = 0 And Val(omaggi) > 0 Then
 
-            If SCONTO_MANUALE = "NO" Then DataGridView2.Rows.Add(LOTTO, esito1, codarticolo, UM, QTA, PP, AVVISO, PRESTAZIONE, " ", spec, cat, MATRICOLA, catcat)
+            If accisa = "NO" Then DataGridView2.Rows.Add(cliente, prodotto, descrizione, confezione, QTA, prezzo, sconto, iva, " ", imposta, contrassegno, omaggi, conf_omaggi)
         End If
-        If QTA = 0 And Val(MATRICOLA) > 0 Then
+        If QTA = 0 And Val(omaggi) > 0 Then
 
-            If SCONTO_MANUALE = "SI" Then DataGridView2.Rows.Add(LOTTO, esito1, codarticolo, UM, QTA, PP, AVVISO, PRESTAZIONE, " ", spec, cat, MATRICOLA, catcat)
+            If accisa = "SI" Then DataGridView2.Rows.Add(cliente, prodotto, descrizione, confezione, QTA, prezzo, sconto, iva, " ", imposta, contrassegno, omaggi, conf_omaggi)
 
         End If
 
@@ -288,8 +287,8 @@ Fine:
     End Sub
 
     ''' <summary>
-    ''' Moves to the previous product row. Any pending quantity or serial is committed to the cart
-    ''' first, before the fields are cleared; a refused one keeps the row and the fields.
+    ''' Moves to the previous product row. Any pending quantity or free goods are committed to the
+    ''' cart first, before the fields are cleared; a refused one keeps the row and the fields.
     ''' </summary>
     Private Sub Button17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button17.Click
 

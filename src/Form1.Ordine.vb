@@ -25,8 +25,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
 
-        Dim omaggi As String
-        Dim conf_omaggi As String
+        Dim magazzino As String
+        Dim codalt As String
         ' "SI" writes the longer column list with imposta and contrassegno, and "NO" writes the
         ' shorter one.
         Dim conf As String = Configurazione.CONFIG("25")
@@ -48,15 +48,15 @@ Partial Public Class Form1
             Dim prezzo As String
             Dim sconto As String
             Dim iva As String
-            Dim magazzino As String
-            Dim altcode As String
             Dim imposta As String
+            Dim contrassegno As String
+            Dim omaggi As String
             Dim rec As Integer
             Dim totale As String
             Dim dataodierna As String
             Dim rifdoc As String
             Dim cliente_prov As String
-            Dim conf_altcode As String
+            Dim conf_omaggi As String
             Dim valori() As String
             Dim scrittura2 As IO.StreamReader = Nothing
             Dim text As String = Nothing
@@ -122,10 +122,10 @@ Partial Public Class Form1
                     iva = CStr(Me.DataGridView2.Rows(contatore).Cells(7).Value)
                     ' Column 8 is not read. Grid column positions must stay fixed for these
                     ' indexes.
-                    magazzino = CStr(Me.DataGridView2.Rows(contatore).Cells(9).Value)
-                    altcode = CStr(Me.DataGridView2.Rows(contatore).Cells(10).Value)
-                    imposta = CStr(Me.DataGridView2.Rows(contatore).Cells(11).Value)
-                    conf_altcode = CStr(Me.DataGridView2.Rows(contatore).Cells(12).Value)
+                    imposta = CStr(Me.DataGridView2.Rows(contatore).Cells(9).Value)
+                    contrassegno = CStr(Me.DataGridView2.Rows(contatore).Cells(10).Value)
+                    omaggi = CStr(Me.DataGridView2.Rows(contatore).Cells(11).Value)
+                    conf_omaggi = CStr(Me.DataGridView2.Rows(contatore).Cells(12).Value)
 
 
 
@@ -144,7 +144,7 @@ Partial Public Class Form1
 
 
                         sql = "insert INTO " & tabella & " (cliente,prodotto,descrizione,confezione,quantita,prezzo,sconto,iva,magazzino,codalt,omaggi,conf_omaggi) VALUES (?,?,?,?,?,?,?,?,?,?,?,?)"
-                        valori = New String() {cliente, prodotto, descrizione, confezione, quantita, prezzo, sconto, iva, omaggi, conf_omaggi, imposta, conf_altcode}
+                        valori = New String() {cliente, prodotto, descrizione, confezione, quantita, prezzo, sconto, iva, magazzino, codalt, omaggi, conf_omaggi}
                     End If
 
 
@@ -152,7 +152,7 @@ Partial Public Class Form1
 
 
                         sql = "insert INTO " & tabella & " (cliente,prodotto,descrizione,confezione,quantita,prezzo,sconto,iva,magazzino,codalt,imposta,contrassegno,omaggi,conf_omaggi) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
-                        valori = New String() {cliente, prodotto, descrizione, confezione, quantita, prezzo, sconto, iva, omaggi, conf_omaggi, magazzino, altcode, imposta, conf_altcode}
+                        valori = New String() {cliente, prodotto, descrizione, confezione, quantita, prezzo, sconto, iva, magazzino, codalt, imposta, contrassegno, omaggi, conf_omaggi}
                     End If
 
                     conn.Open()
@@ -219,7 +219,7 @@ Partial Public Class Form1
             Dim sconto As String
             Dim iva As String
             Dim magazzino As String
-            Dim codalt As String
+            Dim omaggi As String
 
             Dim riscontrati As Integer
             Dim rec As Integer
@@ -235,7 +235,6 @@ Partial Public Class Form1
             Dim totale As String
             Dim trasporto As String
             Dim pagamento As String
-            Dim conf_altcode As String
             Dim conf_omaggi As String
 
             Dim contatore As Integer
@@ -252,9 +251,9 @@ Partial Public Class Form1
             porta = Configurazione.CONFIG("12")
             uid = Configurazione.CONFIG("13")
             pwd = Configurazione.CONFIG("14")
-            contrassegno = TextBox9.Text
+            trasporto = TextBox9.Text
             ' Replacing the comma with a dot sends the decimal with a dot separator.
-            contrassegno = Replace(contrassegno, ",", ".")
+            trasporto = Replace(trasporto, ",", ".")
             conn = New OdbcConnection()
 
             conn.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};" & _
@@ -275,19 +274,19 @@ Partial Public Class Form1
             export = "NO"
 
             cliente = Label34.Text
-            trasporto = Label70.Text
+            pagamento = Label70.Text
             ragsoc = TextBox11.Text
             ind = TextBox12.Text
-            loc = TextBox13.Text
-            pro = TextBox14.Text
-            CAP = TextBox15.Text
-            pagamento = TextBox8.Text
+            CAP = TextBox13.Text
+            loc = TextBox14.Text
+            pro = TextBox15.Text
+            nota = TextBox8.Text
             sql = "insert INTO " & tabella & " (rifdoc,cliente,data,totale,export,note,pagamento,trasporto,dest_ragsoc,dest_ind,dest_cap,dest_loc,dest_pro) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?)"
 
             conn.Open()
             ' Thirteen values for thirteen markers. Changing the column list means changing this
             ' argument list in the same order.
-            cmd = ComandoParametri(sql, conn, rifdoc, cliente, data, totale, export, pagamento, trasporto, contrassegno, ragsoc, ind, loc, pro, CAP)
+            cmd = ComandoParametri(sql, conn, rifdoc, cliente, data, totale, export, nota, pagamento, trasporto, ragsoc, ind, CAP, loc, pro)
             riscontrati = cmd.ExecuteNonQuery()
             conn.Close()
 
@@ -313,10 +312,10 @@ Partial Public Class Form1
                 prezzo = CStr(Me.DataGridView2.Rows(contatore).Cells(5).Value)
                 sconto = CStr(Me.DataGridView2.Rows(contatore).Cells(6).Value)
                 iva = CStr(Me.DataGridView2.Rows(contatore).Cells(7).Value)
-                magazzino = CStr(Me.DataGridView2.Rows(contatore).Cells(9).Value)
-                codalt = CStr(Me.DataGridView2.Rows(contatore).Cells(10).Value)
-                imposta = CStr(Me.DataGridView2.Rows(contatore).Cells(11).Value)
-                conf_altcode = CStr(Me.DataGridView2.Rows(contatore).Cells(12).Value)
+                imposta = CStr(Me.DataGridView2.Rows(contatore).Cells(9).Value)
+                contrassegno = CStr(Me.DataGridView2.Rows(contatore).Cells(10).Value)
+                omaggi = CStr(Me.DataGridView2.Rows(contatore).Cells(11).Value)
+                conf_omaggi = CStr(Me.DataGridView2.Rows(contatore).Cells(12).Value)
 
 
 
@@ -326,7 +325,7 @@ Partial Public Class Form1
 
                 conn.Open()
                 ' Eleven values for eleven markers, bound by position.
-                cmd = ComandoParametri(sql, conn, rifdoc, cliente, prodotto, confezione, quantita, prezzo, sconto, descrizione, conf_omaggi, imposta, conf_altcode)
+                cmd = ComandoParametri(sql, conn, rifdoc, cliente, prodotto, confezione, quantita, prezzo, sconto, descrizione, magazzino, omaggi, conf_omaggi)
                 riscontrati = cmd.ExecuteNonQuery()
                 conn.Close()
 
@@ -470,13 +469,13 @@ Partial Public Class Form1
 
         Dim codice As String = Label34.Text
         Dim prodotto As String = Label3.Text
-        Dim ragsoc As String = Label2.Text
+        Dim descrizione As String = Label2.Text
         Dim prezzo As String = TextBox6.Text
-        Dim magazzino As String = TextBox17.Text
-        Dim iva__ As String = TextBox16.Text
-        Dim confezione As Object
+        Dim confezione As String = TextBox17.Text
+        Dim conf_omaggi As String = TextBox16.Text
+        Dim omaggi As Object
         Dim qta As Double = Val(TextBox1.Text)
-        Dim cartone As String = TextBox2.Text
+        Dim sconto As String = TextBox2.Text
         Dim iva As String = Label48.Text
 
         Dim rec As Integer = Me.DataGridView2.Rows.Count
@@ -489,10 +488,10 @@ Partial Public Class Form1
             If Me.DataGridView2.Rows(contatore).Cells(1).Value = prodotto And Me.DataGridView2.Rows(contatore).Cells(0).Value = codice Then
                 acquistato = True
                 qta = Me.DataGridView2.Rows(contatore).Cells(4).Value
-                cartone = Me.DataGridView2.Rows(contatore).Cells(6).Value
-                confezione = Me.DataGridView2.Rows(contatore).Cells(11).Value
-                magazzino = Me.DataGridView2.Rows(contatore).Cells(3).Value
-                iva__ = Me.DataGridView2.Rows(contatore).Cells(12).Value
+                sconto = Me.DataGridView2.Rows(contatore).Cells(6).Value
+                omaggi = Me.DataGridView2.Rows(contatore).Cells(11).Value
+                confezione = Me.DataGridView2.Rows(contatore).Cells(3).Value
+                conf_omaggi = Me.DataGridView2.Rows(contatore).Cells(12).Value
 
 
 
@@ -504,10 +503,10 @@ Partial Public Class Form1
         ' from the column order used when saving.
         If acquistato = True Then
             TextBox1.Text = qta
-            TextBox17.Text = magazzino
-            TextBox16.Text = iva__
-            TextBox10.Text = confezione
-            TextBox2.Text = cartone
+            TextBox17.Text = confezione
+            TextBox16.Text = conf_omaggi
+            TextBox10.Text = omaggi
+            TextBox2.Text = sconto
         Else
 
         End If

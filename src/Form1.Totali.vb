@@ -12,14 +12,14 @@ Partial Public Class Form1
     Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
 
     Public Sub TOTALI()
-        Dim SF As String
-        SF = Label99.Text
+        Dim ACCISA As String
+        ACCISA = Label99.Text
 
-        Dim IVATIPO As String
-        IVATIPO = Label98.Text
+        Dim COLLI As String
+        COLLI = Label98.Text
 
-        Dim RICH As String
-        RICH = Label100.Text
+        Dim OMAGGI As String
+        OMAGGI = Label100.Text
 
         Dim A1
         A1 = TextBox17.Text
@@ -43,17 +43,17 @@ Partial Public Class Form1
         Dim CNT As Decimal
         CNT = 0
 
-        Dim CLI As Decimal
         Dim QTA As Decimal
+        Dim PREZZO As Decimal
 
         Dim PER As Decimal
 
         Dim NET As Decimal
 
         If TextBox1.Text = "" Then
-            CLI = 0
+            QTA = 0
         Else
-            CLI = TextBox1.Text
+            QTA = TextBox1.Text
         End If
 
         If TextBox10.Text <> "" Then
@@ -62,29 +62,29 @@ Partial Public Class Form1
             PER = 0
         End If
 
-        If IVATIPO = "SI" Then
+        If COLLI = "SI" Then
             ' An empty or zero factor is treated as 1 so the unit price is not wiped out.
             If A1 = "" OrElse A1 = 0 Then
                 A1 = 1
             End If
-            CLI = CLI * A1
+            QTA = QTA * A1
         End If
 
-        ' Formatting and converting back rounds CLI to three decimals before it is used in any
+        ' Formatting and converting back rounds QTA to three decimals before it is used in any
         ' product.
-        CLI = CLI.ToString("0.000")
+        QTA = QTA.ToString("0.000")
 
         PER = PER.ToString("0.000")
 
-        QTA = Val(TextBox6.Text)
+        PREZZO = Val(TextBox6.Text)
 
         Dim STR As String
 
         STR = TextBox2.Text
 
-        Dim PER2 As String
+        Dim IVA As String
 
-        PER2 = Val(Label48.Text)
+        IVA = Val(Label48.Text)
 
         Dim PRZUNI As String
         PRZUNI = Label15.Text
@@ -138,7 +138,7 @@ Partial Public Class Form1
 
         Next
 
-        If SF = "SI" Then
+        If ACCISA = "SI" Then
 
             ' A conversion error here is swallowed, and charges not yet computed stay zero: an
             ' article without excise leaves Label15 and Label18 empty, and has none.
@@ -155,34 +155,34 @@ Partial Public Class Form1
                     PZ = 0
                 End If
 
-                If RICH = "NO" Then
-                    SC = PRZUNI * CLI
+                If OMAGGI = "NO" Then
+                    SC = PRZUNI * QTA
                 End If
 
-                If RICH = "NO" Then
-                    PRZ = PRZSCAU * CLI
+                If OMAGGI = "NO" Then
+                    PRZ = PRZSCAU * QTA
                 End If
 
-                If RICH = "SI" Then
-                    If IVATIPO = "SI" Then
+                If OMAGGI = "SI" Then
+                    If COLLI = "SI" Then
                         SC = PRZUNI * (CON * A1 + PZ * A2)
                     End If
                 End If
 
-                If RICH = "SI" Then
-                    If IVATIPO = "SI" Then
+                If OMAGGI = "SI" Then
+                    If COLLI = "SI" Then
                         PRZ = PRZSCAU * (CON * A1 + PZ * A2)
                     End If
                 End If
 
-                If RICH = "SI" Then
-                    If IVATIPO = "NO" Then
+                If OMAGGI = "SI" Then
+                    If COLLI = "NO" Then
                         SC = PRZUNI * (CON + PZ)
                     End If
                 End If
 
-                If RICH = "SI" Then
-                    If IVATIPO = "NO" Then
+                If OMAGGI = "SI" Then
+                    If COLLI = "NO" Then
                         PRZ = PRZSCAU * (CON + PZ)
                     End If
                 End If
@@ -193,7 +193,7 @@ Partial Public Class Form1
 
         End If
 
-        NET = CLI * QTA
+        NET = QTA * PREZZO
 
         NET.ToString(0.0)
 
@@ -219,8 +219,8 @@ Partial Public Class Form1
 
         Dim pro As Decimal
 
-        ' Adds the tax rate PER2 as a percentage, e.g. 85.5 at 22 gives 104.31.
-        pro = NET + NET * PER2 / 100
+        ' Adds the tax rate IVA as a percentage, e.g. 85.5 at 22 gives 104.31.
+        pro = NET + NET * IVA / 100
         pro = pro.ToString("0.000")
         CNT = CNT + NET.ToString("0.000")
 
@@ -233,24 +233,24 @@ Partial Public Class Form1
 
         Dim SCRCIVA As Double
 
-        SCRCIVA = SCR + SCR * PER2 / 100
+        SCRCIVA = SCR + SCR * IVA / 100
 
         SCR = SCR.ToString("0.000")
 
         SCRCIVA = SCRCIVA.ToString("0.000")
 
-        If SF = "SI" Then
+        If ACCISA = "SI" Then
             Label97.Text = "€ " & SCR
             Label95.Text = "€ " & SCRCIVA
             ' SCR - CNT equals PRZ + SC, so this label shows only the extra charges.
             Label51.Text = "€ " & SCR - CNT
         End If
 
-        If SF = "NO" Then
+        If ACCISA = "NO" Then
             ' The unit prices need a quantity: with none they keep what they showed.
-            If CLI <> 0 Then
-                Label97.Text = "€ " & NET / CLI
-                Label95.Text = "€ " & pro / CLI
+            If QTA <> 0 Then
+                Label97.Text = "€ " & NET / QTA
+                Label95.Text = "€ " & pro / QTA
             End If
             Label51.Text = "€ " & SCR - CNT
         End If

@@ -82,32 +82,32 @@ Partial Public Class Form1
         ' form. Each load starts another keyboard process.
         Shell("utility\tastiera\tastiera.exe", AppWinStyle.NormalNoFocus)
 
-        Dim disp_bilancia As String = Configurazione.CONFIG("2")
-        Dim modifica_prezzo_art As String = Configurazione.CONFIG("3")
-        Dim gestione_var_pagamento As String = Configurazione.CONFIG("25")
-        Dim cnf_qta As String = Configurazione.CONFIG("26")
+        Dim costi As String = Configurazione.CONFIG("2")
+        Dim totdoc_visible As String = Configurazione.CONFIG("3")
+        Dim accisa As String = Configurazione.CONFIG("25")
+        Dim colli As String = Configurazione.CONFIG("26")
 
-        Dim salva_cli_dest As String = Configurazione.CONFIG("28")
+        Dim omaggi As String = Configurazione.CONFIG("28")
 
-        Dim des_cat_fisc As String = Configurazione.CONFIG("30")
-        Dim varia_sconti As String = Configurazione.CONFIG("31")
-        Dim varia_qta_pz As String = Configurazione.CONFIG("32")
+        Dim vis_esis As String = Configurazione.CONFIG("30")
+        Dim mod_prezzo As String = Configurazione.CONFIG("31")
+        Dim mod_sconto As String = Configurazione.CONFIG("32")
 
-        'abilito/disabilito il pulsant per la bilancia
-        If disp_bilancia = "SI" Then
+        'abilito/disabilito il pulsante dei costi
+        If costi = "SI" Then
             Button18.Visible = True
         Else
             Button18.Visible = False
         End If
-        'visualizzo/disattivo la rotella per la modifica del prezzo articolo
-        If modifica_prezzo_art = "SI" Then
+        'visualizzo/disattivo il pulsante del totale ordine
+        If totdoc_visible = "SI" Then
             Button20.Visible = True
         Else
             Button20.Visible = False
         End If
-        'gestione dei variaizone pagamento
-        If gestione_var_pagamento = "SI" Then
-            ' With payment variations on, Panel28 takes space and Panel31 drops to 215. Panel5 and
+        'gestione delle accise
+        If accisa = "SI" Then
+            ' With excise on, Panel28 takes space and Panel31 drops to 215. Panel5 and
             ' Panel7 move up to 177, above it.
             Panel28.Visible = True
             Panel31.Visible = True
@@ -127,8 +127,8 @@ Partial Public Class Form1
             Panel7.Location = New Point(7, 219)
             Panel5.Location = New Point(190, 219)
         End If
-        'gestione della variazione confezionamento box totale
-        If cnf_qta = "SI" Then
+        'gestione dei colli
+        If colli = "SI" Then
             Label5.Text = "Conf."
             Label5.Text = "Q.ta"
             Label98.Text = "SI"
@@ -144,31 +144,31 @@ Partial Public Class Form1
             Label109.Visible = False
             TextBox17.Visible = False
         End If
-        'gestione della carta fedeltà
-        If salva_cli_dest = "SI" Then
+        'gestione degli omaggi
+        If omaggi = "SI" Then
             Panel30.Visible = True
             Label100.Text = "SI"
         Else
             Panel30.Visible = False
             Label100.Text = "NO"
         End If
-        'gestione categoria fiscale destinatario
-        If des_cat_fisc = "SI" Then
+        'visualizzo/nascondo esistenza e disponibilità
+        If vis_esis = "SI" Then
             Panel34.Visible = True
         Else
             Panel34.Visible = False
         End If
-        'abilito o disaiblito la gestione degli sconti nella fincestra sell.form1
-        If varia_sconti = "SI" Then
-            ' TextBox6 is only disabled, not hidden, so its value stays visible when discounts
+        'abilito o disabilito la modifica del prezzo
+        If mod_prezzo = "SI" Then
+            ' TextBox6 is only disabled, not hidden, so its value stays visible when the price
             ' cannot be changed.
             TextBox6.Enabled = True
         Else
             TextBox6.Enabled = False
 
         End If
-        'abilito o disabilito la modifica della qta e del prezzo per il singolo articolo
-        If varia_qta_pz = "SI" Then
+        'abilito o disabilito la modifica dello sconto
+        If mod_sconto = "SI" Then
             TextBox2.Enabled = True
         Else
             TextBox2.Enabled = False
@@ -178,9 +178,9 @@ Partial Public Class Form1
         ' run after the layout and visibility settings above, so the lists fill the controls in
         ' their final state.
         Button10_Click(sender, e)
-        Button23_Click_1(sender, e) 'carico l'elenco pagamento con lecase del ocntecgno
-        Button36_Click(sender, e) 'carico l'elenco delle categorie fiscali per il cliente
-        Button25_Click(sender, e) ' elenco aliquota iva per il singolo articolo
+        Button23_Click_1(sender, e) 'carico l'elenco dei gruppi merceologici
+        Button36_Click(sender, e) 'carico listino e categoria sconto del cliente
+        Button25_Click(sender, e) ' carico l'elenco completo degli articoli
     End Sub
 
 End Class
