@@ -37,7 +37,6 @@ Partial Public Class Form1
 
         Dim SERVER = Configurazione.CONFIG("10")
         Dim DATABASE = Configurazione.CONFIG("11")
-        Dim ID = Configurazione.CONFIG("12")
         Dim USER = Configurazione.CONFIG("13")
         Dim PASSWORD = Configurazione.CONFIG("14")
         Dim STOCK = Configurazione.CONFIG("25")
@@ -102,7 +101,6 @@ Partial Public Class Form1
 
             Dim PRZ_PRECEDENTE2 As String = ""
             Dim SCONTO_PRECEDENTE2 As String = ""
-            Dim SERVER2 As String = Configurazione.CONFIG("20")
             Dim ANNO2 As String = Configurazione.CONFIG("1")
             Dim TABELLA2 As String = "imp_artp_qta"
             Dim TABELLA_ORDINI2 As String = "imp_artp_ordi"
@@ -170,7 +168,6 @@ Partial Public Class Form1
 
                 Dim PRZ_PRECEDENTE2 As String = ""
                 Dim SCONTO_PRECEDENTE2 As String = ""
-                Dim SERVER2 As String = Configurazione.CONFIG("20")
                 Dim ANNO2 As String = Configurazione.CONFIG("1")
                 Dim TABELLA2 As String = "imp_artm_vid"
                 Dim TABELLA_ORDINI2 As String = "imp_vidad"
@@ -233,7 +230,6 @@ Partial Public Class Form1
 
                 Dim PRZ_PRECEDENTE2 As String = ""
                 Dim SCONTO_PRECEDENTE2 As String = ""
-                Dim SERVER2 As String = Configurazione.CONFIG("20")
                 Dim ANNO2 As String = Configurazione.CONFIG("1")
                 Dim TABELLA2 As String = "imp_artm_vid"
                 Dim TABELLA_ORDINI2 As String = "imp_vidad"
@@ -437,10 +433,8 @@ prova:
 
             Dim SERVER As String = Configurazione.CONFIG("10")
             Dim DATABASE As String = Configurazione.CONFIG("11")
-            Dim ID As String = Configurazione.CONFIG("12")
             Dim USER As String = Configurazione.CONFIG("13")
             Dim PASSWORD As String = Configurazione.CONFIG("14")
-            Dim SERVER2 As String = Configurazione.CONFIG("20")
             TABELLA_output = "IMP_" & TABELLA_output
             Dim Conn2 As New OdbcConnection
             With Conn2

@@ -108,7 +108,6 @@ Partial Public Class Form1
                     End Try
                 End If
                 TOTALE = qta * prezzo
-                TOTALE.ToString(0.0)
                 ' Line discounts compound rather than add: price 100 with "10+5" gives 90, then
                 ' 85.50, not 85. Empty slots give Val("") = 0 and leave the total unchanged.
                 TOTALE = TOTALE - (TOTALE * Val(sconti(1)) / 100)
@@ -221,7 +220,6 @@ Partial Public Class Form1
         Try
 
             Dim riga As String = Me.ts_PosCarrello.Text
-            riga = CStr(riga)
 
             ' The stored text is converted to an index. A value that is not a valid row index
             ' throws, and the Catch shows the message.
@@ -302,7 +300,6 @@ Partial Public Class Form1
 
             Dim db_macchina_searc As String = Configurazione.CONFIG("11")
 
-            Dim login As String = Configurazione.CONFIG("12")
             Dim password As String = Configurazione.CONFIG("13")
             Dim DB_PASS As String = Configurazione.CONFIG("14")
             Dim sql_final4 As String

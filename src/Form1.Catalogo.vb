@@ -39,16 +39,12 @@ Partial Public Class Form1
         Dim reader As OdbcDataReader
         Dim NUMRIGHE As Integer
         Dim TABELLA As String
-        Dim TABELLAART As String
         TABELLA = "prodotti"
-        TABELLAART = "IMP_RP"
         Dim SER2SERVER As String = Configurazione.CONFIG("10")
         Dim SER2DATABASE As String = Configurazione.CONFIG("11")
-        Dim SER2MAGAZ As String = Configurazione.CONFIG("12")
         Dim SER2MAGAZUT As String = Configurazione.CONFIG("13") 'UTENTE
         Dim SER2MAGAZPAS As String = Configurazione.CONFIG("14") 'PASSWORD
         Dim SER1ALIAS As String = Configurazione.CONFIG("1")
-        Dim APRIPERGRUPPI As String = Configurazione.CONFIG("20")
         Dim RICERCATESTO As String = Configurazione.CONFIG("21")
 
         Dim ULTIMO_ART As Object
@@ -318,10 +314,8 @@ salta5:
         Call Button1_Click(sender, e)
     End Sub
     Sub premibutton(ByVal sender As Object, ByVal e As EventArgs)
-        Dim t As Object
-        t = sender.name
         ' Becomes the parent code for the next level of group buttons.
-        Label42.Text = t
+        Label42.Text = sender.name
         Label29.Text = "GrpMerc:"
         Call Button79_Click(sender, e)
         Call Button4_Click(sender, e)
@@ -369,7 +363,6 @@ salta5:
         Try
             Dim SER2SERVER As String = Configurazione.CONFIG("10")
             Dim SER2DATABASE As String = Configurazione.CONFIG("11")
-            Dim SER2MAGAZ As String = Configurazione.CONFIG("12")
             Dim SER2MAGAZUT As String = Configurazione.CONFIG("13") 'UTENTE
             Dim SER2MAGAZPAS As String = Configurazione.CONFIG("14") 'PASSWORD
 

@@ -63,12 +63,11 @@ Partial Public Class Form1
             Dim tabella As String = "carrello"
             Dim hostname As String = Configurazione.CONFIG("10")
             Dim DB As String = Configurazione.CONFIG("11")
-            Dim porta As String = Configurazione.CONFIG("12")
             Dim uid As String = Configurazione.CONFIG("13")
             Dim pwd As String = Configurazione.CONFIG("14")
             Dim contatore As Integer
             totale = Me.DataGridView2.Rows(0).Cells(0).Value + System.DateTime.Now
-            cliente = CStr(Me.DataGridView2.Rows(0).Cells(0).Value)
+            cliente = Me.DataGridView2.Rows(0).Cells(0).Value
             dataodierna = System.DateTime.Now
             rifdoc = Label46.Text
             cliente_prov = "NO"
@@ -111,21 +110,21 @@ Partial Public Class Form1
                 ' before a failure stay in the table.
                 For contatore = 0 To rec - 1
 
-                    cliente = CStr(Me.DataGridView2.Rows(contatore).Cells(0).Value)
-                    prodotto = CStr(Me.DataGridView2.Rows(contatore).Cells(1).Value)
-                    descrizione = CStr(Me.DataGridView2.Rows(contatore).Cells(2).Value)
-                    confezione = CStr(Me.DataGridView2.Rows(contatore).Cells(3).Value)
-                    quantita = CStr(Me.DataGridView2.Rows(contatore).Cells(4).Value)
+                    cliente = Me.DataGridView2.Rows(contatore).Cells(0).Value
+                    prodotto = Me.DataGridView2.Rows(contatore).Cells(1).Value
+                    descrizione = Me.DataGridView2.Rows(contatore).Cells(2).Value
+                    confezione = Me.DataGridView2.Rows(contatore).Cells(3).Value
+                    quantita = Me.DataGridView2.Rows(contatore).Cells(4).Value
 
-                    prezzo = CStr(Me.DataGridView2.Rows(contatore).Cells(5).Value)
-                    sconto = CStr(Me.DataGridView2.Rows(contatore).Cells(6).Value)
-                    iva = CStr(Me.DataGridView2.Rows(contatore).Cells(7).Value)
+                    prezzo = Me.DataGridView2.Rows(contatore).Cells(5).Value
+                    sconto = Me.DataGridView2.Rows(contatore).Cells(6).Value
+                    iva = Me.DataGridView2.Rows(contatore).Cells(7).Value
                     ' Column 8 is not read. Grid column positions must stay fixed for these
                     ' indexes.
-                    imposta = CStr(Me.DataGridView2.Rows(contatore).Cells(9).Value)
-                    contrassegno = CStr(Me.DataGridView2.Rows(contatore).Cells(10).Value)
-                    omaggi = CStr(Me.DataGridView2.Rows(contatore).Cells(11).Value)
-                    conf_omaggi = CStr(Me.DataGridView2.Rows(contatore).Cells(12).Value)
+                    imposta = Me.DataGridView2.Rows(contatore).Cells(9).Value
+                    contrassegno = Me.DataGridView2.Rows(contatore).Cells(10).Value
+                    omaggi = Me.DataGridView2.Rows(contatore).Cells(11).Value
+                    conf_omaggi = Me.DataGridView2.Rows(contatore).Cells(12).Value
 
 
 
@@ -203,7 +202,6 @@ Partial Public Class Form1
             Dim tabella As String
             Dim hostname As String
             Dim DB As String
-            Dim porta As String
             Dim uid As String
             Dim pwd As String
             Dim conn As OdbcConnection
@@ -248,7 +246,6 @@ Partial Public Class Form1
             tabella = "oc_testata"
             hostname = Configurazione.CONFIG("10")
             DB = Configurazione.CONFIG("11")
-            porta = Configurazione.CONFIG("12")
             uid = Configurazione.CONFIG("13")
             pwd = Configurazione.CONFIG("14")
             trasporto = TextBox9.Text
@@ -303,19 +300,19 @@ Partial Public Class Form1
             ' Same bounds as the cart save: the last grid row is skipped.
             For contatore = 0 To rec - 1
 
-                cliente = CStr(Me.DataGridView2.Rows(contatore).Cells(0).Value)
-                prodotto = CStr(Me.DataGridView2.Rows(contatore).Cells(1).Value)
-                descrizione = CStr(Me.DataGridView2.Rows(contatore).Cells(2).Value)
-                confezione = CStr(Me.DataGridView2.Rows(contatore).Cells(3).Value)
-                quantita = CStr(Me.DataGridView2.Rows(contatore).Cells(4).Value)
+                cliente = Me.DataGridView2.Rows(contatore).Cells(0).Value
+                prodotto = Me.DataGridView2.Rows(contatore).Cells(1).Value
+                descrizione = Me.DataGridView2.Rows(contatore).Cells(2).Value
+                confezione = Me.DataGridView2.Rows(contatore).Cells(3).Value
+                quantita = Me.DataGridView2.Rows(contatore).Cells(4).Value
 
-                prezzo = CStr(Me.DataGridView2.Rows(contatore).Cells(5).Value)
-                sconto = CStr(Me.DataGridView2.Rows(contatore).Cells(6).Value)
-                iva = CStr(Me.DataGridView2.Rows(contatore).Cells(7).Value)
-                imposta = CStr(Me.DataGridView2.Rows(contatore).Cells(9).Value)
-                contrassegno = CStr(Me.DataGridView2.Rows(contatore).Cells(10).Value)
-                omaggi = CStr(Me.DataGridView2.Rows(contatore).Cells(11).Value)
-                conf_omaggi = CStr(Me.DataGridView2.Rows(contatore).Cells(12).Value)
+                prezzo = Me.DataGridView2.Rows(contatore).Cells(5).Value
+                sconto = Me.DataGridView2.Rows(contatore).Cells(6).Value
+                iva = Me.DataGridView2.Rows(contatore).Cells(7).Value
+                imposta = Me.DataGridView2.Rows(contatore).Cells(9).Value
+                contrassegno = Me.DataGridView2.Rows(contatore).Cells(10).Value
+                omaggi = Me.DataGridView2.Rows(contatore).Cells(11).Value
+                conf_omaggi = Me.DataGridView2.Rows(contatore).Cells(12).Value
 
 
 

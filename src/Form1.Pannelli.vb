@@ -32,7 +32,6 @@ Partial Public Class Form1
             Dim tabella_fornitori As String = "IMP_ANAMER"
             Dim server1 As String = Configurazione.CONFIG("10")
             Dim db1 As String = Configurazione.CONFIG("11")
-            Dim anno1 As String = Configurazione.CONFIG("12")
             Dim user1 As String = Configurazione.CONFIG("13")
             Dim psw1 As String = Configurazione.CONFIG("14")
 
@@ -135,7 +134,6 @@ Partial Public Class Form1
             Dim tabella_fornitori As String = "IMP_ANAMER"
             Dim server1 As String = Configurazione.CONFIG("10")
             Dim db1 As String = Configurazione.CONFIG("11")
-            Dim anno1 As String = Configurazione.CONFIG("12")
             Dim user1 As String = Configurazione.CONFIG("13")
             Dim psw1 As String = Configurazione.CONFIG("14")
 
@@ -214,11 +212,9 @@ Partial Public Class Form1
         Dim giacenza As Object = ""
         Dim server1 As String = Configurazione.CONFIG("10")
         Dim db1 As String = Configurazione.CONFIG("11")
-        Dim anno1 As String = Configurazione.CONFIG("12")
         Dim listino_cliente, categoria_sconto As Object
         Dim user1 As String = Configurazione.CONFIG("13")
         Dim psw1 As String = Configurazione.CONFIG("14")
-        Dim azienda As String = Configurazione.CONFIG("25")
         connessione = New OdbcConnection()
         connessione.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};Server=" & server1 & _
                     ";Database=" & db1 & ";User=" & user1 & _

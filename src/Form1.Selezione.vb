@@ -31,14 +31,13 @@ Partial Public Class Form1
             Label8.Text = "€ 0,00"
             TextBox1.Focus()
             '----------------------------------------------------------------------------------------------
-            Dim tabella As String, SERVER As String, DB As String, UID As String, UTENTE As String, PSW As String
+            Dim tabella As String, SERVER As String, DB As String, UTENTE As String, PSW As String
             Dim selgrd As Object
             Dim FiltraMerc, ANNI As String
 
             tabella = "prodotti"
             SERVER = Configurazione.CONFIG("10")
             DB = Configurazione.CONFIG("11")
-            UID = Configurazione.CONFIG("12")
             UTENTE = Configurazione.CONFIG("13")
             PSW = Configurazione.CONFIG("14")
             ANNI = Configurazione.CONFIG("1")
@@ -238,26 +237,25 @@ Partial Public Class Form1
     Private Sub DataGridView1_RowEnter(sender As Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.RowEnter
         Dim rowIdx As Integer = e.RowIndex
         Label4.Text = rowIdx
-        Dim collectionRowIdx As Integer = rowIdx
 
-        Label3.Text = Me.DataGridView1.Rows(collectionRowIdx).Cells(0).Value
-        Label2.Text = Me.DataGridView1.Rows(collectionRowIdx).Cells(1).Value
-        Label9.Text = Me.DataGridView1.Rows(collectionRowIdx).Cells(2).Value   'CODICE
-        Dim PrezzoCons As Object = Me.DataGridView1.Rows(collectionRowIdx).Cells(7).Value
+        Label3.Text = Me.DataGridView1.Rows(rowIdx).Cells(0).Value
+        Label2.Text = Me.DataGridView1.Rows(rowIdx).Cells(1).Value
+        Label9.Text = Me.DataGridView1.Rows(rowIdx).Cells(2).Value   'CODICE
+        Dim PrezzoCons As Object = Me.DataGridView1.Rows(rowIdx).Cells(7).Value
         Label7.Text = PrezzoCons    'PREZZO CONSUMATORE
         TextBox6.Text = PrezzoCons    'PREZZO CONSUMATORE
-        Label1.Text = Me.DataGridView1.Rows(collectionRowIdx).Cells(4).Value     'GRUPPO MERCEOLOGICO
-        Label13.Text = Me.DataGridView1.Rows(collectionRowIdx).Cells(4).Value     'GRUPPO MERCEOLOGICO
-        Label20.Text = Me.DataGridView1.Rows(collectionRowIdx).Cells(6).Value     'P.O.L
-        TextBox17.Text = Me.DataGridView1.Rows(collectionRowIdx).Cells(6).Value     'P.O.L
-        TextBox16.Text = Me.DataGridView1.Rows(collectionRowIdx).Cells(6).Value     'P.O.L
-        Label48.Text = Me.DataGridView1.Rows(collectionRowIdx).Cells(5).Value     'TOTALE PEZZI
-        Label59.Text = "C.Ult.:" + Me.DataGridView1.Rows(collectionRowIdx).Cells(8).Value
-        Label58.Text = "C.Std.:" + Me.DataGridView1.Rows(collectionRowIdx).Cells(9).Value
+        Label1.Text = Me.DataGridView1.Rows(rowIdx).Cells(4).Value     'GRUPPO MERCEOLOGICO
+        Label13.Text = Me.DataGridView1.Rows(rowIdx).Cells(4).Value     'GRUPPO MERCEOLOGICO
+        Label20.Text = Me.DataGridView1.Rows(rowIdx).Cells(6).Value     'P.O.L
+        TextBox17.Text = Me.DataGridView1.Rows(rowIdx).Cells(6).Value     'P.O.L
+        TextBox16.Text = Me.DataGridView1.Rows(rowIdx).Cells(6).Value     'P.O.L
+        Label48.Text = Me.DataGridView1.Rows(rowIdx).Cells(5).Value     'TOTALE PEZZI
+        Label59.Text = "C.Ult.:" + Me.DataGridView1.Rows(rowIdx).Cells(8).Value
+        Label58.Text = "C.Std.:" + Me.DataGridView1.Rows(rowIdx).Cells(9).Value
         ' Button24 reads the discount category of the article from Label89.
-        Label89.Text = Me.DataGridView1.Rows(collectionRowIdx).Cells(12).Value     'CATEGORIA SCONTO
+        Label89.Text = Me.DataGridView1.Rows(rowIdx).Cells(12).Value     'CATEGORIA SCONTO
         Dim CO As Object
-        CO = Me.DataGridView1.Rows(collectionRowIdx).Cells(2).Value
+        CO = Me.DataGridView1.Rows(rowIdx).Cells(2).Value
         PictureBox1.BackgroundImage = Nothing
         Try
             ' The photo is named after cell 2, the same column the load routine uses for the file

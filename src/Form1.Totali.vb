@@ -195,8 +195,6 @@ Partial Public Class Form1
 
         NET = QTA * PREZZO
 
-        NET.ToString(0.0)
-
         ' Discounts are chained, each applied to the already reduced amount: 100 with "10+5" gives
         ' 90, then 85.5, not 85. Empty slots read as 0 and change nothing.
         NET = NET - (NET * Val(A(1))) / 100

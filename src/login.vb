@@ -380,7 +380,7 @@ Public Class login
     ''' last step.
     ''' </summary>
     Private Sub Button5_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button5.Click
-        Dim server, con, extra, user, passw As String
+        Dim server, con, user, passw As String
         Dim MyConnection As OdbcConnection
         Dim MyCommand As OdbcCommand
         Dim MyDataReader As OdbcDataReader
@@ -393,14 +393,14 @@ Public Class login
         Dim MyCommand1 As OdbcCommand
         Dim MyConnection1 As OdbcConnection
         Dim MyDataReader1 As OdbcDataReader
-        Dim server1, con1, extra1, user1, passw1 As String
+        Dim server1, con1, user1, passw1 As String
 
         Dim SQL2 As Object
         Dim aggiornamenton3 As System.Exception
         Dim MyCommand3 As OdbcCommand
         Dim MyConnection3 As OdbcConnection
         Dim MyDataReader3 As OdbcDataReader
-        Dim server3, con3, extra3, user3, passw3 As String
+        Dim server3, con3, user3, passw3 As String
 
 
         Dim SQL4 As Object
@@ -408,7 +408,7 @@ Public Class login
         Dim MyCommand4 As OdbcCommand
         Dim MyConnection4 As OdbcConnection
         Dim MyDataReader4 As OdbcDataReader
-        Dim server4, con4, extra4, user4, passw4 As String
+        Dim server4, con4, user4, passw4 As String
 
 
         Dim SQL5 As Object
@@ -417,20 +417,20 @@ Public Class login
         Dim MyCommand5 As OdbcCommand
         Dim MyConnection5 As OdbcConnection
         Dim MyDataReader5 As OdbcDataReader
-        Dim server5, con5, extra5, user5, passw5 As String
+        Dim server5, con5, user5, passw5 As String
 
 
         Dim aggiornamenton6 As System.Exception
         Dim MyCommand6 As OdbcCommand
         Dim MyConnection6 As OdbcConnection
         Dim MyDataReader6 As OdbcDataReader
-        Dim server6, con6, extra6, user6, passw6 As String
+        Dim server6, con6, user6, passw6 As String
 
         Dim aggiornamenton7 As System.Exception
         Dim MyCommand7 As OdbcCommand
         Dim MyConnection7 As OdbcConnection
         Dim MyDataReader7 As OdbcDataReader
-        Dim server7, con7, extra7, user7, passw7 As String
+        Dim server7, con7, user7, passw7 As String
 
 
         'CREAZIONE TABELLA PICO SX
@@ -440,7 +440,6 @@ Public Class login
             ' connection string.
             server = My.Forms.Configurazione.CONFIG("10")
             con = My.Forms.Configurazione.CONFIG("11")
-            extra = My.Forms.Configurazione.CONFIG("12")
             user = My.Forms.Configurazione.CONFIG("13")
             passw = My.Forms.Configurazione.CONFIG("14")
 
@@ -473,7 +472,6 @@ Public Class login
 
             server1 = My.Forms.Configurazione.CONFIG("10")
             con1 = My.Forms.Configurazione.CONFIG("11")
-            extra1 = My.Forms.Configurazione.CONFIG("12")
             user1 = My.Forms.Configurazione.CONFIG("13")
             passw1 = My.Forms.Configurazione.CONFIG("14")
             MyConnection1 = New OdbcConnection
@@ -498,7 +496,6 @@ Public Class login
 
             server3 = My.Forms.Configurazione.CONFIG("10")
             con3 = My.Forms.Configurazione.CONFIG("11")
-            extra3 = My.Forms.Configurazione.CONFIG("12")
             user3 = My.Forms.Configurazione.CONFIG("13")
             passw3 = My.Forms.Configurazione.CONFIG("14")
             MyConnection3 = New OdbcConnection
@@ -520,7 +517,6 @@ Public Class login
 
             server4 = My.Forms.Configurazione.CONFIG("10")
             con4 = My.Forms.Configurazione.CONFIG("11")
-            extra4 = My.Forms.Configurazione.CONFIG("12")
             user4 = My.Forms.Configurazione.CONFIG("13")
             passw4 = My.Forms.Configurazione.CONFIG("14")
             MyConnection4 = New OdbcConnection
@@ -545,7 +541,6 @@ Public Class login
 
             server5 = My.Forms.Configurazione.CONFIG("10")
             con5 = My.Forms.Configurazione.CONFIG("11")
-            extra5 = My.Forms.Configurazione.CONFIG("12")
             user5 = My.Forms.Configurazione.CONFIG("13")
             passw5 = My.Forms.Configurazione.CONFIG("14")
             MyConnection5 = New OdbcConnection
@@ -570,7 +565,6 @@ Public Class login
 
             server6 = My.Forms.Configurazione.CONFIG("10")
             con6 = My.Forms.Configurazione.CONFIG("11")
-            extra6 = My.Forms.Configurazione.CONFIG("12")
             user6 = My.Forms.Configurazione.CONFIG("13")
             passw6 = My.Forms.Configurazione.CONFIG("14")
             MyConnection6 = New OdbcConnection
@@ -592,7 +586,6 @@ Public Class login
 
             server7 = My.Forms.Configurazione.CONFIG("10")
             con7 = My.Forms.Configurazione.CONFIG("11")
-            extra7 = My.Forms.Configurazione.CONFIG("12")
             user7 = My.Forms.Configurazione.CONFIG("13")
             passw7 = My.Forms.Configurazione.CONFIG("14")
             MyConnection7 = New OdbcConnection

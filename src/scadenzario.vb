@@ -25,11 +25,9 @@ Public Class scadenzario
         DataGridView1.Rows.Clear()
         Dim server_mysql As String = Configurazione.CONFIG("10")
         Dim database_mysql As String = Configurazione.CONFIG("11")
-        Dim utente_mysql As String = Configurazione.CONFIG("12")
         Dim password_mysql As String
         Dim IDuser = Configurazione.CONFIG("13")
         password_mysql = Configurazione.CONFIG("14")
-        Dim DTB_PATH As String = Configurazione.CONFIG("20")
         Dim tot As Decimal = 0
 
         Dim connessione As OdbcConnection
