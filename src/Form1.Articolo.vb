@@ -39,7 +39,7 @@ Partial Public Class Form1
         Dim DATABASE = Configurazione.CONFIG("11")
         Dim USER = Configurazione.CONFIG("13")
         Dim PASSWORD = Configurazione.CONFIG("14")
-        Dim STOCK = Configurazione.CONFIG("25")
+        Dim accisa = Configurazione.CONFIG("25")
 
 
         Dim Conn2 As New OdbcConnection
@@ -157,7 +157,7 @@ Partial Public Class Form1
         End Try
 
         '--------------------------------------ANNUALE-----------------------------------------------
-        If STOCK = "NO" Then
+        If accisa = "NO" Then
             Try
 
                 Label18.Text = 0
@@ -219,7 +219,7 @@ Partial Public Class Form1
         End If
         ' This branch reads the same columns as the "NO" branch but also renames three captions.
         ' The "NO" branch never sets those captions back.
-        If STOCK = "SI" Then
+        If accisa = "SI" Then
             Try
 
                 Label18.Text = 0

@@ -300,12 +300,12 @@ Partial Public Class Form1
 
             Dim db_macchina_searc As String = Configurazione.CONFIG("11")
 
-            Dim password As String = Configurazione.CONFIG("13")
+            Dim utente As String = Configurazione.CONFIG("13")
             Dim DB_PASS As String = Configurazione.CONFIG("14")
             Dim sql_final4 As String
             Dim conn As OdbcConnection
             conn = New OdbcConnection
-            conn.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};Server=" & server_macchina_searc & ";Database=" & db_macchina_searc & ";User=" & password & ";Password=" & DB_PASS & ";Option=3;"
+            conn.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};Server=" & server_macchina_searc & ";Database=" & db_macchina_searc & ";User=" & utente & ";Password=" & DB_PASS & ";Option=3;"
             Dim nomeclinre As String = Label34.Text
             ' ODBC binds "?" placeholders by position, so the name "@cliente" is not used for
             ' matching.
@@ -317,39 +317,39 @@ Partial Public Class Form1
             Dim reader As OdbcDataReader
             reader = comm.ExecuteReader
             While reader.Read
-                Dim CODICE As String = reader.GetString(1)
-                Dim DESCRIZIONE As String = reader.GetString(2)
-                Dim QTA As String = reader.GetString(3)
-                Dim UNITAMIS As String = reader.GetString(4)
-                Dim DISP As String = reader.GetString(5)
-                Dim PREZZO As String = reader.GetString(6)
-                Dim SCONTO1 As String = ""
-                Dim SCONTO2 As String = ""
+                Dim cliente As String = reader.GetString(1)
+                Dim prodotto As String = reader.GetString(2)
+                Dim descrizione As String = reader.GetString(3)
+                Dim confezione As String = reader.GetString(4)
+                Dim quantita As String = reader.GetString(5)
+                Dim prezzo As String = reader.GetString(6)
+                Dim sconto As String = ""
+                Dim iva As String = ""
                 ' GetString throws on NULL, so for each optional pair, whatever was read before
                 ' the failure is kept and the rest stays empty.
                 Try
-                    SCONTO1 = reader.GetString(7)
-                    SCONTO2 = reader.GetString(8)
+                    sconto = reader.GetString(7)
+                    iva = reader.GetString(8)
                 Catch
                 End Try
-                Dim PESO_LIB As String = ""
-                Dim PESO As String = ""
+                Dim imposta As String = ""
+                Dim contrassegno As String = ""
                 Try
-                    PESO_LIB = reader.GetString(11)
-                    PESO = reader.GetString(12)
+                    imposta = reader.GetString(11)
+                    contrassegno = reader.GetString(12)
                 Catch
                 End Try
-                Dim EAN As String = ""
-                Dim codiceforn As String = ""
+                Dim omaggi As String = ""
+                Dim conf_omaggi As String = ""
                 Try
-                    EAN = reader.GetString(13)
-                    codiceforn = reader.GetString(14)
+                    omaggi = reader.GetString(13)
+                    conf_omaggi = reader.GetString(14)
                 Catch
                 End Try
 
                 ' The order of these values must match the grid's column order. The "" fills the
-                ' column between SCONTO2 and PESO_LIB.
-                Me.DataGridView2.Rows.Add(CODICE, DESCRIZIONE, QTA, UNITAMIS, DISP, PREZZO, SCONTO1, SCONTO2, "", PESO_LIB, PESO, EAN, codiceforn)
+                ' column between iva and imposta.
+                Me.DataGridView2.Rows.Add(cliente, prodotto, descrizione, confezione, quantita, prezzo, sconto, iva, "", imposta, contrassegno, omaggi, conf_omaggi)
 
             End While
             conn.Close()

@@ -44,8 +44,8 @@ Partial Public Class Form1
         Dim SER2DATABASE As String = Configurazione.CONFIG("11")
         Dim SER2MAGAZUT As String = Configurazione.CONFIG("13") 'UTENTE
         Dim SER2MAGAZPAS As String = Configurazione.CONFIG("14") 'PASSWORD
-        Dim SER1ALIAS As String = Configurazione.CONFIG("1")
-        Dim RICERCATESTO As String = Configurazione.CONFIG("21")
+        Dim anno_gestione As String = Configurazione.CONFIG("1")
+        Dim disponibili As String = Configurazione.CONFIG("21")
 
         Dim ULTIMO_ART As Object
         ULTIMO_ART = Label4.Text
@@ -57,12 +57,12 @@ Partial Public Class Form1
         D7 = D6.Year
         ' A year-based offset from config "1". For example, with "2015" in 2024, NUMESER = 2024 -
         ' 2015 + 1 = 10.
-        NUMESER = D7 - SER1ALIAS + 1
+        NUMESER = D7 - anno_gestione + 1
         Dim PREZZO As String
         PREZZO = Label88.Text
         ' With "SI", only rows of exactly this year with positive stock (NMP_INV+NMP_CAR-NMP_SCAR)
         ' are listed. With "NO", rows with a NULL year are also listed, and stock is not checked.
-        If RICERCATESTO = "SI" Then
+        If disponibili = "SI" Then
             ' Label31 "0" means no group or text filter.
             If Label31.Text = "0" Then
                 ' MID(CKY_MERC,3,2) sorts by the third and fourth code characters, the same pair
@@ -86,7 +86,7 @@ Partial Public Class Form1
             End If
         End If
 
-        If RICERCATESTO = "NO" Then
+        If disponibili = "NO" Then
             If Label31.Text = "0" Then
                 sql = "SELECT *  FROM " & TABELLA & " WHERE PRG_LISTINI=?   AND (NGB_ANNO = ? OR NGB_ANNO IS NULL) order BY MID(CKY_MERC,3,2),CDS_ART"
                 PARAMETRI = New Object() {PREZZO, NUMESER}

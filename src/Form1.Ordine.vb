@@ -29,7 +29,7 @@ Partial Public Class Form1
         Dim codalt As String
         ' "SI" writes the longer column list with imposta and contrassegno, and "NO" writes the
         ' shorter one.
-        Dim conf As String = Configurazione.CONFIG("25")
+        Dim accisa As String = Configurazione.CONFIG("25")
 
         Try
 
@@ -139,7 +139,7 @@ Partial Public Class Form1
 
                     ' The number of values in valori must equal the number of ? markers: 12 here
                     ' and 14 for "SI".
-                    If conf = "NO" Then
+                    If accisa = "NO" Then
 
 
                         sql = "insert INTO " & tabella & " (cliente,prodotto,descrizione,confezione,quantita,prezzo,sconto,iva,magazzino,codalt,omaggi,conf_omaggi) VALUES (?,?,?,?,?,?,?,?,?,?,?,?)"
@@ -147,7 +147,7 @@ Partial Public Class Form1
                     End If
 
 
-                    If conf = "SI" Then
+                    If accisa = "SI" Then
 
 
                         sql = "insert INTO " & tabella & " (cliente,prodotto,descrizione,confezione,quantita,prezzo,sconto,iva,magazzino,codalt,imposta,contrassegno,omaggi,conf_omaggi) VALUES (?,?,?,?,?,?,?,?,?,?,?,?,?,?)"
@@ -173,7 +173,7 @@ Partial Public Class Form1
     ''' per grid row, then clears the grid, deletes the saved cart and closes the form.
     ''' </summary>
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
-        Dim conf As String = Configurazione.CONFIG("25")
+        Dim accisa As String = Configurazione.CONFIG("25")
 
         Dim result As Microsoft.VisualBasic.MsgBoxResult = MsgBox("Hai scelto di Confermare il carrello e quindi di inviare un nuovo ordine. Vuoi Procedere con l' acquisto?", MsgBoxStyle.YesNo)
 
@@ -331,7 +331,7 @@ Partial Public Class Form1
             ' With "SI", two extra body rows follow the articles: IMP and CONTR, each with
             ' quantity 1. Their prices come from Label79 and Label82 with the comma changed to a
             ' dot.
-            If conf = "SI" Then
+            If accisa = "SI" Then
                 imposta = Label79.Text
                 imposta = Replace(imposta, ",", ".")
                 contrassegno = Label82.Text

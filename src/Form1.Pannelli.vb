@@ -29,7 +29,7 @@ Partial Public Class Form1
         Dim CODICESTRUTTURA, CODICESTRUTTURA_PADRE As String
         Try
             DataGridView3.Rows.Clear()
-            Dim tabella_fornitori As String = "IMP_ANAMER"
+            Dim tabella_gruppi As String = "IMP_ANAMER"
             Dim server1 As String = Configurazione.CONFIG("10")
             Dim db1 As String = Configurazione.CONFIG("11")
             Dim user1 As String = Configurazione.CONFIG("13")
@@ -41,7 +41,7 @@ Partial Public Class Form1
             ";Password=" & psw1 & ";Option=3;"
             ' One row per distinct value of characters 3-4 of CKY_MERC, and only rows with a
             ' non-empty parent, so each sub-category code shows up once.
-            query = "SELECT * FROM " & tabella_fornitori & " where CKY_MERC_PADRE <>'' group by MID(CKY_MERC,3,2)"
+            query = "SELECT * FROM " & tabella_gruppi & " where CKY_MERC_PADRE <>'' group by MID(CKY_MERC,3,2)"
             connessione.Open()
             comando = New OdbcCommand(query, connessione)
             reader = comando.ExecuteReader
@@ -131,7 +131,7 @@ Partial Public Class Form1
         Dim CODICESTRUTTURA, CODICESTRUTTURA_PADRE As String
         Try
             DataGridView4.Rows.Clear()
-            Dim tabella_fornitori As String = "IMP_ANAMER"
+            Dim tabella_gruppi As String = "IMP_ANAMER"
             Dim server1 As String = Configurazione.CONFIG("10")
             Dim db1 As String = Configurazione.CONFIG("11")
             Dim user1 As String = Configurazione.CONFIG("13")
@@ -141,7 +141,7 @@ Partial Public Class Form1
             connessione.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};Server=" & server1 & _
             ";Database=" & db1 & ";User=" & user1 & _
             ";Password=" & psw1 & ";Option=3;"
-            query = "SELECT * FROM " & tabella_fornitori & " where CKY_MERC_PADRE ='' "
+            query = "SELECT * FROM " & tabella_gruppi & " where CKY_MERC_PADRE ='' "
 
             connessione.Open()
             comando = New OdbcCommand(query, connessione)
@@ -202,7 +202,7 @@ Partial Public Class Form1
 
     Private Sub Button36_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button36.Click
         Dim tabella As String
-        Dim note_riga As String
+        Dim codice_cliente As String
         Dim connessione As OdbcConnection
         Dim query As String
         Dim comando As OdbcCommand
@@ -219,23 +219,23 @@ Partial Public Class Form1
         connessione.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};Server=" & server1 & _
                     ";Database=" & db1 & ";User=" & user1 & _
                     ";Password=" & psw1 & ";Option=3;"
-        note_riga = Label34.Text
+        codice_cliente = Label34.Text
 
 
         ' A Label34 value that starts with "CON" names a row in contatti. Any other value is used
         ' directly as the cky_cnt key of imp_pico.
-        If Mid(note_riga, 1, 3) = "CON" Then
+        If Mid(codice_cliente, 1, 3) = "CON" Then
             Dim cliente_guardo As String
             cliente_guardo = Label3.Text
             ' Replace removes every "CON" in the text, not only the prefix. For example, "CON12"
             ' gives "12".
-            note_riga = Replace(note_riga, "CON", "", 1, -1, CompareMethod.Binary)
+            codice_cliente = Replace(codice_cliente, "CON", "", 1, -1, CompareMethod.Binary)
             query = "SELECT listino FROM contatti where id=?"
             connessione.Open()
             comando = New OdbcCommand(query, connessione)
             ' ODBC binds parameters by position to the "?" markers, not by name, so the order of
             ' AddWithValue calls must match the query.
-            comando.Parameters.AddWithValue("@id", note_riga)
+            comando.Parameters.AddWithValue("@id", codice_cliente)
             reader = comando.ExecuteReader
             ' When no row matches, Read returns False and GetString throws. The Catch then leaves
             ' Label87 and Label88 showing their previous values.
@@ -260,7 +260,7 @@ Partial Public Class Form1
         connessione.Open()
         comando = New OdbcCommand(query, connessione)
         ' The whole of Label34 is the key here, with no prefix removed.
-        comando.Parameters.AddWithValue("@cky_cnt", note_riga)
+        comando.Parameters.AddWithValue("@cky_cnt", codice_cliente)
         reader = comando.ExecuteReader
         ' A missing row or a NULL column is swallowed, so the labels keep their old values.
         Try
