@@ -1,5 +1,4 @@
 Imports System.Data.Odbc
-Imports System.Io
 ''' <summary>
 ''' Settings form for the Config table. Reading (Load and CONFIG) uses the built-in server and
 ''' database with the user and password of the settings file (SELL.exe.config). Saving and the

@@ -1,8 +1,4 @@
-Imports System.Text
 Imports System.Data.Odbc
-Imports Ionic.Zip
-Imports System.Drawing.Printing
-Imports System.Math
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

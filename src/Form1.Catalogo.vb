@@ -1,6 +1,4 @@
 Imports System.Data.Odbc
-Imports Microsoft.Win32
-Imports Ionic.Zip
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form

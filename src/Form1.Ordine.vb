@@ -1,4 +1,3 @@
-Imports System.IO
 Imports System.Data.Odbc
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form

@@ -1,4 +1,3 @@
-Imports System.Drawing.Printing
 Imports System.Data.Odbc
 
 Partial Public Class Form1

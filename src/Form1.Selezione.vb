@@ -1,5 +1,4 @@
 Imports System.Data.Odbc
-Imports System.Text
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

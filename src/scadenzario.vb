@@ -1,6 +1,3 @@
-Imports Ionic.Zip
-Imports System.Data.Sql
-Imports System.Data.SqlClient
 Imports System.Data.Odbc
 Public Class scadenzario
 
@@ -33,7 +30,7 @@ Public Class scadenzario
         Dim connessione As OdbcConnection
         connessione = New OdbcConnection
         connessione.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};Server=" & server_mysql & ";Database=" & database_mysql & ";User=" & IDuser & ";Password=" & password_mysql & ";Option=3;"
-        Dim codice
+        Dim partita
         Dim tipopag
 
         If Label1.Text = "A" Then
@@ -56,10 +53,10 @@ Public Class scadenzario
         ' must hold the customer code.
         comando.Parameters.AddWithValue("@CKY_CNT", Label24.Text)
         Dim reader As OdbcDataReader = comando.ExecuteReader
-        Dim partita
+        Dim cliente
         Dim dtmovc
         Dim datescad
-        Dim stato
+        Dim datapag
         Dim statopag
         Dim desctp
 
@@ -68,7 +65,7 @@ Public Class scadenzario
             If Label1.Text = "A" Then
                 ' Reader indexes follow the SELECT list order, which differs between the two
                 ' queries; reordering either SELECT means updating these indexes.
-                partita = reader.GetString(0)
+                cliente = reader.GetString(0)
                 datescad = reader.GetString(1)
                 Dim TOTSCl
                 TOTSCl = reader.GetString(7)
@@ -76,8 +73,8 @@ Public Class scadenzario
                 ' The text is converted with the current culture, so the dot from the database
                 ' becomes a comma first: "123.45" becomes "123,45", which reads as 123.45 under a
                 ' comma-decimal culture.
-                totsc = CType(Replace(TOTSCl, ".", ","), Decimal)
-                codice = reader.GetString(2)
+                totsc = Replace(TOTSCl, ".", ",")
+                partita = reader.GetString(2)
 
                 ' The date is turned into text and split on "/" into day, month and year:
                 ' "05/03/2024" gives "05-03-2024". The result is day-month-year only when the
@@ -111,9 +108,9 @@ Public Class scadenzario
                 ' The payment date is read as a date, as DTT_MOVC above, and written as text starting
                 ' "yyyy-MM-dd" for the Mid below; a NULL leaves it blank.
                 Try
-                    stato = reader.GetDateTime(6).ToString("yyyy-MM-dd")
+                    datapag = reader.GetDateTime(6).ToString("yyyy-MM-dd")
                 Catch
-                    stato = ""
+                    datapag = ""
                 End Try
                 Try
                     tipopag = reader.GetString(4)
@@ -142,7 +139,7 @@ Public Class scadenzario
                 If tipopag = "T" Then
                     desctp = "Tratta"
                 End If
-                stato = Mid(stato, 9, 2) & "-" & Mid(stato, 6, 2) & "-" & Mid(stato, 1, 4)
+                datapag = Mid(datapag, 9, 2) & "-" & Mid(datapag, 6, 2) & "-" & Mid(datapag, 1, 4)
 
                 dtmovc = ggmovc & "-" & mmmovc & "-" & aammovc
                 ' Expects text starting "yyyy-mm-dd": "2024-03-05" becomes "05-03-2024".
@@ -159,20 +156,20 @@ Public Class scadenzario
 
                 Else
                     If Label1.Text = "A" Then
-                        DataGridView1.Rows.Add(codice, dtmovc, desctp, statopag, datescad, stato, totsc.ToString("0.00"))
+                        DataGridView1.Rows.Add(partita, dtmovc, desctp, statopag, datescad, datapag, totsc.ToString("0.00"))
                     End If
                 End If
             End If
 
             If Label1.Text = "C" Then
                 '  CKY_CNT,DTT_SCAD,CDS_PAR,NMP_SCAD,DTT_MOVC,IST_SCAD,IST_STATO_PAG,DTT_PAG
-                partita = reader.GetString(0)
+                cliente = reader.GetString(0)
                 datescad = reader.GetString(1)
                 Dim TOTSCl
                 TOTSCl = reader.GetString(3)
                 Dim totsc As Decimal
-                totsc = CType(Replace(TOTSCl, ".", ","), Decimal)
-                codice = reader.GetString(2)
+                totsc = Replace(TOTSCl, ".", ",")
+                partita = reader.GetString(2)
 
                 dtmovc = reader.GetValue(4)
                 dtmovc = Replace(dtmovc, "#", "")
@@ -203,9 +200,9 @@ Public Class scadenzario
                 ' GetString throws on NULL columns, so each optional field falls back to a blank
                 ' value.
                 Try
-                    stato = reader.GetString(7)
+                    datapag = reader.GetString(7)
                 Catch
-                    stato = ""
+                    datapag = ""
                 End Try
                 Try
                     tipopag = reader.GetString(5)
@@ -234,7 +231,7 @@ Public Class scadenzario
                 If tipopag = "T" Then
                     desctp = "Tratta"
                 End If
-                stato = Mid(stato, 9, 2) & "-" & Mid(stato, 6, 2) & "-" & Mid(stato, 1, 4)
+                datapag = Mid(datapag, 9, 2) & "-" & Mid(datapag, 6, 2) & "-" & Mid(datapag, 1, 4)
 
                 dtmovc = ggmovc & "-" & mmmovc & "-" & aammovc
                 datescad = Mid(datescad, 9, 2) & "-" & Mid(datescad, 6, 2) & "-" & Mid(datescad, 1, 4)
@@ -245,7 +242,7 @@ Public Class scadenzario
                 If Label1.Text = "C" Then
 
 
-                    DataGridView1.Rows.Add(codice, dtmovc, desctp, statopag, datescad, stato, totsc.ToString("0.00"))
+                    DataGridView1.Rows.Add(partita, dtmovc, desctp, statopag, datescad, datapag, totsc.ToString("0.00"))
 
 
                 End If
