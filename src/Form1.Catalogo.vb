@@ -29,8 +29,8 @@ Partial Public Class Form1
         Dim TD7 As Object
         Dim tdpds As Object
         Dim TDpbase As Object
-        Dim giac As Object
-        Dim cms As Object  'costo medio
+        Dim CAT_SCO As Object
+        Dim ESENZIONE As Object
         Dim TD11 As Object
         Dim TD12 As Object
         Dim TD13 As Object
@@ -56,8 +56,8 @@ Partial Public Class Form1
         ' A year-based offset from config "1". For example, with "2015" in 2024, NUMESER = 2024 -
         ' 2015 + 1 = 10.
         NUMESER = D7 - anno_gestione + 1
-        Dim PREZZO As String
-        PREZZO = Label88.Text
+        Dim LISTINO As String
+        LISTINO = Label88.Text
         ' With "SI", only rows of exactly this year with positive stock (NMP_INV+NMP_CAR-NMP_SCAR)
         ' are listed. With "NO", rows with a NULL year are also listed, and stock is not checked.
         If disponibili = "SI" Then
@@ -66,20 +66,20 @@ Partial Public Class Form1
                 ' MID(CKY_MERC,3,2) sorts by the third and fourth code characters, the same pair
                 ' checked against DataGridView3 below.
                 sql = "SELECT *  FROM " & TABELLA & " WHERE PRG_LISTINI=? AND NGB_ANNO = ? AND NMP_INV+NMP_CAR-NMP_SCAR>0 order BY MID(CKY_MERC,3,2),CDS_ART"
-                PARAMETRI = New Object() {PREZZO, NUMESER}
+                PARAMETRI = New Object() {LISTINO, NUMESER}
             End If
             If Label29.Text = "GrpMerc:" Then
                 If Label31.Text <> "0" Then
                     sql = "SELECT *  FROM " & TABELLA & " WHERE PRG_LISTINI=? AND NGB_ANNO = ? AND CKY_MERC LIKE ? AND NMP_INV+NMP_CAR-NMP_SCAR>0  ORDER BY CKY_MERC,CDS_ART "
                     ' A prefix match on the group code. A % or _ in Label31 acts as a wildcard.
-                    PARAMETRI = New Object() {PREZZO, NUMESER, Label31.Text & "%"}
+                    PARAMETRI = New Object() {LISTINO, NUMESER, Label31.Text & "%"}
                 End If
             End If
             If Label29.Text = "Testo:" Then
                 If Label31.Text <> "0" Then
                     Dim CERCA As String = "%" & Label31.Text & "%"
                     sql = "SELECT *  FROM " & TABELLA & " WHERE NGB_ANNO = ? AND PRG_LISTINI=? AND (CDS_ART LIKE ? OR CDS_AGGIUN_ART LIKE ? OR CKY_ART LIKE ? OR CSG_ART_ALT LIKE ?) AND NMP_INV+NMP_CAR-NMP_SCAR>0  ORDER BY CKY_MERC,CDS_ART "
-                    PARAMETRI = New Object() {NUMESER, PREZZO, CERCA, CERCA, CERCA, CERCA}
+                    PARAMETRI = New Object() {NUMESER, LISTINO, CERCA, CERCA, CERCA, CERCA}
                 End If
             End If
         End If
@@ -87,19 +87,19 @@ Partial Public Class Form1
         If disponibili = "NO" Then
             If Label31.Text = "0" Then
                 sql = "SELECT *  FROM " & TABELLA & " WHERE PRG_LISTINI=?   AND (NGB_ANNO = ? OR NGB_ANNO IS NULL) order BY MID(CKY_MERC,3,2),CDS_ART"
-                PARAMETRI = New Object() {PREZZO, NUMESER}
+                PARAMETRI = New Object() {LISTINO, NUMESER}
             End If
             If Label29.Text = "GrpMerc:" Then
                 If Label31.Text <> "0" Then
                     sql = "SELECT *  FROM " & TABELLA & " WHERE PRG_LISTINI=?  AND (NGB_ANNO = ? OR NGB_ANNO IS NULL)  AND CKY_MERC LIKE ? ORDER BY CKY_MERC,CDS_ART "
-                    PARAMETRI = New Object() {PREZZO, NUMESER, Label31.Text & "%"}
+                    PARAMETRI = New Object() {LISTINO, NUMESER, Label31.Text & "%"}
                 End If
             End If
             If Label29.Text = "Testo:" Then
                 If Label31.Text <> "0" Then
                     Dim CERCA As String = "%" & Label31.Text & "%"
                     sql = "SELECT *  FROM " & TABELLA & " WHERE (NGB_ANNO = ? OR NGB_ANNO IS NULL)  AND PRG_LISTINI=?  AND (CDS_ART LIKE ? OR CDS_AGGIUN_ART LIKE ? OR CKY_ART LIKE ? OR CSG_ART_ALT LIKE ?) ORDER BY CKY_MERC,CDS_ART "
-                    PARAMETRI = New Object() {NUMESER, PREZZO, CERCA, CERCA, CERCA, CERCA}
+                    PARAMETRI = New Object() {NUMESER, LISTINO, CERCA, CERCA, CERCA, CERCA}
                 End If
             End If
 
@@ -136,25 +136,25 @@ Partial Public Class Form1
             TD11 = reader.GetString(11)
             TD12 = reader.GetString(12)
             TD13 = reader.GetString(13)
-            giac = reader.GetString(21)
-            cms = reader.GetString(22)
+            CAT_SCO = reader.GetString(21)
+            ESENZIONE = reader.GetString(22)
             Dim NOTE As Object
-            Dim QINV As Object
-            Dim QVEDCASS As Object
+            Dim PRENDI As Object
+            Dim PAGHI As Object
             NOTE = ""
-            QINV = ""
-            QVEDCASS = ""
+            PRENDI = ""
+            PAGHI = ""
             ' Columns 23 to 25 may be NULL or absent; they fall back to "".
             Try
                 NOTE = reader.GetString(23)
             Catch
             End Try
             Try
-                QINV = reader.GetString(24)
+                PRENDI = reader.GetString(24)
             Catch
             End Try
             Try
-                QVEDCASS = reader.GetString(25)
+                PAGHI = reader.GetString(25)
             Catch
             End Try
 
@@ -215,7 +215,7 @@ Partial Public Class Form1
                 If APPROMER = False Then GoTo salta5
             End If
             ' Column 7 holds TD11, which is read back from the first row after loading.
-            DataGridView1.Rows.Add(KY_ART, TD1 & TD2, TD3, TD41, KF & " - " & tdpds, TDpbase, TD5, TD11, TD12, TD13, "", "", giac, cms, NOTE, QINV, QVEDCASS)
+            DataGridView1.Rows.Add(KY_ART, TD1 & TD2, TD3, TD41, KF & " - " & tdpds, TDpbase, TD5, TD11, TD12, TD13, "", "", CAT_SCO, ESENZIONE, NOTE, PRENDI, PAGHI)
 
 salta5:
         Loop
@@ -237,12 +237,12 @@ salta5:
         Label20.Text = TD5
         TextBox17.Text = TD5
         TextBox16.Text = TD5
-        Label48.Text = cms & TDpbase
+        Label48.Text = ESENZIONE & TDpbase
         Label59.Text = "C.Ult.:" + TD12
         Label58.Text = "C.Std:" + TD13
 
 
-        Label89.Text = giac
+        Label89.Text = CAT_SCO
 
 
 

@@ -339,18 +339,18 @@ Fine:
             Label2.Text = DataGridView1.Rows(RIGA).Cells(1).Value
             Label9.Text = DataGridView1.Rows(RIGA).Cells(2).Value
 
-            Dim UM, LOTTO, DESCR, SCATTOLA, FLAG, PREZZO_OMAGGIO As Object
+            Dim PREZZO, LOTTO, DESCR, CAT_SCO, ESENZIONE, PREZZO_OMAGGIO As Object
 
-            UM = DataGridView1.Rows(RIGA).Cells(7).Value
-            Label7.Text = UM
-            TextBox6.Text = UM
+            PREZZO = DataGridView1.Rows(RIGA).Cells(7).Value
+            Label7.Text = PREZZO
+            TextBox6.Text = PREZZO
             Label1.Text = DataGridView1.Rows(RIGA).Cells(4).Value
             Label13.Text = DataGridView1.Rows(RIGA).Cells(4).Value
-            SCATTOLA = DataGridView1.Rows(RIGA).Cells(12).Value
-            FLAG = DataGridView1.Rows(RIGA).Cells(13).Value
-            Label89.Text = SCATTOLA
+            CAT_SCO = DataGridView1.Rows(RIGA).Cells(12).Value
+            ESENZIONE = DataGridView1.Rows(RIGA).Cells(13).Value
+            Label89.Text = CAT_SCO
 
-            Label48.Text = FLAG & DataGridView1.Rows(RIGA).Cells(5).Value
+            Label48.Text = ESENZIONE & DataGridView1.Rows(RIGA).Cells(5).Value
             Label59.Text = "C.Ult.:" + DataGridView1.Rows(RIGA).Cells(8).Value
             Label58.Text = "C.Std.:" + DataGridView1.Rows(RIGA).Cells(9).Value
             LOTTO = DataGridView1.Rows(RIGA).Cells(2).Value
@@ -434,19 +434,19 @@ Prosegui:
             Label2.Text = DataGridView1.Rows(RIGA).Cells(1).Value
             Label9.Text = DataGridView1.Rows(RIGA).Cells(2).Value
 
-            Dim UM, LOTTO, DESCR, SCATTOLA, FLAG, PREZZO_OMAGGIO As Object
+            Dim PREZZO, LOTTO, DESCR, CAT_SCO, ESENZIONE, PREZZO_OMAGGIO As Object
 
-            UM = DataGridView1.Rows(RIGA).Cells(7).Value
-            Label7.Text = UM
-            TextBox6.Text = UM
+            PREZZO = DataGridView1.Rows(RIGA).Cells(7).Value
+            Label7.Text = PREZZO
+            TextBox6.Text = PREZZO
 
-            SCATTOLA = DataGridView1.Rows(RIGA).Cells(12).Value
-            FLAG = DataGridView1.Rows(RIGA).Cells(13).Value
-            Label89.Text = SCATTOLA
+            CAT_SCO = DataGridView1.Rows(RIGA).Cells(12).Value
+            ESENZIONE = DataGridView1.Rows(RIGA).Cells(13).Value
+            Label89.Text = CAT_SCO
 
             Label1.Text = DataGridView1.Rows(RIGA).Cells(4).Value
             Label13.Text = DataGridView1.Rows(RIGA).Cells(4).Value
-            Label48.Text = FLAG & DataGridView1.Rows(RIGA).Cells(5).Value
+            Label48.Text = ESENZIONE & DataGridView1.Rows(RIGA).Cells(5).Value
             Label59.Text = "C.Ult.:" + DataGridView1.Rows(RIGA).Cells(8).Value
             Label58.Text = "C.Std.:" + DataGridView1.Rows(RIGA).Cells(9).Value
             LOTTO = DataGridView1.Rows(RIGA).Cells(2).Value

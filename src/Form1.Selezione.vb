@@ -17,8 +17,8 @@ Partial Public Class Form1
 
             DataGridView1.Rows.Clear()
 
-            Dim COD, DES, COD1, DES1, UMS, GR, ALI, PRZ, CODP, PRZC, ICN, ALIN, TOT, UltimoCosto As Object
-            Dim ANNO, A, B As Object
+            Dim COD, DES, COD1, DES1, UMS, GR, ALI, PRZ, CODP, PRZC, ICN, ALIN, IVA, CONF As Object
+            Dim COD_ALT, A, B As Object
             Dim NUMRIG As String
             Dim PRI, ScortaMin, prima, Giacenza, print As Object
 
@@ -107,13 +107,13 @@ Partial Public Class Form1
                     COD = reader.GetString(0)
                     DES = reader.GetString(1)
                     DES1 = reader.GetString(2)
-                    ANNO = reader.GetString(3)
+                    COD_ALT = reader.GetString(3)
                     UMS = reader.GetString(4)
-                    UltimoCosto = reader.GetString(5)
+                    CONF = reader.GetString(5)
                     COD1 = reader.GetString(6)
                     ICN = reader.GetString(7)
                     GR = reader.GetString(8)
-                    TOT = reader.GetString(9)
+                    IVA = reader.GetString(9)
                     PRZC = reader.GetString(11)
                     ALIN = reader.GetString(12)
                     ALI = reader.GetString(13)
@@ -164,9 +164,9 @@ Partial Public Class Form1
                     Else
 
 
-                        ' RowEnter reads these columns by index: 0 code, 1 description, 2 ANNO, 4
-                        ' group, 5 total pieces, 6 last cost, 7 consumer price.
-                        DataGridView1.Rows.Add(COD, DES & DES1, ANNO, UMS, COD1 & " - " & GR, TOT, UltimoCosto, PRZC, ALIN, ALI)
+                        ' RowEnter reads these columns by index: 0 code, 1 description, 2 alternative
+                        ' code, 4 group, 5 VAT rate, 6 pack, 7 list price.
+                        DataGridView1.Rows.Add(COD, DES & DES1, COD_ALT, UMS, COD1 & " - " & GR, IVA, CONF, PRZC, ALIN, ALI)
 
                     End If
                 End While
@@ -175,15 +175,15 @@ Partial Public Class Form1
                 ' DataGridView1_RowEnter, which puts the selected row's values in their place.
                 Label3.Text = COD
                 Label2.Text = DES + DES1
-                Label9.Text = ANNO
+                Label9.Text = COD_ALT
                 Label7.Text = PRZC
                 TextBox6.Text = PRZC
                 Label1.Text = GR
                 Label13.Text = COD1 & " - " & GR
-                Label20.Text = UltimoCosto
-                TextBox17.Text = UltimoCosto
-                TextBox16.Text = UltimoCosto
-                Label48.Text = TOT
+                Label20.Text = CONF
+                TextBox17.Text = CONF
+                TextBox16.Text = CONF
+                Label48.Text = IVA
                 Label59.Text = "C.Ult.:" + ALIN
                 Label58.Text = "C.Std:" + ALI
                 '----------------------------------------------------------------------------------------------
@@ -191,7 +191,7 @@ Partial Public Class Form1
                 Try
                     ' The path is relative to the working directory. A missing or unreadable file
                     ' leaves the picture empty.
-                    PictureBox1.BackgroundImage = Image.FromFile("foto/" & ANNO & ".jpg")
+                    PictureBox1.BackgroundImage = Image.FromFile("foto/" & COD_ALT & ".jpg")
                 Catch
                 End Try
                 Label4.Text = selgrd + 1
@@ -200,13 +200,13 @@ Partial Public Class Form1
                 Label4.Text = NUMRIG
                 ' A value below zero selects nothing. Selecting a row raises RowEnter, which
                 ' rewrites the detail fields.
-                If CDbl(NUMRIG) > 0 Then
+                If NUMRIG > 0 Then
 
                     DataGridView1.CurrentCell = Me.DataGridView1.Rows(NUMRIG).Cells(0)
 
                 End If
 
-                If CDbl(NUMRIG) = 0 Then
+                If NUMRIG = 0 Then
 
                     DataGridView1.CurrentCell = Me.DataGridView1.Rows(NUMRIG).Cells(0)
                     ' The first row may be the current one already, and then the line above raises
