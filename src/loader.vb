@@ -19,13 +19,13 @@ Public Class loader
     ''' </summary>
     Private Sub loader_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        Dim prdotto As New clienti
+        Dim finestra As New clienti
         ' Later changes to AGENTE.Text do not reach order screens that are already open.
-        prdotto.Label7.Text = AGENTE.Text
+        finestra.Label7.Text = AGENTE.Text
         ' MdiParent is set before Show so the screen opens inside this window, which the designer
         ' marks as an MDI container.
-        prdotto.MdiParent = Me
-        prdotto.Show()
+        finestra.MdiParent = Me
+        finestra.Show()
 
     End Sub
 
@@ -37,10 +37,10 @@ Public Class loader
     ''' Each click opens a new order screen, and earlier ones stay open alongside it.
     ''' </summary>
     Private Sub VenditaAlBancoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VenditaAlBancoToolStripMenuItem.Click
-        Dim prdotto As New clienti
-        prdotto.Label7.Text = AGENTE.Text
-        prdotto.MdiParent = Me
-        prdotto.Show()
+        Dim finestra As New clienti
+        finestra.Label7.Text = AGENTE.Text
+        finestra.MdiParent = Me
+        finestra.Show()
 
     End Sub
 
@@ -54,12 +54,12 @@ Public Class loader
     End Sub
 
     Private Sub MyCashKbToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim prdotto As New Form4
-        prdotto.MdiParent = Me
-        prdotto.Button12.Visible = True
-        prdotto.Label23.Text = "Tutti:"
-        prdotto.Label7.Text = AGENTE.Text
-        prdotto.Show()
+        Dim finestra As New Form4
+        finestra.MdiParent = Me
+        finestra.Button12.Visible = True
+        finestra.Label23.Text = "Tutti:"
+        finestra.Label7.Text = AGENTE.Text
+        finestra.Show()
     End Sub
 
 
@@ -119,12 +119,12 @@ Public Class loader
     ''' name.
     ''' </summary>
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
-        Dim prdotto As New Form4
-        prdotto.MdiParent = Me
-        prdotto.Button12.Visible = True
-        prdotto.Label23.Text = "Tutti:"
-        prdotto.Label7.Text = AGENTE.Text
-        prdotto.Show()
+        Dim finestra As New Form4
+        finestra.MdiParent = Me
+        finestra.Button12.Visible = True
+        finestra.Label23.Text = "Tutti:"
+        finestra.Label7.Text = AGENTE.Text
+        finestra.Show()
 
     End Sub
 
