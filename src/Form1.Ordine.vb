@@ -52,13 +52,8 @@ Partial Public Class Form1
             Dim omaggi As String
             Dim rec As Integer
             Dim totale As String
-            Dim dataodierna As String
-            Dim rifdoc As String
-            Dim cliente_prov As String
             Dim conf_omaggi As String
             Dim valori() As String
-            Dim scrittura2 As IO.StreamReader = Nothing
-            Dim text As String = Nothing
             Dim tabella As String = "carrello"
             Dim hostname As String = Configurazione.CONFIG("10")
             Dim DB As String = Configurazione.CONFIG("11")
@@ -67,9 +62,6 @@ Partial Public Class Form1
             Dim contatore As Integer
             totale = Me.DataGridView2.Rows(0).Cells(0).Value + System.DateTime.Now
             cliente = Me.DataGridView2.Rows(0).Cells(0).Value
-            dataodierna = System.DateTime.Now
-            rifdoc = Label46.Text
-            cliente_prov = "NO"
 
             conn = New OdbcConnection()
             conn.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};" & _
@@ -194,10 +186,6 @@ Partial Public Class Form1
 
         Try
 
-            Dim scrittura As IO.StreamReader
-
-            Dim text As String
-
             Dim tabella As String
             Dim hostname As String
             Dim DB As String
@@ -237,10 +225,6 @@ Partial Public Class Form1
             Dim contatore As Integer
             Dim imposta As String
             Dim contrassegno As String
-
-            scrittura = Nothing
-
-            text = Nothing
 
             tabella = "oc_testata"
             hostname = Configurazione.CONFIG("10")
@@ -291,9 +275,6 @@ Partial Public Class Form1
 
             tabella = "oc_corpo"
 
-            nota = "N"
-            export = "N"
-            pagamento = "N"
             rec = Me.DataGridView2.Rows.Count - 1
 
             ' Same bounds as the cart save: the last grid row is skipped.
@@ -365,10 +346,6 @@ Partial Public Class Form1
 
 
             'qui cancello
-
-            scrittura = Nothing
-
-            text = Nothing
 
             tabella = "carrello"
 

@@ -207,8 +207,6 @@ Partial Public Class Form1
         Dim comando As OdbcCommand
         Dim reader As OdbcDataReader
         tabella = "imp_pico"
-        Dim importo As Object = ""
-        Dim giacenza As Object = ""
         Dim server1 As String = Configurazione.CONFIG("10")
         Dim db1 As String = Configurazione.CONFIG("11")
         Dim listino_cliente, categoria_sconto As Object
@@ -224,8 +222,6 @@ Partial Public Class Form1
         ' A Label34 value that starts with "CON" names a row in contatti. Any other value is used
         ' directly as the cky_cnt key of imp_pico.
         If Mid(codice_cliente, 1, 3) = "CON" Then
-            Dim cliente_guardo As String
-            cliente_guardo = Label3.Text
             ' Replace removes every "CON" in the text, not only the prefix. For example, "CON12"
             ' gives "12".
             codice_cliente = Replace(codice_cliente, "CON", "", 1, -1, CompareMethod.Binary)
@@ -253,8 +249,6 @@ Partial Public Class Form1
             Exit Sub
         End If
 
-        Dim CLIFor_guardo As String
-        CLIFor_guardo = Label3.Text
         query = "SELECT ngb_cat_cf_sco,ngb_lis FROM " & tabella & " where cky_cnt=?"
         connessione.Open()
         comando = New OdbcCommand(query, connessione)
