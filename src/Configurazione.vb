@@ -15,7 +15,7 @@ Public Class Configurazione
     ''' </summary>
     Function CONFIG(ByVal CAMPO As String) As String
         Try
-            Dim tabella_login As String = "Config"
+            Dim tabella_config As String = "Config"
             ' These four start with the built-in server and database and the settings file's user
             ' and password, and are replaced by columns 10, 11, 13 and 14 only when those hold
             ' text. Keys "10", "11", "13" and "14" therefore fall back to these instead of Nothing.
@@ -28,7 +28,7 @@ Public Class Configurazione
             MySqlConn.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};Server=" & server & ";Database=" & database & ";User=" & uid & ";Password=" & pwd & ";Option=3;"
             ' SELECT * returns the columns in table order, which is what the ordinals read below
             ' rely on.
-            Dim query As String = "SELECT * FROM " & tabella_login
+            Dim query As String = "SELECT * FROM " & tabella_config
             MySqlConn.Open()
             Dim MyCommand2 As OdbcCommand
             MyCommand2 = New OdbcCommand(query, MySqlConn)
@@ -37,15 +37,15 @@ Public Class Configurazione
             ' Untyped locals are Object. A column that never reads successfully leaves its
             ' variable as Nothing.
             Dim f1_anno_gestione
-            Dim f2_mittente_mail
-            Dim f3_smtp_mail
-            Dim f4_oggetto_mail
-            Dim f5_testo_mail
-            Dim f6_dest_mail
-            Dim f7_costi
-            Dim f8_totdoc_visible
+            Dim f2_costi
+            Dim f3_totdoc_visible
+            Dim f4_mittente_mail
+            Dim f5_smtp_mail
+            Dim f6_oggetto_mail
+            Dim f7_testo_mail
+            Dim f8_dest_mail
             Dim f9_tip_db
-            Dim f12_utente_db
+            Dim f12_porta_db
             Dim f15_server_ftp
             Dim f16_utente_ftp
             Dim f17_pw_ftp
@@ -80,37 +80,37 @@ Public Class Configurazione
                 End Try
 
                 Try
-                    f2_mittente_mail = Reader2.GetString(2)
+                    f2_costi = Reader2.GetString(2)
                 Catch
                 End Try
 
                 Try
-                    f3_smtp_mail = Reader2.GetString(3)
+                    f3_totdoc_visible = Reader2.GetString(3)
                 Catch
                 End Try
 
                 Try
-                    f4_oggetto_mail = Reader2.GetString(4)
+                    f4_mittente_mail = Reader2.GetString(4)
                 Catch
                 End Try
 
                 Try
-                    f5_testo_mail = Reader2.GetString(5)
+                    f5_smtp_mail = Reader2.GetString(5)
                 Catch
                 End Try
 
                 Try
-                    f6_dest_mail = Reader2.GetString(6)
+                    f6_oggetto_mail = Reader2.GetString(6)
                 Catch
                 End Try
 
                 Try
-                    f7_costi = Reader2.GetString(7)
+                    f7_testo_mail = Reader2.GetString(7)
                 Catch
                 End Try
 
                 Try
-                    f8_totdoc_visible = Reader2.GetString(8)
+                    f8_dest_mail = Reader2.GetString(8)
                 Catch
                 End Try
 
@@ -130,7 +130,7 @@ Public Class Configurazione
                 End Try
 
                 Try
-                    f12_utente_db = Reader2.GetString(12)
+                    f12_porta_db = Reader2.GetString(12)
                 Catch
                 End Try
 
@@ -246,19 +246,19 @@ Public Class Configurazione
             If CAMPO = "1" Then
                 CAMPO = f1_anno_gestione
             ElseIf CAMPO = "2" Then
-                CAMPO = f2_mittente_mail
+                CAMPO = f2_costi
             ElseIf CAMPO = "3" Then
-                CAMPO = f3_smtp_mail
+                CAMPO = f3_totdoc_visible
             ElseIf CAMPO = "4" Then
-                CAMPO = f4_oggetto_mail
+                CAMPO = f4_mittente_mail
             ElseIf CAMPO = "5" Then
-                CAMPO = f5_testo_mail
+                CAMPO = f5_smtp_mail
             ElseIf CAMPO = "6" Then
-                CAMPO = f6_dest_mail
+                CAMPO = f6_oggetto_mail
             ElseIf CAMPO = "7" Then
-                CAMPO = f7_costi
+                CAMPO = f7_testo_mail
             ElseIf CAMPO = "8" Then
-                CAMPO = f8_totdoc_visible
+                CAMPO = f8_dest_mail
             ElseIf CAMPO = "9" Then
                 CAMPO = f9_tip_db
             ElseIf CAMPO = "10" Then
@@ -266,7 +266,7 @@ Public Class Configurazione
             ElseIf CAMPO = "11" Then
                 CAMPO = database
             ElseIf CAMPO = "12" Then
-                CAMPO = f12_utente_db
+                CAMPO = f12_porta_db
             ElseIf CAMPO = "13" Then
                 CAMPO = uid
             ElseIf CAMPO = "14" Then
@@ -320,29 +320,26 @@ Public Class Configurazione
     ''' values is inserted.
     ''' </summary>
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
-        Dim tabella_login As String = "config"
-        Dim server As String = TextBox1.Text
+        Dim tabella_config As String = "config"
 
-        Dim i, anno_gestione, costi, totdoc_visible, tipo_db, server_db, nome_db, porta_db, utente_db, pw_db, server_db1, nome_db1, porta_db1, utente_db1, pw_db1, stringa, mittente_mail, smtp_mail, oggetto_mail, testo_mail, dest_mail, server_ftp, utente_ftp, pw_ftp, import_ftp, export_ftp, sigla, solodisp, stringa1 As String
+        Dim anno_gestione, costi, totdoc_visible, smtp_mail, mittente_mail, oggetto_mail, tipo_db, nome_db, user_aut_mail, server_db, porta_db, utente_db, pw_db, dest_mail, testo_mail, server_ftp, utente_ftp, pw_ftp, import_ftp, export_ftp, sigla, solodisp As String
         Dim pwd_aut_mail, invia_mail_cliente, accisa, colli, mail_obbligatoria, omaggi, blocca_art, vis_esis, mod_prezzo, mod_sconti As String
-
-        i = 0
 
         anno_gestione = ComboBox6.Text
         costi = ComboBox7.Text
         totdoc_visible = ComboBox3.Text
-        server_db = TextBox8.Text
-        tipo_db = ComboBox1.Text
-        nome_db = TextBox9.Text
-        smtp_mail = TextBox10.Text
-        mittente_mail = TextBox11.Text
-        porta_db = ComboBox2.Text
+        mittente_mail = TextBox8.Text
+        smtp_mail = ComboBox1.Text
+        oggetto_mail = TextBox9.Text
+        testo_mail = TextBox10.Text
+        dest_mail = TextBox11.Text
+        tipo_db = ComboBox2.Text
 
-        server_db1 = TextBox1.Text
-        nome_db1 = TextBox3.Text
-        utente_db1 = TextBox4.Text
-        pw_db1 = TextBox2.Text
-        utente_db = TextBox14.Text
+        server_db = TextBox1.Text
+        porta_db = TextBox3.Text
+        utente_db = TextBox4.Text
+        pw_db = TextBox2.Text
+        nome_db = TextBox14.Text
 
         server_ftp = TextBox5.Text
         utente_ftp = TextBox6.Text
@@ -351,7 +348,7 @@ Public Class Configurazione
         export_ftp = TextBox13.Text
         sigla = TextBox15.Text
         solodisp = ComboBox4.Text
-        pw_db = TextBox17.Text
+        user_aut_mail = TextBox17.Text
 
         pwd_aut_mail = TextBox16.Text
         invia_mail_cliente = ComboBox5.Text
@@ -369,10 +366,10 @@ Public Class Configurazione
             ' This connects with server TextBox1, database TextBox14, user TextBox4 and password
             ' TextBox2. An edit to those fields applies to this save at once, before anything is
             ' stored.
-            MySqlConn.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};Server=" & server_db1 & ";Database=" & utente_db & ";User=" & utente_db1 & ";Password=" & pw_db1 & ";Option=3;"
+            MySqlConn.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};Server=" & server_db & ";Database=" & nome_db & ";User=" & utente_db & ";Password=" & pw_db & ";Option=3;"
             ' 32 column names and 32 question marks. Adding a setting means adding a column name
             ' here, a placeholder, and a value in the array below, all at matching positions.
-            Dim query As String = "insert INTO " & tabella_login & " (1_anno_gestione,costi,totdoc_visible,mittente_mail,smtp_mail,oggetto_mail,testo_mail,dest_mail,tip_db,server_db,porta_db,utente_db,pw_db,nome_db,server_ftp,utente_ftp,pw_ftp,import_ftp,export_ftp,siglazie,disponibili,user_aut_mail,pwd_aut_mail,invia_mail_cliente,accisa,colli,mail_obbligatoria,omaggi,blocca_art,vis_esis,mod_prezzo,mod_sconto) VALUES (?,?,?,?,?,?,?,?, ?,?,?,?,?,?,?,?, ?,?,?,?,?,?,?,?, ?,?,?,?,?,?,?,?)"
+            Dim query As String = "insert INTO " & tabella_config & " (1_anno_gestione,costi,totdoc_visible,mittente_mail,smtp_mail,oggetto_mail,testo_mail,dest_mail,tip_db,server_db,porta_db,utente_db,pw_db,nome_db,server_ftp,utente_ftp,pw_ftp,import_ftp,export_ftp,siglazie,disponibili,user_aut_mail,pwd_aut_mail,invia_mail_cliente,accisa,colli,mail_obbligatoria,omaggi,blocca_art,vis_esis,mod_prezzo,mod_sconto) VALUES (?,?,?,?,?,?,?,?, ?,?,?,?,?,?,?,?, ?,?,?,?,?,?,?,?, ?,?,?,?,?,?,?,?)"
 
             ' Runs first on the same connection and in the same transaction, so that the insert
             ' leaves exactly one row for CONFIG and Load to read, and a failed insert keeps the old
@@ -392,7 +389,7 @@ Public Class Configurazione
                 ' ODBC binds "?" placeholders by position, not by name, so the order of this array
                 ' is what maps each control to a column. The Nth value fills the Nth column listed
                 ' in the insert.
-                For Each valore As String In New String() {anno_gestione, costi, totdoc_visible, server_db, tipo_db, nome_db, smtp_mail, mittente_mail, porta_db, server_db1, nome_db1, utente_db1, pw_db1, utente_db, server_ftp, utente_ftp, pw_ftp, import_ftp, export_ftp, sigla, solodisp, pw_db, pwd_aut_mail, invia_mail_cliente, accisa, colli, mail_obbligatoria, omaggi, blocca_art, vis_esis, mod_prezzo, mod_sconti}
+                For Each valore As String In New String() {anno_gestione, costi, totdoc_visible, mittente_mail, smtp_mail, oggetto_mail, testo_mail, dest_mail, tipo_db, server_db, porta_db, utente_db, pw_db, nome_db, server_ftp, utente_ftp, pw_ftp, import_ftp, export_ftp, sigla, solodisp, user_aut_mail, pwd_aut_mail, invia_mail_cliente, accisa, colli, mail_obbligatoria, omaggi, blocca_art, vis_esis, mod_prezzo, mod_sconti}
                     MyCommand3.Parameters.AddWithValue("?", valore)
                 Next
                 Reader3 = MyCommand3.ExecuteReader
@@ -419,7 +416,7 @@ Public Class Configurazione
     ''' </summary>
     Private Sub Configurazione_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Dim tabella_login As String = "Config"
+            Dim tabella_config As String = "Config"
             Dim server = "localhost"
             Dim database = "IMP_RP"
             Dim uid = System.Configuration.ConfigurationManager.AppSettings("utente_db")
@@ -429,22 +426,22 @@ Public Class Configurazione
             MySqlConn.ConnectionString = "Driver={MySQL ODBC 3.51 Driver};Server=" & server & ";Database=" & database & ";User=" & uid & ";Password=" & pwd & ";Option=3;"
             ' As in CONFIG, the ordinals below depend on the physical column order of Config that
             ' SELECT * returns.
-            Dim query As String = "SELECT * FROM " & tabella_login
+            Dim query As String = "SELECT * FROM " & tabella_config
             MySqlConn.Open()
             Dim MyCommand2 As OdbcCommand
             MyCommand2 = New OdbcCommand(query, MySqlConn)
             Dim Reader2 As OdbcDataReader
 
             Dim f1_anno_gestione
-            Dim f2_mittente_mail
-            Dim f3_smtp_mail
-            Dim f4_oggetto_mail
-            Dim f5_testo_mail
-            Dim f6_dest_mail
-            Dim f7_costi
-            Dim f8_totdoc_visible
+            Dim f2_costi
+            Dim f3_totdoc_visible
+            Dim f4_mittente_mail
+            Dim f5_smtp_mail
+            Dim f6_oggetto_mail
+            Dim f7_testo_mail
+            Dim f8_dest_mail
             Dim f9_tip_db
-            Dim f12_utente_db
+            Dim f12_porta_db
             Dim f15_server_ftp
             Dim f16_utente_ftp
             Dim f17_pw_ftp
@@ -476,37 +473,37 @@ Public Class Configurazione
                 End Try
 
                 Try
-                    f2_mittente_mail = Reader2.GetString(2)
+                    f2_costi = Reader2.GetString(2)
                 Catch
                 End Try
 
                 Try
-                    f3_smtp_mail = Reader2.GetString(3)
+                    f3_totdoc_visible = Reader2.GetString(3)
                 Catch
                 End Try
 
                 Try
-                    f4_oggetto_mail = Reader2.GetString(4)
+                    f4_mittente_mail = Reader2.GetString(4)
                 Catch
                 End Try
 
                 Try
-                    f5_testo_mail = Reader2.GetString(5)
+                    f5_smtp_mail = Reader2.GetString(5)
                 Catch
                 End Try
 
                 Try
-                    f6_dest_mail = Reader2.GetString(6)
+                    f6_oggetto_mail = Reader2.GetString(6)
                 Catch
                 End Try
 
                 Try
-                    f7_costi = Reader2.GetString(7)
+                    f7_testo_mail = Reader2.GetString(7)
                 Catch
                 End Try
 
                 Try
-                    f8_totdoc_visible = Reader2.GetString(8)
+                    f8_dest_mail = Reader2.GetString(8)
                 Catch
                 End Try
 
@@ -526,7 +523,7 @@ Public Class Configurazione
                 End Try
 
                 Try
-                    f12_utente_db = Reader2.GetString(12)
+                    f12_porta_db = Reader2.GetString(12)
                 Catch
                 End Try
 
@@ -644,37 +641,37 @@ Public Class Configurazione
                 End Try
 
                 Try
-                    ComboBox7.Text = f2_mittente_mail
+                    ComboBox7.Text = f2_costi
                 Catch
                 End Try
 
                 Try
-                    ComboBox3.Text = f3_smtp_mail
+                    ComboBox3.Text = f3_totdoc_visible
                 Catch
                 End Try
 
                 Try
-                    TextBox8.Text = f4_oggetto_mail
+                    TextBox8.Text = f4_mittente_mail
                 Catch
                 End Try
 
                 Try
-                    ComboBox1.Text = f5_testo_mail
+                    ComboBox1.Text = f5_smtp_mail
                 Catch
                 End Try
 
                 Try
-                    TextBox9.Text = f6_dest_mail
+                    TextBox9.Text = f6_oggetto_mail
                 Catch
                 End Try
 
                 Try
-                    TextBox10.Text = f7_costi
+                    TextBox10.Text = f7_testo_mail
                 Catch
                 End Try
 
                 Try
-                    TextBox11.Text = f8_totdoc_visible
+                    TextBox11.Text = f8_dest_mail
                 Catch
                 End Try
 
@@ -689,7 +686,7 @@ Public Class Configurazione
                 End Try
 
                 Try
-                    TextBox3.Text = f12_utente_db
+                    TextBox3.Text = f12_porta_db
                 Catch
                 End Try
 
